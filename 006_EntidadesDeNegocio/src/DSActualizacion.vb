@@ -1,0 +1,2 @@
+Partial Class DSActualizacion
+End Class

@@ -1,0 +1,6 @@
+Partial Class DSCita
+    Partial Class CitasDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class DSContacto
+End Class

@@ -1,0 +1,9 @@
+Option Explicit On
+Option Strict Off
+
+Partial Class DSInformeAsistenciaXPaciente
+    Partial Class CitasDataTable
+
+    End Class
+
+End Class

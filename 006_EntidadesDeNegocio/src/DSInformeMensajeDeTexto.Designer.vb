@@ -1,0 +1,876 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+ Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DSInformeMensajeDeTexto"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class DSInformeMensajeDeTexto
+    Inherits Global.System.Data.DataSet
+    
+    Private tableRECORDATORIOS As RECORDATORIOSDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("RECORDATORIOS")) Is Nothing) Then
+                MyBase.Tables.Add(New RECORDATORIOSDataTable(ds.Tables("RECORDATORIOS")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property RECORDATORIOS() As RECORDATORIOSDataTable
+        Get
+            Return Me.tableRECORDATORIOS
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DSInformeMensajeDeTexto = CType(MyBase.Clone,DSInformeMensajeDeTexto)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("RECORDATORIOS")) Is Nothing) Then
+                MyBase.Tables.Add(New RECORDATORIOSDataTable(ds.Tables("RECORDATORIOS")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableRECORDATORIOS = CType(MyBase.Tables("RECORDATORIOS"),RECORDATORIOSDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableRECORDATORIOS) Is Nothing) Then
+                Me.tableRECORDATORIOS.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DSInformeMensajeDeTexto"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DSInformeMensajeDeTexto.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableRECORDATORIOS = New RECORDATORIOSDataTable()
+        MyBase.Tables.Add(Me.tableRECORDATORIOS)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeRECORDATORIOS() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DSInformeMensajeDeTexto = New DSInformeMensajeDeTexto()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    Public Delegate Sub RECORDATORIOSRowChangeEventHandler(ByVal sender As Object, ByVal e As RECORDATORIOSRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class RECORDATORIOSDataTable
+        Inherits Global.System.Data.TypedTableBase(Of RECORDATORIOSRow)
+        
+        Private columnIdRECORDATORIO As Global.System.Data.DataColumn
+        
+        Private columnNombrePaciente As Global.System.Data.DataColumn
+        
+        Private columnApellidoPaciente As Global.System.Data.DataColumn
+        
+        Private columnCelular As Global.System.Data.DataColumn
+        
+        Private columnEnvio As Global.System.Data.DataColumn
+        
+        Private columnMensajeError As Global.System.Data.DataColumn
+        
+        Private columnNombreOdontologo As Global.System.Data.DataColumn
+        
+        Private columnApellidoOdontologo As Global.System.Data.DataColumn
+        
+        Private columnHoraCita As Global.System.Data.DataColumn
+        
+        Private columnFechaCita As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RECORDATORIOS"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IdRECORDATORIOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdRECORDATORIO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NombrePacienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombrePaciente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ApellidoPacienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnApellidoPaciente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CelularColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCelular
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EnvioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEnvio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MensajeErrorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMensajeError
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NombreOdontologoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombreOdontologo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ApellidoOdontologoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnApellidoOdontologo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HoraCitaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHoraCita
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FechaCitaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechaCita
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RECORDATORIOSRow
+            Get
+                Return CType(Me.Rows(index),RECORDATORIOSRow)
+            End Get
+        End Property
+        
+        Public Event RECORDATORIOSRowChanging As RECORDATORIOSRowChangeEventHandler
+        
+        Public Event RECORDATORIOSRowChanged As RECORDATORIOSRowChangeEventHandler
+        
+        Public Event RECORDATORIOSRowDeleting As RECORDATORIOSRowChangeEventHandler
+        
+        Public Event RECORDATORIOSRowDeleted As RECORDATORIOSRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddRECORDATORIOSRow(ByVal row As RECORDATORIOSRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddRECORDATORIOSRow(ByVal IdRECORDATORIO As Integer, ByVal NombrePaciente As String, ByVal ApellidoPaciente As String, ByVal Celular As String, ByVal Envio As Boolean, ByVal MensajeError As String, ByVal NombreOdontologo As String, ByVal ApellidoOdontologo As String, ByVal HoraCita As String, ByVal FechaCita As Date) As RECORDATORIOSRow
+            Dim rowRECORDATORIOSRow As RECORDATORIOSRow = CType(Me.NewRow,RECORDATORIOSRow)
+            Dim columnValuesArray() As Object = New Object() {IdRECORDATORIO, NombrePaciente, ApellidoPaciente, Celular, Envio, MensajeError, NombreOdontologo, ApellidoOdontologo, HoraCita, FechaCita}
+            rowRECORDATORIOSRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowRECORDATORIOSRow)
+            Return rowRECORDATORIOSRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByIdRECORDATORIO(ByVal IdRECORDATORIO As Integer) As RECORDATORIOSRow
+            Return CType(Me.Rows.Find(New Object() {IdRECORDATORIO}),RECORDATORIOSRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As RECORDATORIOSDataTable = CType(MyBase.Clone,RECORDATORIOSDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New RECORDATORIOSDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnIdRECORDATORIO = MyBase.Columns("IdRecordatorio")
+            Me.columnNombrePaciente = MyBase.Columns("NombrePaciente")
+            Me.columnApellidoPaciente = MyBase.Columns("ApellidoPaciente")
+            Me.columnCelular = MyBase.Columns("Celular")
+            Me.columnEnvio = MyBase.Columns("Envio")
+            Me.columnMensajeError = MyBase.Columns("MensajeError")
+            Me.columnNombreOdontologo = MyBase.Columns("NombreOdontologo")
+            Me.columnApellidoOdontologo = MyBase.Columns("ApellidoOdontologo")
+            Me.columnHoraCita = MyBase.Columns("HoraCita")
+            Me.columnFechaCita = MyBase.Columns("FechaCita")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnIdRECORDATORIO = New Global.System.Data.DataColumn("IdRecordatorio", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIdRECORDATORIO.ExtendedProperties.Add("Generator_ColumnPropNameInRow", "IdRECORDATORIO")
+            Me.columnIdRECORDATORIO.ExtendedProperties.Add("Generator_ColumnPropNameInTable", "IdRECORDATORIOColumn")
+            Me.columnIdRECORDATORIO.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "columnIdRECORDATORIO")
+            Me.columnIdRECORDATORIO.ExtendedProperties.Add("Generator_UserColumnName", "IdRecordatorio")
+            MyBase.Columns.Add(Me.columnIdRECORDATORIO)
+            Me.columnNombrePaciente = New Global.System.Data.DataColumn("NombrePaciente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombrePaciente)
+            Me.columnApellidoPaciente = New Global.System.Data.DataColumn("ApellidoPaciente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApellidoPaciente)
+            Me.columnCelular = New Global.System.Data.DataColumn("Celular", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCelular)
+            Me.columnEnvio = New Global.System.Data.DataColumn("Envio", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEnvio)
+            Me.columnMensajeError = New Global.System.Data.DataColumn("MensajeError", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMensajeError)
+            Me.columnNombreOdontologo = New Global.System.Data.DataColumn("NombreOdontologo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreOdontologo)
+            Me.columnApellidoOdontologo = New Global.System.Data.DataColumn("ApellidoOdontologo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApellidoOdontologo)
+            Me.columnHoraCita = New Global.System.Data.DataColumn("HoraCita", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraCita)
+            Me.columnFechaCita = New Global.System.Data.DataColumn("FechaCita", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFechaCita)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdRECORDATORIO}, true))
+            Me.columnIdRECORDATORIO.AllowDBNull = false
+            Me.columnIdRECORDATORIO.Unique = true
+            Me.columnIdRECORDATORIO.Caption = "IdCita"
+            Me.columnNombrePaciente.Caption = "Fecha"
+            Me.columnApellidoPaciente.Caption = "HoraDesde"
+            Me.columnCelular.Caption = "HoraHasta"
+            Me.columnEnvio.Caption = "IdOdontologo"
+            Me.columnMensajeError.Caption = "FechaCreacion"
+            Me.columnNombreOdontologo.Caption = "HoraCreacion"
+            Me.columnApellidoOdontologo.Caption = "Observaciones"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewRECORDATORIOSRow() As RECORDATORIOSRow
+            Return CType(Me.NewRow,RECORDATORIOSRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New RECORDATORIOSRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(RECORDATORIOSRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.RECORDATORIOSRowChangedEvent) Is Nothing) Then
+                RaiseEvent RECORDATORIOSRowChanged(Me, New RECORDATORIOSRowChangeEvent(CType(e.Row,RECORDATORIOSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.RECORDATORIOSRowChangingEvent) Is Nothing) Then
+                RaiseEvent RECORDATORIOSRowChanging(Me, New RECORDATORIOSRowChangeEvent(CType(e.Row,RECORDATORIOSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.RECORDATORIOSRowDeletedEvent) Is Nothing) Then
+                RaiseEvent RECORDATORIOSRowDeleted(Me, New RECORDATORIOSRowChangeEvent(CType(e.Row,RECORDATORIOSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.RECORDATORIOSRowDeletingEvent) Is Nothing) Then
+                RaiseEvent RECORDATORIOSRowDeleting(Me, New RECORDATORIOSRowChangeEvent(CType(e.Row,RECORDATORIOSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveRECORDATORIOSRow(ByVal row As RECORDATORIOSRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DSInformeMensajeDeTexto = New DSInformeMensajeDeTexto()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "RECORDATORIOSDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class RECORDATORIOSRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableRECORDATORIOS As RECORDATORIOSDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableRECORDATORIOS = CType(Me.Table,RECORDATORIOSDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property IdRECORDATORIO() As Integer
+            Get
+                Return CType(Me(Me.tableRECORDATORIOS.IdRECORDATORIOColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.IdRECORDATORIOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NombrePaciente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.NombrePacienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'NombrePaciente' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.NombrePacienteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ApellidoPaciente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.ApellidoPacienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ApellidoPaciente' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.ApellidoPacienteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Celular() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.CelularColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Celular' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.CelularColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Envio() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.EnvioColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Envio' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.EnvioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MensajeError() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.MensajeErrorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'MensajeError' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.MensajeErrorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NombreOdontologo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.NombreOdontologoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'NombreOdontologo' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.NombreOdontologoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ApellidoOdontologo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.ApellidoOdontologoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ApellidoOdontologo' de la tabla 'RECORDATORIOS' es DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.ApellidoOdontologoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HoraCita() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.HoraCitaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'HoraCita' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.HoraCitaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FechaCita() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRECORDATORIOS.FechaCitaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'FechaCita' de la tabla 'RECORDATORIOS' es DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRECORDATORIOS.FechaCitaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNombrePacienteNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.NombrePacienteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNombrePacienteNull()
+            Me(Me.tableRECORDATORIOS.NombrePacienteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsApellidoPacienteNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.ApellidoPacienteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetApellidoPacienteNull()
+            Me(Me.tableRECORDATORIOS.ApellidoPacienteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCelularNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.CelularColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCelularNull()
+            Me(Me.tableRECORDATORIOS.CelularColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsEnvioNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.EnvioColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetEnvioNull()
+            Me(Me.tableRECORDATORIOS.EnvioColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMensajeErrorNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.MensajeErrorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMensajeErrorNull()
+            Me(Me.tableRECORDATORIOS.MensajeErrorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNombreOdontologoNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.NombreOdontologoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNombreOdontologoNull()
+            Me(Me.tableRECORDATORIOS.NombreOdontologoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsApellidoOdontologoNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.ApellidoOdontologoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetApellidoOdontologoNull()
+            Me(Me.tableRECORDATORIOS.ApellidoOdontologoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHoraCitaNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.HoraCitaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHoraCitaNull()
+            Me(Me.tableRECORDATORIOS.HoraCitaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFechaCitaNull() As Boolean
+            Return Me.IsNull(Me.tableRECORDATORIOS.FechaCitaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFechaCitaNull()
+            Me(Me.tableRECORDATORIOS.FechaCitaColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class RECORDATORIOSRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As RECORDATORIOSRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As RECORDATORIOSRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As RECORDATORIOSRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Partial Class DSInformeMensajeDeTexto
+End Class

@@ -1,0 +1,2 @@
+Partial Class DSPlan
+End Class

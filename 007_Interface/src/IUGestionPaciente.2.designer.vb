@@ -1,0 +1,53 @@
+Partial Class IUGestionPaciente
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblProxCita As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents BtnModificarCita As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnEliminarCita As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnAgregarCita As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Btnimprimir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DtpFechaHasta As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DtpFechaDesde As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ChkFiltro As System.Windows.Forms.CheckBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents d28 As System.Windows.Forms.PictureBox
+    Friend WithEvents d26 As System.Windows.Forms.PictureBox
+    Friend WithEvents d23 As System.Windows.Forms.PictureBox
+    Friend WithEvents d24 As System.Windows.Forms.PictureBox
+    Friend WithEvents d25 As System.Windows.Forms.PictureBox
+    Friend WithEvents d21 As System.Windows.Forms.PictureBox
+    Friend WithEvents d22 As System.Windows.Forms.PictureBox
+    Friend WithEvents d13 As System.Windows.Forms.PictureBox
+    Friend WithEvents d12 As System.Windows.Forms.PictureBox
+    Friend WithEvents d11 As System.Windows.Forms.PictureBox
+    Friend WithEvents d18 As System.Windows.Forms.PictureBox
+    Friend WithEvents d17 As System.Windows.Forms.PictureBox
+    Friend WithEvents d16 As System.Windows.Forms.PictureBox
+    Friend WithEvents d15 As System.Windows.Forms.PictureBox
+    Friend WithEvents d14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelPermanentes As System.Windows.Forms.Panel
+    Friend WithEvents d27 As System.Windows.Forms.PictureBox
+    Friend WithEvents d45 As System.Windows.Forms.PictureBox
+    Friend WithEvents d46 As System.Windows.Forms.PictureBox
+    Friend WithEvents d47 As System.Windows.Forms.PictureBox
+    Friend WithEvents d48 As System.Windows.Forms.PictureBox
+    Friend WithEvents d31 As System.Windows.Forms.PictureBox
+    Friend WithEvents d32 As System.Windows.Forms.PictureBox
+    Friend WithEvents d33 As System.Windows.Forms.PictureBox
+    Friend WithEvents d34 As System.Windows.Forms.PictureBox
+    Friend WithEvents d35 As System.Windows.Forms.PictureBox
+    Friend WithEvents d36 As System.Windows.Forms.PictureBox
+    Friend WithEvents d37 As System.Windows.Forms.PictureBox
+    Friend WithEvents d38 As System.Windows.Forms.PictureBox
+    Friend WithEvents d41 As System.Windows.Forms.PictureBox
+    Friend WithEvents d42 As System.Windows.Forms.PictureBox
+    Friend WithEvents d43 As System.Windows.Forms.PictureBox
+    Friend WithEvents d44 As System.Windows.Forms.PictureBox
+    Friend WithEvents d31a As System.Windows.Forms.PictureBox
+    Friend WithEvents d32a As System.Windows.Forms.PictureBox
+    Friend WithEvents d33a As System.Windows.Forms.PictureBox
+    Friend WithEvents d34a As System.Windows.Forms.PictureBox
+End Class

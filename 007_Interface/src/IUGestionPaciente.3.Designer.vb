@@ -1,0 +1,51 @@
+Partial Class IUGestionPaciente
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents d35a As System.Windows.Forms.PictureBox
+    Friend WithEvents d36a As System.Windows.Forms.PictureBox
+    Friend WithEvents d37a As System.Windows.Forms.PictureBox
+    Friend WithEvents d38a As System.Windows.Forms.PictureBox
+    Friend WithEvents d41a As System.Windows.Forms.PictureBox
+    Friend WithEvents d42a As System.Windows.Forms.PictureBox
+    Friend WithEvents d43a As System.Windows.Forms.PictureBox
+    Friend WithEvents d44a As System.Windows.Forms.PictureBox
+    Friend WithEvents d45a As System.Windows.Forms.PictureBox
+    Friend WithEvents d46a As System.Windows.Forms.PictureBox
+    Friend WithEvents d47a As System.Windows.Forms.PictureBox
+    Friend WithEvents d48a As System.Windows.Forms.PictureBox
+    Friend WithEvents d13a As System.Windows.Forms.PictureBox
+    Friend WithEvents d25a As System.Windows.Forms.PictureBox
+    Friend WithEvents d16a As System.Windows.Forms.PictureBox
+    Friend WithEvents d26a As System.Windows.Forms.PictureBox
+    Friend WithEvents d15a As System.Windows.Forms.PictureBox
+    Friend WithEvents d27a As System.Windows.Forms.PictureBox
+    Friend WithEvents d24a As System.Windows.Forms.PictureBox
+    Friend WithEvents d28a As System.Windows.Forms.PictureBox
+    Friend WithEvents d22a As System.Windows.Forms.PictureBox
+    Friend WithEvents d18a As System.Windows.Forms.PictureBox
+    Friend WithEvents d23a As System.Windows.Forms.PictureBox
+    Friend WithEvents d17a As System.Windows.Forms.PictureBox
+    Friend WithEvents d21a As System.Windows.Forms.PictureBox
+    Friend WithEvents d14a As System.Windows.Forms.PictureBox
+    Friend WithEvents d11a As System.Windows.Forms.PictureBox
+    Friend WithEvents d12a As System.Windows.Forms.PictureBox
+    Friend WithEvents d31n As System.Windows.Forms.PictureBox
+    Friend WithEvents d32n As System.Windows.Forms.PictureBox
+    Friend WithEvents d33n As System.Windows.Forms.PictureBox
+    Friend WithEvents d34n As System.Windows.Forms.PictureBox
+    Friend WithEvents d35n As System.Windows.Forms.PictureBox
+    Friend WithEvents d36n As System.Windows.Forms.PictureBox
+    Friend WithEvents d37n As System.Windows.Forms.PictureBox
+    Friend WithEvents d38n As System.Windows.Forms.PictureBox
+    Friend WithEvents d41n As System.Windows.Forms.PictureBox
+    Friend WithEvents d42n As System.Windows.Forms.PictureBox
+    Friend WithEvents d43n As System.Windows.Forms.PictureBox
+    Friend WithEvents d44n As System.Windows.Forms.PictureBox
+    Friend WithEvents d45n As System.Windows.Forms.PictureBox
+    Friend WithEvents d46n As System.Windows.Forms.PictureBox
+    Friend WithEvents d47n As System.Windows.Forms.PictureBox
+    Friend WithEvents d48n As System.Windows.Forms.PictureBox
+    Friend WithEvents d13n As System.Windows.Forms.PictureBox
+    Friend WithEvents d25n As System.Windows.Forms.PictureBox
+    Friend WithEvents d16n As System.Windows.Forms.PictureBox
+End Class

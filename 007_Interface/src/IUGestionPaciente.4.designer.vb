@@ -1,0 +1,51 @@
+Partial Class IUGestionPaciente
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents d26n As System.Windows.Forms.PictureBox
+    Friend WithEvents d15n As System.Windows.Forms.PictureBox
+    Friend WithEvents d27n As System.Windows.Forms.PictureBox
+    Friend WithEvents d24n As System.Windows.Forms.PictureBox
+    Friend WithEvents d28n As System.Windows.Forms.PictureBox
+    Friend WithEvents d22n As System.Windows.Forms.PictureBox
+    Friend WithEvents d18n As System.Windows.Forms.PictureBox
+    Friend WithEvents d23n As System.Windows.Forms.PictureBox
+    Friend WithEvents d17n As System.Windows.Forms.PictureBox
+    Friend WithEvents d21n As System.Windows.Forms.PictureBox
+    Friend WithEvents d14n As System.Windows.Forms.PictureBox
+    Friend WithEvents d11n As System.Windows.Forms.PictureBox
+    Friend WithEvents d12n As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents EliminarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArreglosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NormalToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents PanelTemporales As System.Windows.Forms.Panel
+    Friend WithEvents RbPermanentes As System.Windows.Forms.RadioButton
+    Friend WithEvents RbTemporales As System.Windows.Forms.RadioButton
+    Friend WithEvents d64 As System.Windows.Forms.PictureBox
+    Friend WithEvents d63 As System.Windows.Forms.PictureBox
+    Friend WithEvents d62 As System.Windows.Forms.PictureBox
+    Friend WithEvents d61 As System.Windows.Forms.PictureBox
+    Friend WithEvents d55 As System.Windows.Forms.PictureBox
+    Friend WithEvents d54 As System.Windows.Forms.PictureBox
+    Friend WithEvents d53 As System.Windows.Forms.PictureBox
+    Friend WithEvents d52 As System.Windows.Forms.PictureBox
+    Friend WithEvents d51 As System.Windows.Forms.PictureBox
+    Friend WithEvents d85 As System.Windows.Forms.PictureBox
+    Friend WithEvents d84 As System.Windows.Forms.PictureBox
+    Friend WithEvents d83 As System.Windows.Forms.PictureBox
+    Friend WithEvents d81 As System.Windows.Forms.PictureBox
+    Friend WithEvents d75 As System.Windows.Forms.PictureBox
+    Friend WithEvents d74 As System.Windows.Forms.PictureBox
+    Friend WithEvents d73 As System.Windows.Forms.PictureBox
+    Friend WithEvents d72 As System.Windows.Forms.PictureBox
+    Friend WithEvents d71 As System.Windows.Forms.PictureBox
+    Friend WithEvents d65 As System.Windows.Forms.PictureBox
+    Friend WithEvents d85a As System.Windows.Forms.PictureBox
+    Friend WithEvents d84a As System.Windows.Forms.PictureBox
+    Friend WithEvents d83a As System.Windows.Forms.PictureBox
+    Friend WithEvents d82a As System.Windows.Forms.PictureBox
+    Friend WithEvents d81a As System.Windows.Forms.PictureBox
+    Friend WithEvents d75a As System.Windows.Forms.PictureBox
+    Friend WithEvents d74a As System.Windows.Forms.PictureBox
+End Class
