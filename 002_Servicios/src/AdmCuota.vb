@@ -50,11 +50,11 @@ Public Class AdmCuota
     ''' through the Fachada singleton.
     ''' </summary>
     Public Sub GenerarCuotaYMovEnCuenta(ByVal unaCuota As Cuota, ByVal unPaciente As Paciente)
-        ' The date is built as PDia/month/year from today. For example, PDia 5 gives
-        ' "5/<month>/<year>", which is read using the current culture.
+        ' The date is day PDia of the current month and year. For example, PDia 5 gives the 5th of
+        ' this month.
         Dim f As Fachada = Fachada.instancia
         'crea la fecha
-        f.GuardarCuotaGenerada(unaCuota, unaCuota.PDia & "/" & Now.Month & "/" & Now.Year)
+        f.GuardarCuotaGenerada(unaCuota, New Date(Now.Year, Now.Month, unaCuota.PDia))
 
         'crear el movimiento
         Dim valor As Decimal = unaCuota.PValor.ToString("##,##0.00")
@@ -67,7 +67,7 @@ Public Class AdmCuota
         Dim iva As Integer = 0
 
         Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(unPaciente)
-        Dim Mov As New Movimiento(cuenta, moneda, unaCuota.PDescripcion, unaCuota.PDia & "/" & Now.Month & "/" & Now.Year, valor, 0, 0, especialidad, False, False)
+        Dim Mov As New Movimiento(cuenta, moneda, unaCuota.PDescripcion, New Date(Now.Year, Now.Month, unaCuota.PDia), valor, 0, 0, especialidad, False, False)
 
         ' Nothing is passed as the dentist.
         Fachada.instancia.AgregarMovimientoACuentaCorriente(cuenta, Mov, Nothing)

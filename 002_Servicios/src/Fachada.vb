@@ -76,8 +76,8 @@ Public Class Fachada
     ''' <summary>
     ''' Overload that accepts IdPC and returns an Actualizacion from the updates manager.
     ''' </summary>
-    Public Function CargarUltimaActualizacion(ByVal IdPC As Integer) As Actualizacion
-        Return miAdministradorDeActualizaciones.CargarUltimaActualizacion()
+    Public Function CargarUltimaActualizacion(ByVal IdPC As String) As Actualizacion
+        Return miAdministradorDeActualizaciones.CargarUltimaActualizacion(IdPC)
     End Function
     Public Function CargarUltimaActualizacion() As Actualizacion
         Return miAdministradorDeActualizaciones.CargarUltimaActualizacion()

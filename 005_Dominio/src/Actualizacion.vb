@@ -124,7 +124,7 @@ Public Class Actualizacion
         Dim id As Integer = CType(id_Actualizacion, Integer)
         pIdActualizacion = id
         Dim unDataSet As DSActualizacion = Me.ToDataSet()
-        Me.Cargar(unDataSet)
+        unpActualizacion.Cargar(unDataSet)
         Me.FromDataSet(unDataSet, 0)
     End Sub
 
@@ -164,13 +164,11 @@ Public Class Actualizacion
         Return lista
     End Function
 
-    Public Function CargarUltimaActualizacion(ByVal IdPC As Integer) As Actualizacion
+    Public Function CargarUltimaActualizacion(ByVal IdPC As String) As Actualizacion
         Dim unDataSetActualizacion As New DSActualizacion
         Dim unaActualizacion As Actualizacion
         Dim actualizacionesRow As DSActualizacion.ActualizacionesRow
-        unDataSetActualizacion = _
-            Persistente.EjecutarSQL("Select * from ACTUALIZACIONES Where IdPC = " + CStr(IdPC) + " And id_Actualizacion = ( Select MAX(id_Actualizacion) from ACTUALIZACIONES Where IdPC = " + CStr(IdPC) + " )", _
-            unDataSetActualizacion, "Actualizaciones")
+        unDataSetActualizacion = unpActualizacion.CargarUltimaActualizacion(IdPC)
         Dim i As Integer = 0
         ' Only the first row is returned. When the table has no rows, MAX yields no match and the
         ' result is Nothing.

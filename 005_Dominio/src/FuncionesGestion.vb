@@ -69,7 +69,7 @@ Public Class FuncionesGestion
             Dim sSQL As String = " INSERT INTO `MAILS`( `Mail`, `Contrasenia`, `Destino`, `Asunto`, `Cuerpo`, `Host`, `Enviado`) " + _
                 " VALUES ('" + EscaparTexto(m.pMail) + "','" + EscaparTexto(m.pcontraseña) + "','" + EscaparTexto(m.pDestino) + "','" + EscaparTexto(m.pAsunto) + "','" + EscaparTexto(m.pCuerpo) + "','" + EscaparTexto(m.pHost) + "'," + m.pEnviado.ToString + ") "
 
-            m.pIdMail = PersistenteGlob.EjecutarNonQuery(sSQL)
+            m.pIdMail = PersistenteGlob.EjecutarLastInsertedId(sSQL)
             Return True
         Catch ex As Exception
             Throw New Exception("El cliente no se pudo Agreagar" + vbCrLf + ex.Message)

@@ -435,11 +435,12 @@ Public Class Paciente
 
     'Cargar paciente
     Public Sub Cargar(ByVal id As Integer)
-        ' The data set passed to PPaciente.Cargar is built from this object's own current fields.
+        ' The data set passed to PPaciente.Cargar is built from id and this object's other fields.
         ' Row 0 of the result is then copied back into this same object.
         Dim PacientesBD As PPaciente
         Dim DS As DSPaciente
         PacientesBD = New PPaciente()
+        Me.IdPaciente = id
         DS = Me.ToDataSet()
         PacientesBD.Cargar(DS)
         Me.FromDataSet(DS, 0)

@@ -109,8 +109,8 @@ Public Class Horario
 
     Function Guardar() As Boolean
         Dim unPersisitenteHorario As New Datos.PHorario
-        Return unPersisitenteHorario.Guardar(ToDataSet)
-
+        PIdHorario = unPersisitenteHorario.Guardar(ToDataSet)
+        Return True
     End Function
 
     Function Modificar() As Boolean
