@@ -59,7 +59,7 @@ Public Class PCuentaCorrienteLaboratorio
     Public Overloads Function VaciarCuenta(ByVal IdCuenta As Integer) As Boolean
         Dim ds As New DSCita
         Dim SqlDelete As String
-        SqlDelete = "Delete from MOVIMIENTOS WHERE IdCuenta=" & IdCuenta & ""
+        SqlDelete = "Delete from MOVIMIENTOS_LABORATORIOS WHERE IdCuenta=" & IdCuenta & ""
         EjecutarNonQuery(SqlDelete)
         Return True
     End Function

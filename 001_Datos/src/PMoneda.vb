@@ -38,7 +38,7 @@ Public Class PMoneda
             'Transformo los dataset en su datarow correspondiente
             Dim objetoMoneda As DSMoneda = objeto
             Dim subObjetoMoneda As DSMoneda.MONEDASRow = objetoMoneda.MONEDAS.Rows(0)
-            SQL = "INSERT MONEDAS (Nombre) VALUES ('" & MySqlHelper.EscapeString(subObjetoMoneda.Nombre) & "')"
+            SQL = "INSERT MONEDAS (Nombre,Simbolo) VALUES ('" & MySqlHelper.EscapeString(subObjetoMoneda.Nombre) & "','" & MySqlHelper.EscapeString(subObjetoMoneda.Simbolo) & "')"
             ' Unlike Eliminar and Modificar, the result comes from EjecutarLastInsertedId rather
             ' than EjecutarNonQuery.
             Return EjecutarLastInsertedId(SQL)

@@ -77,15 +77,14 @@ Public Class PMovimientoLaboratorio
     End Function
     Public Function CargarHistoriaClinicaXPaciente(ByVal idPaciente As Integer) As DSMovimientoLaboratorio
         Dim dsMovimientos As New DSMovimientoLaboratorio
-        ' Joins with CUENTAS_CORRIENTES to filter by patient. Only movements with Tratamiento true
-        ' are returned, newest first.
-        dsMovimientos.Merge(Persistente.EjecutarSQL("SELECT * FROM MOVIMIENTOS_LABORATORIOS M, CUENTAS_CORRIENTES C where M.IdCuenta=C.IdCuenta AND M.Tratamiento=true AND C.IdPaciente=" & idPaciente & " ORDER BY M.Fecha DESC", dsMovimientos, "MOVIMIENTOS_LABORATORIOS"))
+        ' Reaches the patient through the jobs the movements are linked to, newest first.
+        dsMovimientos.Merge(Persistente.EjecutarSQL("SELECT M.* FROM MOVIMIENTOS_LABORATORIOS M, MOVIMIENTO_CUENTA_TRABAJO MCT, TRABAJOS T where MCT.IdCuentaMovimiento=M.IdMovimiento AND T.IdTrabajo=MCT.IdTrabajo AND T.IdPaciente=" & idPaciente & " ORDER BY M.Fecha DESC", dsMovimientos, "MOVIMIENTOS_LABORATORIOS"))
         Return dsMovimientos
     End Function
 
     Public Function CargarMovimientosXEspecialidad(ByVal idEspecialidad As Integer) As DSMovimientoLaboratorio
         Dim dsMovimientos As New DSMovimientoLaboratorio
-        dsMovimientos.Merge(Persistente.EjecutarSQL("SELECT * FROM MOVIMIENTOS_LABORATORIOS where idEspecialidad=" & idEspecialidad, dsMovimientos, "MOVIMIENTOS_LABORATORIOS"))
+        dsMovimientos.Merge(Persistente.EjecutarSQL("SELECT M.* FROM MOVIMIENTOS_LABORATORIOS M, MOVIMIENTO_CAJA_CUENTA_LABORATORIO MCC, CAJA_MOVIMIENTOS CM where MCC.IdMovimiento=M.IdMovimiento AND CM.IdCajaMovimiento=MCC.IdCajaMovimiento AND CM.IdEspecialidad=" & idEspecialidad, dsMovimientos, "MOVIMIENTOS_LABORATORIOS"))
         Return dsMovimientos
     End Function
     Public Function cargarUltimoMovimiento() As DSMovimientoLaboratorio

@@ -65,7 +65,7 @@ Public Class PUsuario : Inherits Persistente
     End Function
     Public Function CargarUsuarioXTipo(ByVal tipo As Integer) As DSUsuario
         Dim Dataset As New DSUsuario
-        Dataset.Merge(EjecutarSQL("SELECT * FROM USUARIOS WHERE Tipo=" & tipo & " ORDER BY NombreUsuario", Dataset, "USUARIOS"))
+        Dataset.Merge(EjecutarSQL("SELECT * FROM USUARIOS WHERE IdTipoUsuario=" & tipo & " ORDER BY NombreUsuario", Dataset, "USUARIOS"))
         Return Dataset
     End Function
     Public Function CargarUsuarioXId(ByVal idUsuario As Integer) As DSUsuario
