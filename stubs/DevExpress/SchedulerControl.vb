@@ -375,9 +375,13 @@ Namespace DevExpress.XtraScheduler
                 For Each a As Appointment In CitasDelDia(dias(i))
                     If a.End > inicioVisible AndAlso a.Start < finVisible Then citas.Add(a)
                 Next
+                ' Las citas que se encadenan por superposición forman un grupo que reparte el ancho.
                 Dim finCarril As New List(Of DateTime)
                 Dim carril As New Dictionary(Of Appointment, Integer)
+                Dim grupo As New Dictionary(Of Appointment, List(Of DateTime))
+                Dim finGrupo As DateTime = DateTime.MinValue
                 For Each a As Appointment In citas
+                    If a.Start >= finGrupo Then finCarril = New List(Of DateTime)
                     Dim c As Integer = finCarril.FindIndex(Function(fin) fin <= a.Start)
                     If c < 0 Then
                         finCarril.Add(a.End)
@@ -385,10 +389,12 @@ Namespace DevExpress.XtraScheduler
                     Else
                         finCarril(c) = a.End
                     End If
+                    If a.End > finGrupo Then finGrupo = a.End
                     carril(a) = c
+                    grupo(a) = finCarril
                 Next
                 For Each a As Appointment In citas
-                    Dim anchoCarril As Integer = ancho \ Math.Max(finCarril.Count, 1)
+                    Dim anchoCarril As Integer = ancho \ Math.Max(grupo(a).Count, 1)
                     Dim y1 As Integer = YDeHora(vista, dias(i), If(a.Start > inicioVisible, a.Start, inicioVisible))
                     Dim y2 As Integer = YDeHora(vista, dias(i), If(a.End < finVisible, a.End, finVisible))
                     If y2 - y1 < 8 Then y2 = y1 + 8
@@ -659,9 +665,30 @@ Namespace DevExpress.XtraScheduler
             Return lineas
         End Function
 
-        ''' <summary>Vista previa de impresión con la lista de citas del rango visible.</summary>
+        ''' <summary>
+        ''' Vista previa de impresión con la lista de citas del rango visible. Sin impresoras instaladas la
+        ''' vista previa de Windows Forms no abre: la lista se muestra en una ventana de texto.
+        ''' </summary>
         Public Sub ShowPrintPreview()
             Dim lineas As List(Of String) = LineasImpresion()
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                Using ventana As New Form, texto As New TextBox
+                    ventana.Text = "Vista previa - " & TextoRango()
+                    ventana.Size = New Size(640, 480)
+                    ventana.StartPosition = FormStartPosition.CenterParent
+                    texto.Multiline = True
+                    texto.ReadOnly = True
+                    texto.ScrollBars = ScrollBars.Both
+                    texto.Dock = DockStyle.Fill
+                    texto.BackColor = Color.White
+                    texto.Font = New Font(FontFamily.GenericMonospace, 10)
+                    texto.Lines = lineas.ToArray
+                    ventana.Controls.Add(texto)
+                    AddHandler ventana.Shown, Sub(s As Object, e As EventArgs) texto.Select(0, 0)
+                    ventana.ShowDialog(FindForm())
+                End Using
+                Exit Sub
+            End If
             Dim siguiente As Integer = 0
             Using documento As New PrintDocument, vista As New PrintPreviewDialog, fuente As New Font("Arial", 10)
                 documento.DocumentName = TextoRango()
