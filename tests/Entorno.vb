@@ -1,3 +1,6 @@
+' The forms under test share the open-forms list and the message boxes: the classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The code reads Config.ini and ConfigGlob.ini from Application.StartupPath, which under
 ''' dotnet test is the test host's folder: each test class calls Preparar to put them there.
