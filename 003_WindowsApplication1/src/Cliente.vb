@@ -180,7 +180,7 @@ Public Class Cliente
     End Function
 
     ''' <summary>
-    ''' Creates the client's database named appdb_ plus its number, then loads myodontobd.sql from
+    ''' Creates the client's database named valledor_ plus its number, then loads myodontobd.sql from
     ''' the startup folder into it.
     ''' </summary>
     Public Sub crearBd()
@@ -190,7 +190,7 @@ Public Class Cliente
         ' name and to the command line is limited to those characters. A Nothing number counts as
         ' empty.
         Dim nroSeguro As String = New String(If(Me.pNro, "").Where(Function(ch) Char.IsLetterOrDigit(ch) OrElse ch = "_"c).ToArray())
-        Dim creardbcomand As String = "CREATE DATABASE appdb_" + nroSeguro
+        Dim creardbcomand As String = "CREATE DATABASE valledor_" + nroSeguro
         Try
             ' Any error from CREATE DATABASE is caught and ignored, so the script import below
             ' still runs when the database already exists.
@@ -204,7 +204,7 @@ Public Class Cliente
         Back.Replace("\\", "\")
         ' The < redirection is interpreted by cmd.exe, which is why mysql.exe is started through a
         ' shell rather than directly.
-        Dim db As String = " --user=dbuser --password=YOUR_PASSWORD --host=db.example --database appdb_" + nroSeguro + " < """ + rutasql + """"
+        Dim db As String = " --user=dbuser --password=YOUR_PASSWORD --host=" + My.Settings.ServidorMysql + " --database valledor_" + nroSeguro + " < """ + rutasql + """"
         Dim objProcess As Process = New Process()
         objProcess.StartInfo.FileName = "cmd.exe"
         objProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden

@@ -87,10 +87,10 @@ Public Class IUCliente
         Dim pc, db, pass, us, sr As String
         Dim path As String = Application.StartupPath & "\Config.ini"
         Dim fs As IO.Stream = IO.File.Create(path)
-        sr = Encripta("db.dental-host.example")
+        sr = Encripta(My.Settings.ServidorCliente)
         us = Encripta("dbuser")
         pass = Encripta("YOUR_DB_PASSWORD")
-        db = Encripta("clientdb_" & Me.cliente.pNro)
+        db = Encripta("valledor_" & Me.cliente.pNro)
         Dim nro As String = Encripta(Me.cliente.pNro)
         pc = Encripta(SystemInformation.ComputerName)
 

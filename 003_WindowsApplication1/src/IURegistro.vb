@@ -23,7 +23,7 @@ Public Class IURegistro
                 If m.local Then
                     ipLocal = System.Windows.Forms.SystemInformation.ComputerName
                 Else
-                    ipLocal = "www.servidor.example"
+                    ipLocal = My.Settings.ServidorWeb
                 End If
 
                 Dim fechaActual As DateTime = objFunciones.CargarFechaActual
@@ -150,7 +150,7 @@ Public Class IURegistro
         Dim miArchivo As IO.Stream
         miArchivo = IO.File.Create(rutaArchi)
 
-        Dim dbServer As String = Me.Encripta("www.servidor.example")
+        Dim dbServer As String = Me.Encripta(My.Settings.ServidorWeb)
         Dim dbUser As String = Me.Encripta("usuario_db")
         Dim dbPass As String = Me.Encripta("<DB_PASSWORD>")
         Dim dbName As String = Me.Encripta("valledor_" & clienteActual.pNro)

@@ -24,7 +24,7 @@ Public Class MDI
     End Sub
 
     Public Sub LoadIuInicio()
-        If IUInicio Is Nothing Then
+        If unIUInicio Is Nothing Then
             unIUInicio = New IUInicio
         End If
         unIUInicio.BringToFront()
