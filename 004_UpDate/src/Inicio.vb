@@ -95,14 +95,14 @@ Module Inicio
                         iuupdate.fin = True
                     End If
 
-                    DescargarArchivo(CarpetaActualizacion + "\" + archivo, carpetaVersion + "/SW/" + archivo, "ftp://ralrevia.example:21/", "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
+                    DescargarArchivo(CarpetaActualizacion + "\" + archivo, carpetaVersion + "/SW/" + archivo, My.Settings.ServidorFTP, "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
 
                     Dim zip4 As New ZipUtil()
                     zip4.Descomprimir(CarpetaActualizacion, (CarpetaActualizacion + "\" + archivo), True, False)
                     iuupdate.total = iuupdate.total + 1
                 Catch ex As Exception
                     Try
-                        DescargarArchivo(CarpetaActualizacion + "\" + archivo, carpetaVersion + "/SW/" + archivo, "ftp://ralrevia.example:21/", "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
+                        DescargarArchivo(CarpetaActualizacion + "\" + archivo, carpetaVersion + "/SW/" + archivo, My.Settings.ServidorFTP, "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
 
                         Dim zip4 As New ZipUtil()
                         zip4.Descomprimir(CarpetaActualizacion, (CarpetaActualizacion + "\" + archivo), True, False)
@@ -116,7 +116,7 @@ Module Inicio
             If fun.actualizarBD(u.pIdActualizacion, u.pNroActualizacion) Then
                 For Each archivos As String In archivosBD
                     Try
-                        DescargarArchivo(Application.StartupPath + "\" + archivos, carpetaVersion + "/BD/" + archivos, "ftp://ralrevia.example:21/", "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
+                        DescargarArchivo(Application.StartupPath + "\" + archivos, carpetaVersion + "/BD/" + archivos, My.Settings.ServidorFTP, "actualizaciones@ralrevia.example", "CONTRASENIA_FTP")
 
 
                         Dim contents As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath + "\" + archivos)

@@ -45,7 +45,7 @@ Public Class PPersiste
         Dim ParEnc As String
         DesEncripta = ""
         ParEnc = ""
-        PasMaestro = "CLAVE_MAESTRA"
+        PasMaestro = "%ü&/&%#$A"
         Dim fin As Integer = Len(Pass)
         Dim contador As Integer = 0
         Dim carACA As Integer = 1

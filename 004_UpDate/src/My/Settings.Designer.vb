@@ -65,6 +65,16 @@ Partial Friend NotInheritable Class MySettings
             Return CType(Me("BDRentadoraConnectionString"), String)
         End Get
     End Property
+
+    'Servidor FTP de las actualizaciones
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("ftp://ralrevia.example:21/")> _
+    Public ReadOnly Property ServidorFTP() As String
+        Get
+            Return CType(Me("ServidorFTP"), String)
+        End Get
+    End Property
 End Class
 End Namespace
 

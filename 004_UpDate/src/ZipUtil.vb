@@ -1,0 +1,31 @@
+Imports System.IO
+Imports System.IO.Compression
+
+''' <summary>
+''' Descomprime el .zip de una actualización de programa en su carpeta.
+''' </summary>
+Public Class ZipUtil
+
+    ''' <summary>
+    ''' Extrae cada entrada de archivoZip bajo carpetaDestino, con sus subcarpetas. Con sobrescribir
+    ''' reemplaza los archivos que ya estén; con borrarZip elimina el .zip al terminar.
+    ''' </summary>
+    Public Function Descomprimir(ByVal carpetaDestino As String, ByVal archivoZip As String, ByVal sobrescribir As Boolean, ByVal borrarZip As Boolean) As Boolean
+        Using zip As ZipArchive = ZipFile.OpenRead(archivoZip)
+            For Each entrada As ZipArchiveEntry In zip.Entries
+                Dim destino As String = Path.Combine(carpetaDestino, entrada.FullName)
+                If entrada.Name = "" Then
+                    Directory.CreateDirectory(destino)
+                Else
+                    Directory.CreateDirectory(Path.GetDirectoryName(destino))
+                    entrada.ExtractToFile(destino, sobrescribir)
+                End If
+            Next
+        End Using
+        If borrarZip Then
+            File.Delete(archivoZip)
+        End If
+        Return True
+    End Function
+
+End Class
