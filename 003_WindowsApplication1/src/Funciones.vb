@@ -4,6 +4,7 @@ Imports MySql.Data.MySqlClient
 Imports System.Net.Mail
 Imports System.Net
 Imports System.Security.Cryptography
+Imports Mail = Dominio.Mail
 
 Public Class Funciones
 
