@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.IO.Compression
-
 ''' <summary>
 ''' Descomprime el .zip de una actualización de programa en su carpeta.
 ''' </summary>
@@ -11,19 +8,19 @@ Public Class ZipUtil
     ''' reemplaza los archivos que ya estén; con borrarZip elimina el .zip al terminar.
     ''' </summary>
     Public Function Descomprimir(ByVal carpetaDestino As String, ByVal archivoZip As String, ByVal sobrescribir As Boolean, ByVal borrarZip As Boolean) As Boolean
-        Using zip As ZipArchive = ZipFile.OpenRead(archivoZip)
-            For Each entrada As ZipArchiveEntry In zip.Entries
-                Dim destino As String = Path.Combine(carpetaDestino, entrada.FullName)
+        Using zip As IO.Compression.ZipArchive = IO.Compression.ZipFile.OpenRead(archivoZip)
+            For Each entrada As IO.Compression.ZipArchiveEntry In zip.Entries
+                Dim destino As String = IO.Path.Combine(carpetaDestino, entrada.FullName)
                 If entrada.Name = "" Then
-                    Directory.CreateDirectory(destino)
+                    IO.Directory.CreateDirectory(destino)
                 Else
-                    Directory.CreateDirectory(Path.GetDirectoryName(destino))
-                    entrada.ExtractToFile(destino, sobrescribir)
+                    IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(destino))
+                    IO.Compression.ZipFileExtensions.ExtractToFile(entrada, destino, sobrescribir)
                 End If
             Next
         End Using
         If borrarZip Then
-            File.Delete(archivoZip)
+            IO.File.Delete(archivoZip)
         End If
         Return True
     End Function

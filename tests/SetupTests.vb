@@ -1,0 +1,295 @@
+Imports Dominio
+Imports MySql.Data.MySqlClient
+Imports WindowsApplication1
+
+''' <summary>
+''' The setup program (003) behind its internet check, which refuses here: registration (S2), the paid
+''' plan (S3), the client number by e-mail (S4) and setting up a PC (S5), through its own forms.
+''' </summary>
+Public Class SetupTests
+    Public Sub New()
+        Entorno.Preparar()
+        Instalacion.Preparar()
+    End Sub
+
+    <Fact>
+    Public Sub RegistroRechazaDatosInvalidos()
+        Dim mail As String = Instalacion.MailNuevo()
+        Dim fun As New Funciones()
+        fun.AgregarCliente(New Cliente(0, fun.GenerarNroCliente(), "Ya Registrado", New Programa(6), "", "", True,
+                                       Date.Today.ToShortDateString(), True, mail, 0, False, "127.0.0.1", "Uruguay", 0))
+        Dim casos = {
+            ({"", "Perez", "a@b.com", "a@b.com", "Uruguay"}, "Debe ingresar un nombre."),
+            ({"Ana", "Perez", "a.b.com", "a.b.com", "Uruguay"}, "El Email ingresado no es válido"),
+            ({"Ana", "Perez", "a@b.com", "otro@b.com", "Uruguay"}, "La confirmación del Email no coincide con el mail ingresado."),
+            ({"Ana", "Perez", "a@b.com", "a@b.com", "Seleccione un país"}, "Debe seleccionar un país"),
+            ({"Ana", "Perez", mail, mail, "Uruguay"}, "El Email ingresado ya corresponde a un cliente.")}
+        For Each caso In casos
+            Dim f As IURegistro = Instalacion.FormRegistro(caso.Item1(0), caso.Item1(1), caso.Item1(2), caso.Item1(3), caso.Item1(4))
+            Assert.Equal(caso.Item2, Assert.ThrowsAny(Of Exception)(Function() f.validarDatos()).Message)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RegistroDeUnClienteNuevo()
+        Dim mail As String = Instalacion.MailNuevo()
+        Dim r = Instalacion.Registrar(mail)
+
+        Dim c = Instalacion.Consultar("central", "SELECT * FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)
+        Assert.Equal(r.Nro, CStr(c("nro_cliente")))
+        Assert.Equal("Ana Perez", CStr(c("Nombre")))
+        Assert.True(CBool(c("Habilitado")))
+        Assert.True(CBool(c("dePrueba")))
+        Assert.Equal("127.0.0.1", CStr(c("Server")))
+        Dim g = Instalacion.Consultar("gestion", "SELECT * FROM client WHERE email=@m", "@m", mail).Rows(0)
+        Assert.Equal(New CifSha1().Cifrar("clave1", "UTF-8"), CStr(g("pass")))
+        Assert.Equal("Uruguay", CStr(g("country")))
+        Dim m = Instalacion.Consultar("central", "SELECT * FROM MAILS WHERE Destino=@m", "@m", mail)
+        Assert.Equal(1, m.Rows.Count)
+        Assert.Contains(r.Nro, CStr(m.Rows(0)("Cuerpo")))
+
+        ' Config.ini as 001 reads it: the client's database, created and loaded from the clinic schema
+        Dim bd = Instalacion.ConConfig(r.ConfigIni, Function() Datos.Persistente.EjecutarSQL("SELECT DATABASE() AS bd, COUNT(*) AS n FROM MONEDAS", Nothing, "t"))
+        Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")))
+        Assert.Equal(2L, CLng(bd.Tables("t").Rows(0)("n")))
+    End Sub
+
+    <Fact>
+    Public Sub DePagoFacturaSinPagarYSaleDePrueba()
+        Dim mail As String = Instalacion.MailNuevo()
+        Dim fun As New Funciones()
+        Dim cli As New Cliente(0, fun.GenerarNroCliente(), "Ana Perez", New Programa(6), "", "", True,
+                               Date.Today.ToShortDateString(), True, mail, 0, False, "127.0.0.1", "Uruguay", 0)
+        fun.AgregarCliente(cli)
+        Dim cliG As New ClienteGestion(0, "Ana", "Perez", "clave1", mail, "", "Uruguay")
+        FuncionesGestion.AgregarClienteGestion(cliG)
+        Dim f As New IUAmpliarLicencia(cliG, cli)
+        Assert.Equal("900.00 USD", Instalacion.Texto(f, "txtCostoP3").Replace(",", "."))
+
+        ' Answering No to the confirmation writes nothing
+        Using New Avisos(DialogResult.No)
+            Instalacion.Invocar(f, "BtnSiguiente_Click")
+        End Using
+        Assert.Equal(0, Instalacion.Consultar("gestion", "SELECT * FROM invoice WHERE client_id=@c", "@c", cliG.pId).Rows.Count)
+
+        DirectCast(f.Controls.Find("Rb3", True)(0), RadioButton).Checked = True
+        Using avisos As New Avisos(DialogResult.Yes)
+            Instalacion.Invocar(f, "BtnSiguiente_Click")
+            Assert.Contains(mail, avisos.Textos.Last())
+        End Using
+        Dim factura = Instalacion.Consultar("gestion", "SELECT * FROM invoice WHERE client_id=@c", "@c", cliG.pId)
+        Assert.Equal(1, factura.Rows.Count)
+        Assert.Equal("unpaid", CStr(factura.Rows(0)("status")))
+        Dim lineas = Instalacion.Consultar("gestion", "SELECT title, price FROM invoice_item WHERE invoice_id=@f ORDER BY id", "@f", factura.Rows(0)("id"))
+        Assert.Equal({"Licencia - MyOdonto", "Cuota Anual - MyOdonto"}, lineas.Rows.Cast(Of DataRow).Select(Function(l) CStr(l("title"))))
+        Assert.Equal({900D, 300D}, lineas.Rows.Cast(Of DataRow).Select(Function(l) CDec(l("price"))))
+        Dim c = Instalacion.Consultar("central", "SELECT dePrueba, IdPlan FROM Clientes WHERE id_cliente=@c", "@c", cli.pId).Rows(0)
+        Assert.False(CBool(c("dePrueba")))
+        Assert.Equal(3, CInt(c("IdPlan")))
+        Assert.Contains(CStr(factura.Rows(0)("hash")), CStr(Instalacion.Consultar("central", "SELECT Cuerpo FROM MAILS WHERE Destino=@m", "@m", mail).Rows(0)("Cuerpo")))
+    End Sub
+
+    <Fact>
+    Public Sub BuscaElNumeroDeClientePorMail()
+        Dim mail As String = Instalacion.MailNuevo()
+        Dim fun As New Funciones()
+        Dim nro As String = fun.GenerarNroCliente()
+        fun.AgregarCliente(New Cliente(0, nro, "Ana Perez", New Programa(6), "", "", True,
+                                       Date.Today.ToShortDateString(), True, mail, 0, False, "127.0.0.1", "Uruguay", 0))
+        Dim f As New IUCliente()
+        For Each caso In {(mail, nro, DirectCast(Nothing, String)),
+                          (Instalacion.MailNuevo(), "", "No se encontró  un cliente con el Email especificado."),
+                          ("sin-arroba", "", "El Email ingresado no es válido")}
+            f.Controls.Find("txtNro", True)(0).Text = ""
+            f.Controls.Find("TxtMail", True)(0).Text = caso.Item1
+            Using avisos As New Avisos(DialogResult.OK)
+                Instalacion.Invocar(f, "Button3_Click")
+                Assert.Equal(caso.Item3, avisos.Textos.SingleOrDefault())
+            End Using
+            Assert.Equal(caso.Item2, Instalacion.Texto(f, "txtNro"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguraEstaPcParaUnCliente()
+        Dim fun As New Funciones()
+        Dim nro As String = fun.GenerarNroCliente()
+        fun.AgregarCliente(New Cliente(0, nro, "Ana Perez", New Programa(6), "", "", True,
+                                       Date.Today.ToShortDateString(), True, Instalacion.MailNuevo(), 0, False, "127.0.0.1", "Uruguay", 0))
+        Dim f As New IUCliente()
+
+        f.Controls.Find("txtNro", True)(0).Text = "NO" & nro
+        Dim escrito As String = Instalacion.CapturarConfig(
+            Sub()
+                Using avisos As New Avisos(DialogResult.OK)
+                    Instalacion.Invocar(f, "btoSiguiente_Click")
+                    Assert.Equal("No se a encontrado un cliente con el Nro. especificado.", avisos.Textos.Single())
+                End Using
+            End Sub)
+        Assert.Null(escrito)
+
+        f.Controls.Find("txtNro", True)(0).Text = nro
+        escrito = Instalacion.CapturarConfig(
+            Sub()
+                ' The main program is not beside the test host: starting it fails with a message
+                Using New Avisos(DialogResult.OK)
+                    Instalacion.Invocar(f, "btoSiguiente_Click")
+                End Using
+            End Sub)
+        Dim lineas As String() = escrito.Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Assert.Equal(f.Encripta("127.0.0.1"), lineas(3))
+        Assert.Equal(f.Encripta("valledor_" & nro), lineas(9))
+        Assert.Equal(f.Encripta(nro), lineas(11))
+    End Sub
+End Class
+
+''' <summary>
+''' Answers the message boxes shown while it lives (under Mono a MsgBox is a modal form on this thread,
+''' so a timer on the same thread reaches it): keeps each text and presses the given button, or the
+''' only one.
+''' </summary>
+Public Class Avisos
+    Implements IDisposable
+    Private WithEvents reloj As New Timer With {.Interval = 100}
+    Private ReadOnly respuesta As DialogResult
+    Public ReadOnly Textos As New List(Of String)
+
+    Public Sub New(ByVal respuesta As DialogResult)
+        Me.respuesta = respuesta
+        reloj.Start()
+    End Sub
+
+    Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim campos = f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Textos.Add(CStr(campos.First(Function(c) c.Name = "msgbox_text").GetValue(f)))
+                Dim botones = DirectCast(campos.First(Function(c) c.Name = "buttons").GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
+                Dim boton = botones.FirstOrDefault(Function(b) b.DialogResult = respuesta)
+                If boton Is Nothing Then boton = botones.First()
+                boton.PerformClick()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloj.Stop()
+        reloj.Dispose()
+    End Sub
+End Class
+
+''' <summary>
+''' What the setup program finds beside its exe on a client's PC, put where the code looks under
+''' dotnet test (Application.StartupPath, and the current folder for cmd.exe), and its host settings
+''' pointed at this machine.
+''' </summary>
+Public Module Instalacion
+    Private preparada As Boolean
+    Private ReadOnly cerrojoConfig As New Object
+
+    Public ReadOnly Property Raiz As String
+        Get
+            Dim d As String = IO.Path.GetDirectoryName(New Uri(GetType(Instalacion).Assembly.CodeBase).LocalPath)
+            Do Until IO.File.Exists(IO.Path.Combine(d, "MyOdonto.slnx"))
+                d = IO.Path.GetDirectoryName(d)
+            Loop
+            Return d
+        End Get
+    End Property
+
+    Public Sub Preparar()
+        If preparada Then Return
+        For Each archivo As String In {"stubs/cmd.exe", "stubs/mysql.exe", "007_Interface/src/myodontobd.sql"}
+            IO.File.Copy(IO.Path.Combine(Raiz, archivo), IO.Path.Combine(Application.StartupPath, IO.Path.GetFileName(archivo)), True)
+        Next
+        Dim ajustes = DirectCast(GetType(MDI).Assembly.GetType("WindowsApplication1.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        For Each servidor As String In {"ServidorWeb", "ServidorCliente", "ServidorMysql"}
+            ajustes(servidor) = "127.0.0.1"
+        Next
+        preparada = True
+    End Sub
+
+    Public Function MailNuevo() As String
+        Return "prueba" & Guid.NewGuid().ToString("N").Substring(0, 12) & "@ejemplo.com"
+    End Function
+
+    Public Function FormRegistro(ByVal nombre As String, ByVal apellido As String, ByVal mail As String, ByVal confirmacion As String, ByVal pais As String) As IURegistro
+        Dim f As New IURegistro With {.MdiParent = New MDI()}
+        For Each valor In {("txtNombre", nombre), ("txtapellido", apellido), ("TxtMail", mail), ("txtConfirmacionMail", confirmacion),
+                           ("txtPass", "clave1"), ("CboPais", pais)}
+            f.Controls.Find(valor.Item1, True)(0).Text = valor.Item2
+        Next
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' A trial registration through IURegistro "Siguiente": returns the client number and the Config.ini
+    ''' it wrote (the file in StartupPath is put back afterwards, as other tests read it).
+    ''' </summary>
+    Public Function Registrar(ByVal mail As String) As (Nro As String, ConfigIni As String)
+        Dim f As IURegistro = FormRegistro("Ana", "Perez", mail, mail, "Uruguay")
+        Dim escrito As String = CapturarConfig(
+            Sub()
+                ' Behind the registration the main program is started: it is not beside the test host,
+                ' which the form reports in a message
+                Using New Avisos(DialogResult.OK)
+                    Invocar(f, "BtnSiguiente_Click")
+                End Using
+            End Sub)
+        Return (CStr(Consultar("central", "SELECT nro_cliente FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)(0)), escrito)
+    End Function
+
+    ''' <summary>
+    ''' Runs accion from the program folder and returns the Config.ini it wrote there (Nothing if none),
+    ''' putting the previous file back.
+    ''' </summary>
+    Public Function CapturarConfig(ByVal accion As Action) As String
+        Dim ruta As String = IO.Path.Combine(Application.StartupPath, "Config.ini")
+        SyncLock cerrojoConfig
+            Dim anterior As Byte() = IO.File.ReadAllBytes(ruta)
+            Dim carpeta As String = Environment.CurrentDirectory
+            IO.File.Delete(ruta)
+            Try
+                Environment.CurrentDirectory = Application.StartupPath
+                accion()
+                Return If(IO.File.Exists(ruta), IO.File.ReadAllText(ruta), Nothing)
+            Finally
+                Environment.CurrentDirectory = carpeta
+                IO.File.WriteAllBytes(ruta, anterior)
+            End Try
+        End SyncLock
+    End Function
+
+    ''' <summary>Runs consulta with configIni as the program's Config.ini, then puts the previous one back.</summary>
+    Public Function ConConfig(Of T)(ByVal configIni As String, ByVal consulta As Func(Of T)) As T
+        Dim ruta As String = IO.Path.Combine(Application.StartupPath, "Config.ini")
+        SyncLock cerrojoConfig
+            Dim anterior As Byte() = IO.File.ReadAllBytes(ruta)
+            Try
+                IO.File.WriteAllText(ruta, configIni)
+                Return consulta()
+            Finally
+                IO.File.WriteAllBytes(ruta, anterior)
+            End Try
+        End SyncLock
+    End Function
+
+    Public Sub Invocar(ByVal f As Form, ByVal manejador As String)
+        f.GetType().GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Public Function Texto(ByVal f As Form, ByVal control As String) As String
+        Return f.Controls.Find(control, True)(0).Text
+    End Function
+
+    Public Function Consultar(ByVal baseDatos As String, ByVal sql As String, ByVal parametro As String, ByVal valor As Object) As DataTable
+        Using cn As New MySqlConnection("server=127.0.0.1;port=3306;user id=myodonto;password=myodonto;database=" & baseDatos)
+            Dim t As New DataTable()
+            Using da As New MySqlDataAdapter(sql, cn)
+                da.SelectCommand.Parameters.AddWithValue(parametro, valor)
+                da.Fill(t)
+            End Using
+            Return t
+        End Using
+    End Function
+End Module
