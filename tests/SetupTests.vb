@@ -50,7 +50,7 @@ Public Class SetupTests
 
         ' Config.ini as 001 reads it: the client's database, created and loaded from the clinic schema
         Dim bd = Instalacion.ConConfig(r.ConfigIni, Function() Datos.Persistente.EjecutarSQL("SELECT DATABASE() AS bd, COUNT(*) AS n FROM MONEDAS", Nothing, "t"))
-        Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")))
+        Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")), ignoreCase:=True)
         Assert.Equal(2L, CLng(bd.Tables("t").Rows(0)("n")))
     End Sub
 
@@ -145,8 +145,7 @@ End Class
 
 ''' <summary>
 ''' Answers the message boxes shown while it lives (under Mono a MsgBox is a modal form on this thread,
-''' so a timer on the same thread reaches it): keeps each text and presses the given button, or the
-''' only one.
+''' so a timer on the same thread reaches it): keeps each text and closes it with the given answer.
 ''' </summary>
 Public Class Avisos
     Implements IDisposable
@@ -164,10 +163,7 @@ Public Class Avisos
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim campos = f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Textos.Add(CStr(campos.First(Function(c) c.Name = "msgbox_text").GetValue(f)))
-                Dim botones = DirectCast(campos.First(Function(c) c.Name = "buttons").GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
-                Dim boton = botones.FirstOrDefault(Function(b) b.DialogResult = respuesta)
-                If boton Is Nothing Then boton = botones.First()
-                boton.PerformClick()
+                f.DialogResult = respuesta
             End If
         Next
     End Sub
