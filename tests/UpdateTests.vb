@@ -1,0 +1,181 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The updater (004) run as IULogin.AutoUpdate runs it: UpDate.exe in the Update folder of a program
+''' folder, started with its six arguments, against a local FTP server standing in for the maker's.
+''' The client is registered through the setup program; the program and its updates are this test's own
+''' rows in the central database.
+''' </summary>
+Public Class UpdateTests
+    Implements IDisposable
+
+    Private Const UsuarioFtp As String = "actualizaciones@ralrevia.example"
+    Private Const ClaveFtp As String = "CONTRASENIA_FTP"
+    Private ReadOnly temporal As String = IO.Path.Combine(IO.Path.GetTempPath(), "u1" & Guid.NewGuid().ToString("N").Substring(0, 8))
+    Private ReadOnly carpetaPrograma As String = IO.Path.Combine(temporal, "prog")
+    Private ReadOnly carpetaFtp As String = IO.Path.Combine(temporal, "ftp")
+    Private ReadOnly idPrograma As Integer = New Random().Next(100000, 900000)
+    Private servidorFtp As Process
+
+    Public Sub New()
+        Entorno.Preparar()
+        Instalacion.Preparar()
+    End Sub
+
+    <Fact>
+    Public Sub AplicaLasActualizacionesPendientesYReiniciaElPrograma()
+        Dim mail As String = Instalacion.MailNuevo()
+        Dim registro = Instalacion.Registrar(mail)
+        Dim nombre As String = "Prueba" & idPrograma
+        Dim bdCliente As String = "valledor_" & registro.Nro
+        Instalar(registro.ConfigIni)
+
+        ' One pending update of program and database, its files on the FTP server as the code asks
+        Dim carpetaVersion As String = IO.Path.Combine(carpetaFtp, nombre, "Updates", "1.0." & idPrograma)
+        IO.Directory.CreateDirectory(IO.Path.Combine(carpetaVersion, "SW"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(carpetaVersion, "BD"))
+        Dim contenido As String = IO.Path.Combine(temporal, "zip")
+        IO.Directory.CreateDirectory(IO.Path.Combine(contenido, "Plantillas"))
+        IO.File.WriteAllText(IO.Path.Combine(contenido, "Plantillas", "leeme.txt"), "version " & idPrograma)
+        Dim zip As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m zipfile -c """ & IO.Path.Combine(carpetaVersion, "SW", "programa.zip") & """ Plantillas/") With {.UseShellExecute = False, .WorkingDirectory = contenido})
+        zip.WaitForExit()
+        IO.File.WriteAllText(IO.Path.Combine(carpetaVersion, "BD", "script.sql"),
+                             "CREATE TABLE PRUEBA_U1 (Id INT);" & vbLf & "INSERT INTO PRUEBA_U1 VALUES (" & idPrograma & ")")
+        Ejecutar("central", "INSERT INTO PROGRAMA (id_programa, nombre, generico, id_progpadre, precio) VALUES (@p, @n, 1, 0, 0)", ("@p", idPrograma), ("@n", nombre))
+        Ejecutar("central", "INSERT INTO ACTUALIZACIONES (id_actualizacion, nro_actualizacion, id_programa, id_cliente, Descripcion, Fecha, Tipo) VALUES (@p, @nro, @p, 0, 'Prueba', CURDATE(), 3)",
+                 ("@p", idPrograma), ("@nro", "1.0." & idPrograma))
+        Ejecutar("central", "INSERT INTO ARCHIVOS_ACTUALIZACION (id_actualizacion, tipo, archivo) VALUES (@p, 1, 'programa.zip'), (@p, 2, 'script.sql')", ("@p", idPrograma))
+        Try
+            Dim puerto As Integer = IniciarFtp()
+
+            Assert.Equal(1, Actualizar(puerto, registro.Nro))
+            Dim leeme As String = IO.Path.Combine(carpetaPrograma, "Plantillas", "leeme.txt")
+            Assert.Equal("version " & idPrograma, IO.File.ReadAllText(leeme))
+            Assert.Equal(idPrograma, CInt(Consultar(bdCliente, "SELECT Id FROM PRUEBA_U1").Rows(0)(0)))
+            Dim registradas = Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES")
+            Assert.Equal(1, registradas.Rows.Count)
+            Assert.Equal(idPrograma, CInt(registradas.Rows(0)("id_Actualizacion")))
+            Assert.Equal("PC-U1", CStr(registradas.Rows(0)("IdPC")))
+            Assert.Single(Reinicios())
+
+            ' Nothing pending any more: nothing is fetched, the program is started again
+            IO.File.Delete(leeme)
+            Assert.Equal(1, Actualizar(puerto, registro.Nro))
+            Assert.False(IO.File.Exists(leeme))
+            Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM PRUEBA_U1").Rows.Count)
+            Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES").Rows.Count)
+            Assert.Equal(2, Reinicios().Length)
+        Finally
+            Ejecutar("central", "DELETE FROM ARCHIVOS_ACTUALIZACION WHERE id_actualizacion=@p", ("@p", idPrograma))
+            Ejecutar("central", "DELETE FROM ACTUALIZACIONES WHERE id_actualizacion=@p", ("@p", idPrograma))
+            Ejecutar("central", "DELETE FROM PROGRAMA WHERE id_programa=@p", ("@p", idPrograma))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConMenosArgumentosMuestraSuError()
+        Instalar(Nothing)
+        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe") & """ 6 " & carpetaPrograma) With {.UseShellExecute = False})
+            Try
+                ' The error waits in a message box titled with the program's name
+                Dim ventana As Boolean = False
+                For i As Integer = 1 To 60
+                    If p.WaitForExit(500) Then Exit For
+                    Dim arbol As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    ventana = arbol.StandardOutput.ReadToEnd().Contains("""UpDate""")
+                    arbol.WaitForExit()
+                    If ventana Then Exit For
+                Next
+                Assert.True(ventana)
+                Assert.False(p.HasExited)
+                Assert.Empty(Reinicios())
+            Finally
+                If Not p.HasExited Then p.Kill()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The program folder: the built Update folder (its UpDate.exe.config pointed at this test's FTP
+    ''' server), Config.ini, and in place of the main program a script that notes each start.
+    ''' </summary>
+    Private Sub Instalar(ByVal configIni As String)
+        Dim origen As String = IO.Path.Combine(Instalacion.Raiz, "bin", "Update")
+        Dim destino As String = IO.Path.Combine(carpetaPrograma, "Update")
+        IO.Directory.CreateDirectory(destino)
+        For Each archivo As String In IO.Directory.GetFiles(origen)
+            IO.File.Copy(archivo, IO.Path.Combine(destino, IO.Path.GetFileName(archivo)))
+        Next
+        If configIni IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(carpetaPrograma, "Config.ini"), configIni)
+        Dim principal As String = IO.Path.Combine(carpetaPrograma, "MyOdonto.exe")
+        IO.File.WriteAllText(principal, "#!/bin/sh" & vbLf & "echo $$ >> """ & IO.Path.Combine(temporal, "reinicios") & """" & vbLf)
+        Process.Start("chmod", "+x """ & principal & """").WaitForExit()
+    End Sub
+
+    Private Function Reinicios() As String()
+        Dim ruta As String = IO.Path.Combine(temporal, "reinicios")
+        Return If(IO.File.Exists(ruta), IO.File.ReadAllLines(ruta), New String() {})
+    End Function
+
+    Private Function IniciarFtp() As Integer
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto As Integer = DirectCast(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        servidorFtp = Process.Start(New ProcessStartInfo("/usr/bin/python3",
+            "-m pyftpdlib -i 127.0.0.1 -p " & puerto & " -d """ & carpetaFtp & """ -u " & UsuarioFtp & " -P " & ClaveFtp) With {.UseShellExecute = False, .RedirectStandardError = True})
+        ' Its log is read and dropped, so that a full pipe never stops it
+        AddHandler servidorFtp.ErrorDataReceived, Sub(s, e)
+                                                  End Sub
+        servidorFtp.BeginErrorReadLine()
+        For i As Integer = 1 To 50
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", puerto)
+                    Exit For
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Return puerto
+    End Function
+
+    ''' <summary>Runs UpDate.exe with the six arguments IULogin.AutoUpdate passes; returns its exit code.</summary>
+    Private Function Actualizar(ByVal puerto As Integer, ByVal nro As String) As Integer
+        Dim config As String = IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe.config")
+        IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace("ftp://ralrevia.example:21/", "ftp://127.0.0.1:" & puerto & "/"))
+        Dim argumentos As String = String.Join(" ", {CStr(idPrograma), carpetaPrograma.Replace(" ", "$"), "MyOdonto.exe", nro, "PC-U1", "0"})
+        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe") & """ " & argumentos) With {.UseShellExecute = False})
+            If Not p.WaitForExit(120000) Then
+                p.Kill()
+                Throw New TimeoutException("UpDate.exe no terminó")
+            End If
+            Threading.Thread.Sleep(500)
+            Return p.ExitCode
+        End Using
+    End Function
+
+    Private Sub Ejecutar(ByVal baseDatos As String, ByVal sql As String, ParamArray parametros() As (String, Object))
+        Using cn As New MySqlConnection("server=127.0.0.1;port=3306;user id=myodonto;password=myodonto;database=" & baseDatos)
+            cn.Open()
+            Using cmd As New MySqlCommand(sql, cn)
+                For Each p In parametros
+                    cmd.Parameters.AddWithValue(p.Item1, p.Item2)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Function Consultar(ByVal baseDatos As String, ByVal sql As String) As DataTable
+        Return Instalacion.Consultar(baseDatos, sql, "@x", 0)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If servidorFtp IsNot Nothing AndAlso Not servidorFtp.HasExited Then servidorFtp.Kill()
+        Try
+            IO.Directory.Delete(temporal, True)
+        Catch ex As IO.IOException
+        End Try
+    End Sub
+End Class
