@@ -1,4 +1,5 @@
-' The forms under test share the open-forms list and the message boxes: the classes run one after another.
+' The forms under test share the open-forms list and the message boxes, and the setup program writes the
+' Config.ini every test reads: the test classes run one after another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

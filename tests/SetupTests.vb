@@ -2,10 +2,6 @@ Imports Dominio
 Imports MySql.Data.MySqlClient
 Imports WindowsApplication1
 
-' The setup program writes Config.ini where every test reads it (Application.StartupPath): test classes
-' run one after another, so none reads it while a registration has it in hand.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The setup program (003) behind its internet check, which refuses here: registration (S2), the paid
 ''' plan (S3), the client number by e-mail (S4) and setting up a PC (S5), through its own forms.
