@@ -60,7 +60,7 @@ Public Class IUAgregarMovimientoLaboratorio
 
             Dim cc As CuentaCorrienteLaboratorio = Fachada.instancia.CargarCuentaCorrienteXLaboratorio(UnLaboratorio)
             'Creo el movimiento
-            Dim MovimientoLaboratorioNuevo As New MovimientoLaboratorio(cc, idMoneda, txtConcepto.Text, Date.Today, debe, haber)
+            Dim MovimientoLaboratorioNuevo As New MovimientoLaboratorio(cc, idMoneda, txtConcepto.Text, dtpFecha.Value.Date, debe, haber)
             'Agrego el movimiento a la Cuenta Corriente del laboratorio
             Fachada.instancia.AgregarMovimientoACuentaCorrienteLaboratorio(cc, MovimientoLaboratorioNuevo, UnOdontolo)
             Me.Cursor = Cursors.Default

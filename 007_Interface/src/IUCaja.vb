@@ -693,7 +693,7 @@ Public Class IUCaja
                         Me.txtConcepto.Text = ""
                         Me.txtMonto.Value = 0
                         Me.optIngreso.Checked = True
-                        Me.optEgreso.Checked = True
+                        Me.optPesos.Checked = True
                         Me.cboEspecialidades.SelectedIndex = 0
                         Me.dtpFecha.Value = DateTime.Today
                     End If

@@ -79,7 +79,7 @@ Public Class IULogin
         Dim Clave As String
 
         Cadena = ""
-        Clave = "CLAVE_CONFIGURACION" ' Se puede modificar la clave
+        Clave = "%ü&/&%#$A" ' Se puede modificar la clave
         J = 1
         For I = 1 To Len(Pass) Step 2
             Letra = Mid$(Pass, I, 2)
