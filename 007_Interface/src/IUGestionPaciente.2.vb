@@ -18,7 +18,7 @@ Partial Public Class IUGestionPaciente
     Private seleccionada As Boolean = False
     Private indexImg As Integer = 0
 
-    Private FotosParaGuardar As New ArrayList
+    Friend FotosParaGuardar As New ArrayList
 
     Private listasCitas As New System.Collections.ArrayList
     Private listaOdontolgos As New ArrayList
