@@ -1,0 +1,292 @@
+Imports Dominio
+Imports Servicios
+Imports [Interface]
+
+''' <summary>
+''' The forms of issue 5 as their callers open them, behind the licence gate: the caller's form
+''' is built (not its login), its button handler runs, and the modal dialog it opens is filled
+''' and saved from a timer, as a user would.
+''' </summary>
+Public Class FormulariosTests
+    Implements IDisposable
+
+    Public Sub New()
+        Entorno.Preparar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Close()
+        Next
+    End Sub
+
+#Region "Ayudas"
+
+    Private Shared Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Guid.NewGuid.ToString("N").Substring(0, 10)
+    End Function
+
+    ''' <summary>
+    ''' Raises a button's Click handler (Private in the form) as a click would.
+    ''' </summary>
+    Private Shared Sub Pulsar(ByVal f As Form, ByVal manejador As String)
+        f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Ctl(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Runs accion. The first modal T it opens is handed to enDialogo, which fills it and presses
+    ''' its button; any other modal form (a MsgBox on an error) is closed and its caption kept, and
+    ''' a T still open two seconds after enDialogo is closed too, so a failing test never hangs.
+    ''' Returns what was closed that way: empty when the dialog did its job.
+    ''' </summary>
+    Private Shared Function ConDialogo(Of T As Form)(ByVal accion As Action, ByVal enDialogo As Action(Of T)) As List(Of String)
+        Dim cerrados As New List(Of String)
+        Dim vistos As New List(Of Form)
+        Dim espera As Integer = 0
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       If TypeOf f Is T Then
+                                           If Not vistos.Contains(f) Then
+                                               vistos.Add(f)
+                                               Dim d As T = CType(f, T)
+                                               f.BeginInvoke(Sub() enDialogo(d))
+                                           Else
+                                               espera += 1
+                                               If espera > 10 Then
+                                                   cerrados.Add(f.Text & " quedó abierto")
+                                                   f.Close()
+                                               End If
+                                           End If
+                                       Else
+                                           cerrados.Add("mensaje: " & f.Text)
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        accion()
+        reloj.Stop()
+        If vistos.Count = 0 Then cerrados.Add("no se abrió " & GetType(T).Name)
+        Return cerrados
+    End Function
+
+    Private Shared Function NuevoOdontologo() As Odontologo
+        Dim clinica As New Clinica
+        clinica.PIdClinica = 1
+        Dim u As New Usuario(Unico("f"), "clave1", clinica, New TipoUsuario(1, TipoUsuario.ODONTOLOGO))
+        Dim od As New Odontologo("Prueba", "Formularios", "prueba@example.com", New ArrayList, u)
+        Fachada.instancia.GuardarOdontologo(od)
+        Return od
+    End Function
+
+    Private Shared Function NuevoGestor() As Usuario
+        Dim clinica As New Clinica
+        clinica.PIdClinica = 1
+        Dim u As New Usuario(Unico("g"), "clave1", clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
+        Fachada.instancia.GuardarUsuario(u)
+        Return u
+    End Function
+
+    Private Shared Function NuevoPaciente(ByVal od As Odontologo) As Paciente
+        Dim convenio As New Convenio
+        convenio.PIdConvenio = 1
+        Dim p As New Paciente(Unico("P"), "Formularios", "", "099000000", "Calle 1", "24000000", "p@example.com", New Date(1990, 1, 1), "", "", "", "", "", "", "", "", convenio, False, "", "", od, "", "", "", "", "")
+        Fachada.instancia.GuardarPaciente(p)
+        Return p
+    End Function
+
+#End Region
+
+    ''' <summary>
+    ''' C6: the check-up due in the range is listed; giving the appointment saves it and moves the
+    ''' check-up on by its months, which takes it out of the range and off the grid.
+    ''' </summary>
+    <Fact>
+    Public Sub ControlesDarCitaGuardaLaCitaYCorreElControl()
+        Dim od As Odontologo = NuevoOdontologo()
+        Dim fecha As Date = Date.Today.AddDays(3)
+        ' The dentist works the day of the check-up (the day's name as the program writes it).
+        Fachada.instancia.GuardarHorario(New Horario(fecha.ToString("dddd"), "08:00", "20:00", od))
+        Dim p As Paciente = NuevoPaciente(od)
+        Dim unControl As New Dominio.Control(p, 2, fecha)
+        Fachada.instancia.GuardarControl(unControl)
+
+        Dim iu As New IUControles(Nothing)
+        iu.CargarDatos()
+        iu.Show()
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "DGVControles")
+        Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = unControl.PIdControl)
+        Assert.Equal(fecha.ToShortDateString, fila.Cells(5).Value)
+        dgv.CurrentCell = fila.Cells(1)
+        Assert.Equal(unControl.PIdControl, iu.ControlSeleccionado.PIdControl)
+        Ctl(Of ComboBox)(iu, "cboOdontologos").SelectedItem = od
+
+        Dim cerrados = ConDialogo(Of IUABMCita)(Sub() Pulsar(iu, "btnDarCita_Click"),
+                                                Sub(d)
+                                                    Ctl(Of MaskedTextBox)(d, "txtHoraSeleccionada").Text = "10:00"
+                                                    Pulsar(d, "btnGuardar_Click")
+                                                End Sub)
+
+        Assert.Empty(cerrados)
+        Assert.Single(Fachada.instancia.CargarCitasXPaciente(p.PIdPaciente))
+        Dim guardado As Dominio.Control = Fachada.instancia.CargarControlsXPaciente(p.PIdPaciente)(0)
+        Assert.Equal(fecha.AddMonths(2), guardado.PFechaProximo)
+        Assert.DoesNotContain(dgv.Rows.Cast(Of DataGridViewRow), Function(r) CInt(r.Cells(0).Value) = unControl.PIdControl)
+    End Sub
+
+    ''' <summary>
+    ''' C7: a lab job added and then modified through IUABMTrabajo, as IUTrabajosLaboratorio opens
+    ''' it; the caller's list and grid show it and the database holds it.
+    ''' </summary>
+    <Fact>
+    Public Sub TrabajoSeAgregaYSeModifica()
+        Dim od As Odontologo = NuevoOdontologo()
+        Dim p As Paciente = NuevoPaciente(od)
+        Dim lab As New Laboratorio
+        lab.PNombre = Unico("Lab")
+        Fachada.instancia.GuardarLaboratorio(lab)
+        Dim descripcion As String = Unico("Corona ")
+
+        Dim iu As New IUTrabajosLaboratorio(NuevoGestor(), Nothing)
+        iu.CargarDatos()
+        iu.Show()
+        Dim cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnAgregar_Click"),
+                                                   Sub(d)
+                                                       Dim cboLab = Ctl(Of ComboBox)(d, "cboLaboratorio")
+                                                       cboLab.SelectedItem = cboLab.Items.Cast(Of Laboratorio).First(Function(l) l.PIdLaboratorio = lab.PIdLaboratorio)
+                                                       Ctl(Of ComboBox)(d, "cboPaciente").SelectedItem = p
+                                                       Ctl(Of ComboBox)(d, "cboOdontologo").SelectedItem = od
+                                                       Ctl(Of TextBox)(d, "txtDescripcion").Text = descripcion
+                                                       Ctl(Of NumericUpDown)(d, "txtCosto").Value = 150
+                                                       Pulsar(d, "BtnGuardar_Click")
+                                                   End Sub)
+        Assert.Empty(cerrados)
+        Dim nuevo As Trabajo = Fachada.instancia.CargarTrabajos.Cast(Of Trabajo).Single(Function(t) t.PDescripcion = descripcion)
+        Assert.Equal(150D, nuevo.PCosto)
+        Assert.Equal(Trabajo.PEENDIENTE, nuevo.PEstado)
+        Assert.Contains(iu.ListaTrabajos.Cast(Of Trabajo), Function(t) t.PIdTrabajo = nuevo.PIdTrabajo)
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "DGVTrabajos")
+        Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = nuevo.PIdTrabajo)
+
+        dgv.CurrentCell = fila.Cells(5)
+        Dim cargado As String = Nothing
+        cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnModificar_Click"),
+                                               Sub(d)
+                                                   cargado = Ctl(Of TextBox)(d, "txtDescripcion").Text
+                                                   Ctl(Of NumericUpDown)(d, "txtCosto").Value = 200
+                                                   Ctl(Of CheckBox)(d, "chkPago").Checked = True
+                                                   Pulsar(d, "BtnGuardar_Click")
+                                               End Sub)
+        Assert.Empty(cerrados)
+        Assert.Equal(descripcion, cargado)
+        Dim modificado As Trabajo = Fachada.instancia.CargarTrabajos.Cast(Of Trabajo).Single(Function(t) t.PIdTrabajo = nuevo.PIdTrabajo)
+        Assert.Equal(200D, modificado.PCosto)
+        Assert.True(modificado.PPago)
+        Assert.Equal("SI", dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = nuevo.PIdTrabajo).Cells(9).Value)
+    End Sub
+
+    ''' <summary>
+    ''' C12: a contact added and then modified through IUABMContacto, as IUDirectorio opens it; the
+    ''' directory's list shows it and the database holds it.
+    ''' </summary>
+    <Fact>
+    Public Sub ContactoSeAgregaYSeModifica()
+        Dim nombre As String = Unico("Contacto ")
+        Dim iu As New IUDirectorio
+        iu.CargarContactos()
+        iu.CargarListaContactos()
+        iu.Show()
+        Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "dgvDirectorio")
+
+        Dim cerrados = ConDialogo(Of IUABMContacto)(Sub() Pulsar(iu, "btnAgregar_Click"),
+                                                    Sub(d)
+                                                        Ctl(Of TextBox)(d, "txtNombre").Text = nombre
+                                                        Ctl(Of TextBox)(d, "txtTelefono").Text = "24001111"
+                                                        Ctl(Of ComboBox)(d, "cboCategoria").Text = "Proveedores"
+                                                        Pulsar(d, "BtnGuardar_Click")
+                                                    End Sub)
+        Assert.Empty(cerrados)
+        Dim nuevo As Contacto = Fachada.instancia.CargarContactos.Cast(Of Contacto).Single(Function(c) c.PNombre = nombre)
+        Assert.Equal("Proveedores", nuevo.PCategoria)
+        Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = nombre)
+
+        dgv.CurrentCell = fila.Cells(1)
+        Dim categorias As Object() = Nothing
+        cerrados = ConDialogo(Of IUABMContacto)(Sub() Pulsar(iu, "btnModificar_Click"),
+                                                Sub(d)
+                                                    categorias = Ctl(Of ComboBox)(d, "cboCategoria").Items.Cast(Of Object).ToArray
+                                                    Ctl(Of TextBox)(d, "txtTelefono").Text = "24002222"
+                                                    Pulsar(d, "BtnGuardar_Click")
+                                                End Sub)
+        Assert.Empty(cerrados)
+        Assert.Contains("Proveedores", categorias)
+        Dim modificado As Contacto = Fachada.instancia.CargarContactos.Cast(Of Contacto).Single(Function(c) c.PIdContacto = nuevo.PIdContacto)
+        Assert.Equal("24002222", modificado.PTelefono)
+        Assert.Equal(nombre, modificado.PNombre)
+        Assert.Equal("24002222", dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = nuevo.PIdContacto).Cells(2).Value)
+    End Sub
+
+    ''' <summary>
+    ''' Photos: an image picked in IUAgregarImagenes with a name and description is saved for the
+    ''' patient by IUGestionPaciente.GuardarFotos when the dialog closes.
+    ''' </summary>
+    <Fact>
+    Public Sub FotosAgregadasSeGuardanParaElPaciente()
+        Dim od As Odontologo = NuevoOdontologo()
+        Dim p As Paciente = NuevoPaciente(od)
+        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath, Unico("img") & ".bmp")
+        Using bm As New Bitmap(40, 30)
+            bm.Save(archivo, Imaging.ImageFormat.Bmp)
+        End Using
+
+        Dim iu As New IUGestionPaciente(NuevoGestor(), Nothing)
+        iu.pPacienteSeleccionado = p
+        Dim cerrados = ConDialogo(Of IUAgregarImagenes)(Sub() Pulsar(iu, "SimpleButton2_Click"),
+                                                        Sub(d)
+                                                            d.CargarImagen(archivo)
+                                                            Ctl(Of TextBox)(d, "txtNombre").Text = "Panorámica"
+                                                            Ctl(Of TextBox)(d, "txtDescripcion").Text = "Antes del tratamiento"
+                                                            Pulsar(d, "btnListo_Click")
+                                                        End Sub)
+        IO.File.Delete(archivo)
+
+        Assert.Empty(cerrados)
+        Dim foto As Foto = Assert.Single(Fachada.instancia.CargarFotoXIdPaciente(p.PIdPaciente).Cast(Of Foto))
+        Assert.Equal("Panorámica", foto.PNombre)
+        Assert.Equal("Antes del tratamiento", foto.PDescripcion)
+        Assert.Equal(New Size(512, 384), Fachada.instancia.DecodificarFoto(foto.PBase64).Size)
+    End Sub
+
+    ''' <summary>
+    ''' C16: the unpaid invoices IULogin.VerificarPagos finds are listed; "Continuar" lets the
+    ''' program go on, "Salir" leaves pagosVerificados False and the login ends the program.
+    ''' </summary>
+    <Theory>
+    <InlineData("btnContinuar_Click", True)>
+    <InlineData("btnSalir_Click", False)>
+    Public Sub FacturasImpagasSeListanYSeSigueOSeSale(ByVal boton As String, ByVal sigue As Boolean)
+        Dim cliG As New ClienteGestion(0, "Prueba", "Facturas", "clave1", Unico("f") & "@example.com", "Clinica", "Uruguay")
+        FuncionesGestion.AgregarClienteGestion(cliG)
+        Dim f As New Factura(cliG.pId, "A", Unico(""), "", False, "USD", "Vendedor", "v@example.com", "Prueba", "Facturas", "Uruguay", cliG.pMail, Date.Today.AddDays(10), Date.Today, Date.Today)
+        FuncionesGestion.agregarFactura(f)
+
+        Dim login As New IULogin
+        Dim filas As String() = Nothing
+        Dim cerrados = ConDialogo(Of IUFacturasImpagas)(Sub() login.VerificarPagos(cliG),
+                                                        Sub(d)
+                                                            filas = Ctl(Of DataGridView)(d, "dgvFacturas").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray
+                                                            Pulsar(d, boton)
+                                                        End Sub)
+
+        Assert.Empty(cerrados)
+        Assert.Equal({"A" & f.pNr}, filas)
+        Assert.Equal(sigue, login.pagosVerificados)
+    End Sub
+
+End Class
