@@ -150,6 +150,11 @@ Public Class FormulariosTests
         Dim p As Paciente = NuevoPaciente(od)
         Dim lab As New Laboratorio
         lab.PNombre = Unico("Lab")
+        lab.PTelefono = "24003333"
+        lab.PContacto = ""
+        lab.PDireccion = ""
+        lab.PMail = ""
+        lab.PObservaciones = ""
         Fachada.instancia.GuardarLaboratorio(lab)
         Dim descripcion As String = Unico("Corona ")
 

@@ -50,9 +50,9 @@ Public Class IUControles
         DGVControles.Rows.Clear()
         For Each unControl As Dominio.Control In listaControles
             'El control trae solo el id del paciente
-            unControl.PPaciente = Fachada.instancia.BuscarPacienteEnLista(listaPacientes, unControl.PPaciente.PIdPaciente)
-            If Not unControl.PPaciente Is Nothing Then
-                DGVControles.Rows.Add(unControl.PIdControl, unControl.PPaciente.ToString, unControl.PPaciente.PTelefono, unControl.PPaciente.PCelular, unControl.PCada, unControl.PFechaProximo.ToShortDateString)
+            unControl.PUnPaciente = Fachada.instancia.BuscarPacienteEnLista(listaPacientes, unControl.PUnPaciente.PIdPaciente)
+            If Not unControl.PUnPaciente Is Nothing Then
+                DGVControles.Rows.Add(unControl.PIdControl, unControl.PUnPaciente.ToString, unControl.PUnPaciente.PTelefono, unControl.PUnPaciente.PCelular, unControl.PCada, unControl.PFechaProximo.ToShortDateString)
             End If
         Next
         limpiarDatosPaciente()
@@ -86,11 +86,11 @@ Public Class IUControles
                     ControlSeleccionado = unControl
                 End If
             Next
-            txtNombre.Text = ControlSeleccionado.PPaciente.ToString
-            txtTelefono.Text = ControlSeleccionado.PPaciente.PTelefono
-            txtCelular.Text = ControlSeleccionado.PPaciente.PCelular
-            txtMail.Text = ControlSeleccionado.PPaciente.PMail
-            txtDireccion.Text = ControlSeleccionado.PPaciente.PDireccion
+            txtNombre.Text = ControlSeleccionado.PUnPaciente.ToString
+            txtTelefono.Text = ControlSeleccionado.PUnPaciente.PTelefono
+            txtCelular.Text = ControlSeleccionado.PUnPaciente.PCelular
+            txtMail.Text = ControlSeleccionado.PUnPaciente.PMail
+            txtDireccion.Text = ControlSeleccionado.PUnPaciente.PDireccion
         End If
     End Sub
 
@@ -108,7 +108,7 @@ Public Class IUControles
             End If
             ' Como en la ficha del paciente, los horarios se cargan antes de abrir la cita.
             od.PHorarios = Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)
-            Dim IUCita As New IUABMCita(IUABMCita.ALTA, od, ControlSeleccionado.PPaciente, ControlSeleccionado.PFechaProximo, "", 30, Me)
+            Dim IUCita As New IUABMCita(IUABMCita.ALTA, od, ControlSeleccionado.PUnPaciente, ControlSeleccionado.PFechaProximo, "", 30, Me)
             IUCita.ShowDialog()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
