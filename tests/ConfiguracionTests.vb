@@ -1,0 +1,302 @@
+Imports System.Reflection
+Imports Dominio
+Imports Servicios
+Imports [Interface]
+
+''' <summary>
+''' The configuration job (IUConfig) as the program opens it: New IUConfig(usuario), CargarDatos,
+''' then the section's fields and buttons. The form reports through MsgBox: a timer answers each
+''' message box with Yes and keeps its text, so confirmations go ahead and messages can be read.
+''' </summary>
+Public Class ConfiguracionTests
+    Implements IDisposable
+
+    Private ReadOnly mensajes As New List(Of String)
+    Private ReadOnly temporizador As New System.Windows.Forms.Timer With {.Interval = 50}
+    Private ReadOnly abiertos As New List(Of Form)
+
+    Public Sub New()
+        Entorno.Preparar()
+        AddHandler temporizador.Tick, AddressOf Responder
+        temporizador.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        temporizador.Stop()
+        For Each f As Form In abiertos
+            f.Close()
+        Next
+    End Sub
+
+    Private Sub Responder(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
+                mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = DialogResult.Yes
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>IULogin "Configuraciones": the administrator's login opens IUConfig.</summary>
+    Private Function AbrirComoAdministrador() As IUConfig
+        Dim u As Usuario = Fachada.instancia.LoginConfig("admin", "admin")
+        Dim iu As New IUConfig(u)
+        iu.CargarDatos()
+        Return Mostrar(iu)
+    End Function
+
+    ''' <summary>IULogin.ValidarUsuarios on the first run: user 1 of clinic 1.</summary>
+    Private Function AbrirPrimeraVez() As IUConfig
+        Dim u As New Usuario
+        Dim c As New Clinica
+        c.PIdClinica = 1
+        u.PIdUsuario = 1
+        u.PUnaClinica = c
+        Dim iu As New IUConfig(u)
+        iu.CargarDatos()
+        Return Mostrar(iu)
+    End Function
+
+    ''' <summary>Shown without blocking (the program uses ShowDialog), so Visible can be read.</summary>
+    Private Function Mostrar(ByVal iu As IUConfig) As IUConfig
+        iu.Show()
+        abiertos.Add(iu)
+        Return iu
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(ByVal iu As Form, ByVal nombre As String) As T
+        Return DirectCast(iu.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    Private Shared Sub Escribir(ByVal iu As Form, ByVal nombre As String, ByVal texto As String)
+        Ctl(Of Control)(iu, nombre).Text = texto
+    End Sub
+
+    Private Shared Sub Elegir(ByVal iu As Form, ByVal combo As String, ByVal texto As String)
+        Dim cbo As ComboBox = Ctl(Of ComboBox)(iu, combo)
+        cbo.SelectedIndex = cbo.FindStringExact(texto)
+        Assert.NotEqual(-1, cbo.SelectedIndex)
+    End Sub
+
+    Private Shared Sub Clic(ByVal iu As Form, ByVal boton As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of Control)(iu, boton), New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Now.Ticks Mod 100000000
+    End Function
+
+    Private Function UltimoMensaje() As String
+        Return mensajes(mensajes.Count - 1)
+    End Function
+
+    Private Shared Function Nombres(ByVal lista As ArrayList) As List(Of String)
+        Return lista.Cast(Of Object).Select(Function(o) o.ToString()).ToList()
+    End Function
+
+    ''' <summary>The names each section's combo shows, read again from the database.</summary>
+    Private Shared Function NombresEnBase(ByVal seccion As String) As List(Of String)
+        Select Case seccion
+            Case "Laboratorio" : Return Nombres(Fachada.instancia.CargarLaboratorios())
+            Case "Convenio" : Return Nombres(Fachada.instancia.CargarConvenios())
+            Case Else : Return Nombres(Fachada.instancia.CargarEspecialidades())
+        End Select
+    End Function
+
+    <Theory>
+    <InlineData("Laboratorio", "txtNombreLaboratorio", "cboLaboratorios", "btnAgregarLaboratorio", "btnModoficarLaboratorio", "btnEliminarLaboratorio")>
+    <InlineData("Convenio", "txtConvenioNombre", "cboConvenios", "btnConvenioAgregar", "btnModificarConvenio", "btnConvenioEliminar")>
+    <InlineData("Especialidad", "txtEspecialidadNombre", "cboEspecialidades", "btnEspecialidadAgregar", "btnEspecialidadModificar", "btnEspecialidadEliminar")>
+    Public Sub Seccion_agrega_modifica_y_elimina(ByVal seccion As String, ByVal txtNombre As String, ByVal cbo As String, ByVal agregar As String, ByVal modificar As String, ByVal eliminar As String)
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim nombre As String = Unico(seccion)
+
+        Escribir(iu, txtNombre, nombre)
+        Clic(iu, agregar)
+        Assert.Contains(nombre, NombresEnBase(seccion))
+        Assert.Contains("correctamente", UltimoMensaje())
+
+        Elegir(iu, cbo, nombre)
+        Assert.Equal(nombre, Ctl(Of Control)(iu, txtNombre).Text)
+        Escribir(iu, txtNombre, nombre & "m")
+        Clic(iu, modificar)
+        Assert.Contains(nombre & "m", NombresEnBase(seccion))
+        Assert.DoesNotContain(nombre, NombresEnBase(seccion))
+
+        Elegir(iu, cbo, nombre & "m")
+        Clic(iu, eliminar)
+        Assert.DoesNotContain(nombre & "m", NombresEnBase(seccion))
+        Assert.Equal(-1, Ctl(Of ComboBox)(iu, cbo).FindStringExact(nombre & "m"))
+    End Sub
+
+    <Fact>
+    Public Sub Laboratorio_guarda_todos_sus_campos()
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim nombre As String = Unico("Lab")
+        Escribir(iu, "txtNombreLaboratorio", nombre)
+        Escribir(iu, "txtTelefonoLaboratorio", "099123456")
+        Escribir(iu, "txtDireccionLaboratorio", "Calle 1")
+        Escribir(iu, "txtContactoLaboratorio", "Ana")
+        Escribir(iu, "txtMailLaboratorio", "lab@example.com")
+        Escribir(iu, "txtObservacionesLaboratorio", "obs")
+        Clic(iu, "btnAgregarLaboratorio")
+
+        Dim otra As IUConfig = AbrirComoAdministrador()
+        Elegir(otra, "cboLaboratorios", nombre)
+        Assert.Equal({"099123456", "Calle 1", "Ana", "lab@example.com", "obs"},
+                     {"txtTelefonoLaboratorio", "txtDireccionLaboratorio", "txtContactoLaboratorio", "txtMailLaboratorio", "txtObservacionesLaboratorio"}.Select(Function(n) Ctl(Of Control)(otra, n).Text).ToArray())
+        Clic(otra, "btnEliminarLaboratorio")
+    End Sub
+
+    <Fact>
+    Public Sub Odontologos_en_el_primer_inicio_agrega_modifica_y_elimina_con_su_usuario()
+        Dim iu As IUConfig = AbrirPrimeraVez()
+        Dim usuario As String = Unico("od")
+        Escribir(iu, "txtOdontologoNombre", "Nombre" & usuario)
+        Escribir(iu, "txtOdontologoApellido", "Apellido")
+        Escribir(iu, "txtOdontologoMail", "od@example.com")
+        Escribir(iu, "txtOdontologoUsuario", usuario)
+        Escribir(iu, "txtOdontologoPassword", "clave")
+        Clic(iu, "btnOdontologoAgregar")
+
+        Dim u As Usuario = Fachada.instancia.Login(usuario, "clave")
+        Assert.Equal(1, u.PUnaClinica.PIdClinica)
+        Assert.Equal(TipoUsuario.ODONTOLOGO, Fachada.instancia.CargarTipoUsuarioXid(u.PTipoUsuario.PIdTipoUsuario).PNombre)
+        Assert.Equal("Nombre" & usuario, Fachada.instancia.CargarOdontologoXUsuario(u.PIdUsuario).PNombre)
+        ' The new user is offered in the users' section too.
+        Assert.NotEqual(-1, Ctl(Of ComboBox)(iu, "cboUsuarios").FindStringExact(usuario))
+
+        Elegir(iu, "cboOdontologos", "Nombre" & usuario)
+        Assert.Equal(usuario, Ctl(Of Control)(iu, "txtOdontologoUsuario").Text)
+        Escribir(iu, "txtOdontologoApellido", "Otro")
+        Escribir(iu, "txtOdontologoPassword", "clave2")
+        Clic(iu, "btnOdontologoModificar")
+        Assert.Equal("Otro", Fachada.instancia.CargarOdontologoXUsuario(u.PIdUsuario).PApellido)
+        Assert.NotNull(Fachada.instancia.LoginConfig(usuario, "clave2"))
+
+        Elegir(iu, "cboOdontologos", "Nombre" & usuario)
+        Clic(iu, "btnOdontologoEliminar")
+        Assert.Null(Fachada.instancia.CargarOdontologoXUsuario(u.PIdUsuario))
+        Assert.Null(Fachada.instancia.CargarUsuarioXId(u.PIdUsuario))
+    End Sub
+
+    <Fact>
+    Public Sub Usuarios_agrega_modifica_y_elimina()
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim nombre As String = Unico("us")
+        Escribir(iu, "txtUsuarioNombre", nombre)
+        Escribir(iu, "txtUsuarioPassword", "clave")
+        Elegir(iu, "cboUsuarioTipoUsuario", TipoUsuario.GESTOR)
+        Clic(iu, "btnUsuarioAgregar")
+        Dim u As Usuario = Fachada.instancia.CargarUsuarioXNombreUsuario(nombre)
+        Assert.Equal(3, u.PTipoUsuario.PIdTipoUsuario)
+        Assert.Equal(1, u.PUnaClinica.PIdClinica)
+
+        Elegir(iu, "cboUsuarios", nombre)
+        Assert.Equal(TipoUsuario.GESTOR, Ctl(Of ComboBox)(iu, "cboUsuarioTipoUsuario").Text)
+        Escribir(iu, "txtUsuarioNombre", nombre & "m")
+        Clic(iu, "btnUsuarioModificar")
+        Assert.Equal(nombre & "m", Fachada.instancia.CargarUsuarioXId(u.PIdUsuario).PNombreUsuario)
+
+        Elegir(iu, "cboUsuarios", nombre & "m")
+        Clic(iu, "btnUsuarioEliminar")
+        Assert.Null(Fachada.instancia.CargarUsuarioXId(u.PIdUsuario))
+    End Sub
+
+    <Fact>
+    Public Sub Horarios_agrega_modifica_y_elimina_en_la_grilla_del_odontologo()
+        ' A dentist of this test's own.
+        Dim usuario As String = Unico("ho")
+        Dim od As New Odontologo("Horario" & usuario, "Apellido", "", New ArrayList, New Usuario(usuario, "clave", New Clinica With {.PIdClinica = 1}, Fachada.instancia.CargarTipoUsuarioXNombre(TipoUsuario.ODONTOLOGO)))
+        Fachada.instancia.GuardarOdontologo(od)
+        Try
+            Dim iu As IUConfig = AbrirComoAdministrador()
+            Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "dgvHorariosOdontologos")
+            Elegir(iu, "cboHorariosOdontolgos", "Horario" & usuario)
+            Assert.Equal(0, dgv.Rows.Count)
+
+            Elegir(iu, "cboHorariosDia", Horario.MARTES)
+            Escribir(iu, "txtHorarioDesde", "09:00")
+            Escribir(iu, "txtHorarioHasta", "12:00")
+            Clic(iu, "btnHorariosAgregar")
+            Dim horarios As ArrayList = Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)
+            Assert.Equal("martes 09:00-12:00", Assert.Single(horarios).ToString())
+            Assert.Equal(1, dgv.Rows.Count)
+
+            dgv.Rows(0).Selected = True
+            Assert.Equal("09:00", Ctl(Of Control)(iu, "txtHorarioDesde").Text)
+            Escribir(iu, "txtHorarioHasta", "13:30")
+            Clic(iu, "btnHorariosModificar")
+            Assert.Equal("martes 09:00-13:30", Assert.Single(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)).ToString())
+
+            dgv.Rows(0).Selected = True
+            Clic(iu, "btnHorariosEliminar")
+            Assert.Empty(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo))
+            Assert.Equal(0, dgv.Rows.Count)
+        Finally
+            Fachada.instancia.EliminarOdontologo(od)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Monedas_guarda_los_simbolos()
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim antes As ArrayList = Fachada.instancia.CargarMonedas()
+        Dim local As String = DirectCast(antes(0), Moneda).PSimbolo
+        Dim secundaria As String = DirectCast(antes(1), Moneda).PSimbolo
+        Assert.Equal(local, Ctl(Of Control)(iu, "txtMoneda1").Text)
+        Try
+            Escribir(iu, "txtMoneda1", "L$")
+            Escribir(iu, "txtMoneda2", "S$")
+            Clic(iu, "BtnGuardar")
+            Dim despues As ArrayList = Fachada.instancia.CargarMonedas()
+            Assert.Equal({"L$", "S$"}, {DirectCast(despues(0), Moneda).PSimbolo, DirectCast(despues(1), Moneda).PSimbolo})
+        Finally
+            Escribir(iu, "txtMoneda1", local)
+            Escribir(iu, "txtMoneda2", secundaria)
+            Clic(iu, "BtnGuardar")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub La_lista_de_la_izquierda_muestra_solo_la_seccion_elegida()
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim secciones() As String = {"GBOdontologos", "GBUsuarios", "GBHorarios", "GBLaboratorios", "GBComvenios", "GBEspecialidades", "GBMonedas"}
+        Dim lista As ListView = Ctl(Of ListView)(iu, "ListView1")
+        For i As Integer = 0 To secciones.Length - 1
+            lista.Items(i).Selected = True
+            Dim visibles = secciones.Where(Function(s) Ctl(Of Control)(iu, s).Visible).ToArray()
+            Assert.Equal({secciones(i)}, visibles)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' With the required field empty the form shows the manager's message.
+    ''' </summary>
+    <Fact>
+    Public Sub Un_campo_vacio_muestra_el_mensaje_del_administrador()
+        Dim iu As IUConfig = AbrirComoAdministrador()
+        Dim casos As New List(Of String())
+        casos.Add({"btnAgregarLaboratorio", "Ingrese el nombre."})
+        casos.Add({"btnConvenioAgregar", "Ingrese el nombre."})
+        casos.Add({"btnEspecialidadAgregar", "Ingrese el nombre."})
+        casos.Add({"btnUsuarioAgregar", "Ingrese el nombre de usuario."})
+        casos.Add({"btnHorariosAgregar", "Seleccione un odontólogo."})
+        For Each caso As String() In casos
+            Clic(iu, caso(0))
+            Assert.Equal(caso(1), UltimoMensaje())
+        Next
+
+        ' The dentist's own user: its name is checked by the users' manager.
+        Escribir(iu, "txtOdontologoNombre", "Nombre")
+        Escribir(iu, "txtOdontologoApellido", "Apellido")
+        Clic(iu, "btnOdontologoAgregar")
+        Assert.Equal("Ingrese el nombre de usuario.", UltimoMensaje())
+
+        Escribir(iu, "txtMoneda1", " ")
+        Clic(iu, "BtnGuardar")
+        Assert.Equal("Ingrese Simbólo.", UltimoMensaje())
+    End Sub
+
+End Class
