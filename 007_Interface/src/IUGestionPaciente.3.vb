@@ -328,7 +328,7 @@ Partial Public Class IUGestionPaciente
         End Try
     End Sub
 
-    Private Sub btnLimpiarCuenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLimpiarCuenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLimpiarCuenta.Click
         Try
             If MsgBox("¿Desea eliminar todos los movimientos?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor

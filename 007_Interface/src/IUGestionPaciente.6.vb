@@ -28,7 +28,7 @@ Partial Public Class IUGestionPaciente
     End Sub
 
     Private Sub cboOdontologos1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboOdontologos1.SelectedIndexChanged
-        unOdontologo = CType(cboOdontologos.SelectedItem, Odontologo)
+        unOdontologo = CType(cboOdontologos1.SelectedItem, Odontologo)
     End Sub
 
     Private Sub GrpFiltro_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
