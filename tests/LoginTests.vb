@@ -53,7 +53,18 @@ Public Class LoginTests
     End Function
 
     Private Function Menu(ByVal m As MDIPrinicipal, ByVal nombre As String) As ToolStripItem
-        Return CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find(nombre, True)(0)
+        Return Menu(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items, nombre)
+    End Function
+
+    Private Function Menu(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = nombre Then Return item
+            If TypeOf item Is ToolStripMenuItem Then
+                Dim hallado As ToolStripItem = Menu(CType(item, ToolStripMenuItem).DropDownItems, nombre)
+                If hallado IsNot Nothing Then Return hallado
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>
@@ -74,8 +85,11 @@ Public Class LoginTests
                                    Next
                                End Sub
         reloj.Start()
-        accion()
-        reloj.Stop()
+        Try
+            accion()
+        Finally
+            reloj.Dispose()
+        End Try
         Return modal
     End Function
 
@@ -152,8 +166,10 @@ Public Class LoginTests
         Dim modal As Form = CerrandoModal(Sub() item.PerformClick())
 
         If modal IsNot Nothing Then
-            ' Configuraciones and the About box are dialogs.
-            Assert.Equal(formulario, modal.GetType.Name)
+            ' Configuraciones and the About box are dialogs; any other modal is a message box.
+            ' (Mono's message box keeps its text in a private field.)
+            Dim mensaje As Reflection.FieldInfo = modal.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.True(modal.GetType.Name = formulario, modal.GetType.Name & ": " & If(mensaje Is Nothing, modal.Text, mensaje.GetValue(modal)))
         Else
             Assert.Contains(m.MdiChildren, Function(f) f.GetType.Name = formulario AndAlso f.Visible)
         End If

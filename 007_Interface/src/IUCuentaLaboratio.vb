@@ -45,12 +45,12 @@ Public Class IUCuentaLaboratio
 
         Me.Label31.Text = "Saldo " & Peso
         Me.Label37.Text = "Saldo " & Dolar
-        Me.dgvCuentasCorrientes.Columns("debeL").HeaderText = "Debe" & Peso
-        Me.dgvCuentasCorrientes.Columns("haberL").HeaderText = "Haber" & Peso
-        Me.dgvCuentasCorrientes.Columns("saldoL").HeaderText = "Saldo" & Peso
-        Me.dgvCuentasCorrientes.Columns("debeS").HeaderText = "Debe" & Dolar
-        Me.dgvCuentasCorrientes.Columns("haberS").HeaderText = "Haber" & Dolar
-        Me.dgvCuentasCorrientes.Columns("saldoS").HeaderText = "Saldo" & Dolar
+        Me.dgvCuentasCorrientes.Columns("DebeL").HeaderText = "Debe" & Peso
+        Me.dgvCuentasCorrientes.Columns("HaberL").HeaderText = "Haber" & Peso
+        Me.dgvCuentasCorrientes.Columns("SaldoL").HeaderText = "Saldo" & Peso
+        Me.dgvCuentasCorrientes.Columns("DebeS").HeaderText = "Debe" & Dolar
+        Me.dgvCuentasCorrientes.Columns("HaberS").HeaderText = "Haber" & Dolar
+        Me.dgvCuentasCorrientes.Columns("SaldoS").HeaderText = "Saldo" & Dolar
 
     End Sub
 
