@@ -36,6 +36,7 @@ Public Class ServiciosCajaTests
             Assert.Equal(70D, Fachada.instancia.GetTotalCaja(unaCaja, Pesos))
             Assert.Equal(10D, Fachada.instancia.GetTotalCaja(unaCaja, Dolares))
             Assert.Equal(100D, Fachada.instancia.GetTotalCajaXEspecialidad(unaCaja, Pesos, General, 0))
+            Assert.Equal(unaCaja.PIdCaja, CInt(Fachada.instancia.CargarInformeCaja(unaCaja, 0).Tables("CAJAS").Rows(0)("IdCaja")))
 
             Dim cambio As New CajaMovimiento("Consulta", Date.Today, 120, CajaMovimiento.INGRESO, unaCaja, Pesos, General)
             cambio.PIdCajaMovimiento = consulta.PIdCajaMovimiento
@@ -88,6 +89,7 @@ Public Class ServiciosCajaTests
 
             Fachada.instancia.AgregarMovimientoACuentaCorrienteLaboratorio(cuenta, New MovimientoLaboratorio(cuenta, Dolares, "Ajuste", Date.Today, 0, 15), unOdontologo)
             Assert.Equal(-15D, cuenta.GetSaldo(Dolares))
+            Assert.Equal(3, Fachada.instancia.CargarInformeCuentaCorrienteXIdLaboratorios(unLaboratorio.PIdLaboratorio).Tables("MOVIMIENTOS_LABORATORIOS").Rows.Count)
 
             cargado.PLaboratorio = unLaboratorio
             cargado.POdontologo = unOdontologo

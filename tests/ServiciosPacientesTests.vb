@@ -99,6 +99,7 @@ Public Class ServiciosPacientesTests
             Assert.Equal(CajaMovimiento.INGRESO, ingreso.PTipoMovimiento)
             Assert.Equal(30D, ingreso.PMonto)
             Assert.Equal(unPaciente.ToString & " - Pago", ingreso.PConcepto)
+            Assert.Equal(3, Fachada.instancia.CargarInformeCuentaCorrienteXPaciente(unPaciente.PIdPaciente).Tables("MOVIMIENTOS").Rows.Count)
 
             Dim seleccionado As Movimiento = Fachada.instancia.CargarMovimientoXIdEnCuentaCorriente(cuenta, pago.PIdMovimiento)
             Dim cambio As New Movimiento(cuenta, Pesos, "Pago", seleccionado.PFecha, 0, 40, 0, General, False, False)
