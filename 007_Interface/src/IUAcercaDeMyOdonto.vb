@@ -10,8 +10,8 @@ Public Class IUAcercaDeMyOdonto
         InitializeComponent()
 
         'Datos del ensamblado
-        Me.Text = "Acerca de " & My.Application.Info.Title
-        lblNombre.Text = My.Application.Info.Title
+        Me.Text = "Acerca de " & My.Application.Info.AssemblyName
+        lblNombre.Text = My.Application.Info.AssemblyName
         lblVersion.Text = "Versión " & My.Application.Info.Version.ToString
         lblCompania.Text = My.Application.Info.CompanyName
         lblCopyright.Text = My.Application.Info.Copyright
