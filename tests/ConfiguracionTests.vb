@@ -65,12 +65,12 @@ Public Class ConfiguracionTests
         Return iu
     End Function
 
-    Private Shared Function Ctl(Of T As Control)(ByVal iu As Form, ByVal nombre As String) As T
+    Private Shared Function Ctl(Of T As System.Windows.Forms.Control)(ByVal iu As Form, ByVal nombre As String) As T
         Return DirectCast(iu.Controls.Find(nombre, True)(0), T)
     End Function
 
     Private Shared Sub Escribir(ByVal iu As Form, ByVal nombre As String, ByVal texto As String)
-        Ctl(Of Control)(iu, nombre).Text = texto
+        Ctl(Of System.Windows.Forms.Control)(iu, nombre).Text = texto
     End Sub
 
     Private Shared Sub Elegir(ByVal iu As Form, ByVal combo As String, ByVal texto As String)
@@ -80,7 +80,7 @@ Public Class ConfiguracionTests
     End Sub
 
     Private Shared Sub Clic(ByVal iu As Form, ByVal boton As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of Control)(iu, boton), New Object() {EventArgs.Empty})
+        GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of System.Windows.Forms.Control)(iu, boton), New Object() {EventArgs.Empty})
     End Sub
 
     Private Shared Function Unico(ByVal prefijo As String) As String
@@ -118,7 +118,7 @@ Public Class ConfiguracionTests
         Assert.Contains("correctamente", UltimoMensaje())
 
         Elegir(iu, cbo, nombre)
-        Assert.Equal(nombre, Ctl(Of Control)(iu, txtNombre).Text)
+        Assert.Equal(nombre, Ctl(Of System.Windows.Forms.Control)(iu, txtNombre).Text)
         Escribir(iu, txtNombre, nombre & "m")
         Clic(iu, modificar)
         Assert.Contains(nombre & "m", NombresEnBase(seccion))
@@ -145,7 +145,7 @@ Public Class ConfiguracionTests
         Dim otra As IUConfig = AbrirComoAdministrador()
         Elegir(otra, "cboLaboratorios", nombre)
         Assert.Equal({"099123456", "Calle 1", "Ana", "lab@example.com", "obs"},
-                     {"txtTelefonoLaboratorio", "txtDireccionLaboratorio", "txtContactoLaboratorio", "txtMailLaboratorio", "txtObservacionesLaboratorio"}.Select(Function(n) Ctl(Of Control)(otra, n).Text).ToArray())
+                     {"txtTelefonoLaboratorio", "txtDireccionLaboratorio", "txtContactoLaboratorio", "txtMailLaboratorio", "txtObservacionesLaboratorio"}.Select(Function(n) Ctl(Of System.Windows.Forms.Control)(otra, n).Text).ToArray())
         Clic(otra, "btnEliminarLaboratorio")
     End Sub
 
@@ -168,7 +168,7 @@ Public Class ConfiguracionTests
         Assert.NotEqual(-1, Ctl(Of ComboBox)(iu, "cboUsuarios").FindStringExact(usuario))
 
         Elegir(iu, "cboOdontologos", "Nombre" & usuario)
-        Assert.Equal(usuario, Ctl(Of Control)(iu, "txtOdontologoUsuario").Text)
+        Assert.Equal(usuario, Ctl(Of System.Windows.Forms.Control)(iu, "txtOdontologoUsuario").Text)
         Escribir(iu, "txtOdontologoApellido", "Otro")
         Escribir(iu, "txtOdontologoPassword", "clave2")
         Clic(iu, "btnOdontologoModificar")
@@ -225,7 +225,7 @@ Public Class ConfiguracionTests
             Assert.Equal(1, dgv.Rows.Count)
 
             dgv.Rows(0).Selected = True
-            Assert.Equal("09:00", Ctl(Of Control)(iu, "txtHorarioDesde").Text)
+            Assert.Equal("09:00", Ctl(Of System.Windows.Forms.Control)(iu, "txtHorarioDesde").Text)
             Escribir(iu, "txtHorarioHasta", "13:30")
             Clic(iu, "btnHorariosModificar")
             Assert.Equal("martes 09:00-13:30", Assert.Single(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)).ToString())
@@ -245,7 +245,7 @@ Public Class ConfiguracionTests
         Dim antes As ArrayList = Fachada.instancia.CargarMonedas()
         Dim local As String = DirectCast(antes(0), Moneda).PSimbolo
         Dim secundaria As String = DirectCast(antes(1), Moneda).PSimbolo
-        Assert.Equal(local, Ctl(Of Control)(iu, "txtMoneda1").Text)
+        Assert.Equal(local, Ctl(Of System.Windows.Forms.Control)(iu, "txtMoneda1").Text)
         Try
             Escribir(iu, "txtMoneda1", "L$")
             Escribir(iu, "txtMoneda2", "S$")
@@ -266,7 +266,7 @@ Public Class ConfiguracionTests
         Dim lista As ListView = Ctl(Of ListView)(iu, "ListView1")
         For i As Integer = 0 To secciones.Length - 1
             lista.Items(i).Selected = True
-            Dim visibles = secciones.Where(Function(s) Ctl(Of Control)(iu, s).Visible).ToArray()
+            Dim visibles = secciones.Where(Function(s) Ctl(Of System.Windows.Forms.Control)(iu, s).Visible).ToArray()
             Assert.Equal({secciones(i)}, visibles)
         Next
     End Sub
