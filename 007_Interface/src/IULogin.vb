@@ -188,7 +188,13 @@ Public Class IULogin
     Public Sub MostrarCartelEspera()
 
         Dim frm As New IUCargaInicial
-        frm.ShowDialog()
+        Try
+            frm.ShowDialog()
+        Finally
+            ' Con Mono el cartel modal deshabilita también el login y, abortado este hilo, no lo
+            ' vuelve a habilitar (un formulario deshabilitado no se deja cerrar).
+            Me.Enabled = True
+        End Try
 
     End Sub
 
