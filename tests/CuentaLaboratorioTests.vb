@@ -40,7 +40,8 @@ Public Class CuentaLaboratorioTests
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If Not f.Modal Then Continue For
+                                       ' Only this test's forms: other test classes may run at the same time.
+                                       If Not f.Modal OrElse f.InvokeRequired Then Continue For
                                        If TypeOf f Is IUAgregarMovimientoLaboratorio AndAlso Not relleno Then
                                            relleno = True
                                            f.BeginInvoke(Sub()

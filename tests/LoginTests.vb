@@ -16,13 +16,20 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>
-    ''' Closes the main windows a test left open (closing each one closes its child forms).
+    ''' Closes the main windows this test left open (closing each one closes its child forms).
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal).ToList
             f.Close()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The open forms made on this test's thread (other test classes may run at the same time).
+    ''' </summary>
+    Private Function Mias() As IEnumerable(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+    End Function
 
     ''' <summary>
     ''' A user of the given type with its own name; an ODONTOLOGO gets its dentist as the
@@ -49,7 +56,7 @@ Public Class LoginTests
     End Function
 
     Private Function VentanaPrincipal() As MDIPrinicipal
-        Return Application.OpenForms.OfType(Of MDIPrinicipal).LastOrDefault
+        Return Mias().OfType(Of MDIPrinicipal).LastOrDefault
     End Function
 
     Private Function Menu(ByVal m As MDIPrinicipal, ByVal nombre As String) As ToolStripItem
@@ -75,7 +82,7 @@ Public Class LoginTests
         Dim modal As Form = Nothing
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
+                                   For Each f As Form In Mias()
                                        If f.Modal Then
                                            modal = f
                                            reloj.Stop()
@@ -131,12 +138,12 @@ Public Class LoginTests
     <Fact>
     Public Sub ClaveIncorrectaLoDiceYNoEntra()
         Dim u As Usuario = NuevoUsuario(3, TipoUsuario.GESTOR)
-        Dim antes As Integer = Application.OpenForms.OfType(Of MDIPrinicipal).Count
+        Dim antes As Integer = Mias().OfType(Of MDIPrinicipal).Count
 
         Dim login As IULogin = Entrar(u.PNombreUsuario, CLAVE & "x")
 
         Assert.Equal("Usuario y/o clave incorrectos.", login.Controls.Find("lblMsg", True)(0).Text)
-        Assert.Equal(antes, Application.OpenForms.OfType(Of MDIPrinicipal).Count)
+        Assert.Equal(antes, Mias().OfType(Of MDIPrinicipal).Count)
     End Sub
 
     ''' <summary>
