@@ -79,7 +79,7 @@ Public Class IULogin
         Dim Clave As String
 
         Cadena = ""
-        Clave = "CLAVE_CONFIGURACION" ' Se puede modificar la clave
+        Clave = "%ü&/&%#$A" ' Se puede modificar la clave
         J = 1
         For I = 1 To Len(Pass) Step 2
             Letra = Mid$(Pass, I, 2)
@@ -188,7 +188,13 @@ Public Class IULogin
     Public Sub MostrarCartelEspera()
 
         Dim frm As New IUCargaInicial
-        frm.ShowDialog()
+        Try
+            frm.ShowDialog()
+        Finally
+            ' Con Mono el cartel modal deshabilita también el login y, abortado este hilo, no lo
+            ' vuelve a habilitar (un formulario deshabilitado no se deja cerrar).
+            Me.Enabled = True
+        End Try
 
     End Sub
 
