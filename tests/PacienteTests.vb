@@ -1,0 +1,318 @@
+Imports Dominio
+Imports Servicios
+Imports [Interface]
+
+''' <summary>
+''' The patient file (C5) as the main window opens it, behind the licence gate: a manager logs
+''' in through IULogin.login, the Pacientes menu opens IUGestionPaciente, and each tab's controls
+''' are used as a user would; the result is read back through the Fachada.
+''' </summary>
+Public Class PacienteTests
+    Implements IDisposable
+
+    Private Const CLAVE As String = "clave1"
+
+    Private od As Odontologo
+    Private p1 As Paciente
+    Private p2 As Paciente
+    Private iu As IUGestionPaciente
+
+    Public Sub New()
+        Entorno.Preparar()
+        od = NuevoOdontologo()
+        p1 = NuevoPaciente("Ana")
+        p2 = NuevoPaciente("Beto")
+        iu = AbrirFichaDePacientes()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Close()
+        Next
+    End Sub
+
+#Region "Ayudas"
+
+    Private Shared Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Guid.NewGuid.ToString("N").Substring(0, 10)
+    End Function
+
+    Private Shared Function NuevoOdontologo() As Odontologo
+        Dim clinica As New Clinica
+        clinica.PIdClinica = 1
+        Dim u As New Usuario(Unico("o"), CLAVE, clinica, New TipoUsuario(1, TipoUsuario.ODONTOLOGO))
+        Dim o As New Odontologo("Prueba", Unico("Ficha"), "prueba@example.com", New ArrayList, u)
+        Fachada.instancia.GuardarOdontologo(o)
+        Return o
+    End Function
+
+    Private Function NuevoPaciente(ByVal nombre As String) As Paciente
+        Dim convenio As New Convenio
+        convenio.PIdConvenio = 1
+        Dim p As New Paciente(nombre, Unico("Ficha"), "", "099000000", "Calle 1", "24000000", "p@example.com", New Date(1990, 1, 1), "", "", "", "", "", "", "", "", convenio, False, "", "", od, "", "", "", "", "")
+        p.PFoto = "Sin foto"
+        Fachada.instancia.GuardarPaciente(p)
+        Return p
+    End Function
+
+    ''' <summary>
+    ''' A manager (GESTOR) logs in and opens the Pacientes menu; returns the patient file.
+    ''' </summary>
+    Private Shared Function AbrirFichaDePacientes() As IUGestionPaciente
+        Dim clinica As New Clinica
+        clinica.PIdClinica = 1
+        Dim u As New Usuario(Unico("g"), CLAVE, clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
+        Fachada.instancia.GuardarUsuario(u)
+        Dim login As New IULogin
+        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
+        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
+        login.login()
+        Dim m As MDIPrinicipal = Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("PacientesToolStripMenuItem", True)(0).PerformClick()
+        Return m.MdiChildren.OfType(Of IUGestionPaciente).Single
+    End Function
+
+    Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
+        Return CType(iu.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' Raises the control's Click event, so the handler its Handles clause joins runs.
+    ''' </summary>
+    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
+        GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub SoltarBoton(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons)
+        GetType(System.Windows.Forms.Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(boton, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
+    ''' would answer it). Returns the names of the modal forms seen, in order.
+    ''' </summary>
+    Private Shared Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
+        Dim vistos As New List(Of Form)
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
+                                           vistos.Add(f)
+                                           f.BeginInvoke(Sub() responder(f))
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        accion()
+        reloj.Stop()
+        Return vistos.Select(Function(f) f.GetType.Name).ToList
+    End Function
+
+    ''' <summary>
+    ''' Answers every message box of accion with the given button; returns how many there were.
+    ''' </summary>
+    Private Shared Function Respondiendo(ByVal respuesta As DialogResult, ByVal accion As Action) As Integer
+        Return ConModales(accion, Sub(f) f.DialogResult = respuesta).Count
+    End Function
+
+    Private Sub ElegirPaciente(ByVal p As Paciente)
+        Dim cbo As ComboBox = Ctl(Of ComboBox)("cboPacientes")
+        cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = p.PIdPaciente)
+    End Sub
+
+    Private Sub ElegirOdontologo(ByVal combo As String)
+        Dim cbo As ComboBox = Ctl(Of ComboBox)(combo)
+        cbo.SelectedItem = cbo.Items.Cast(Of Odontologo).First(Function(x) x.PIdOdontologo = od.PIdOdontologo)
+    End Sub
+
+    Private Sub Pestana(ByVal nombre As String)
+        Dim tc As TabControl = Ctl(Of TabControl)("TCPaciente")
+        tc.SelectedTab = tc.TabPages(nombre)
+    End Sub
+
+    Private Function Movimientos(ByVal p As Paciente) As List(Of Movimiento)
+        Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(p)
+        Return Fachada.instancia.CargarMovimientosXCuentaCorriente(cuenta).Cast(Of Movimiento).ToList
+    End Function
+
+    Private Function Importe(ByVal valor As Decimal) As String
+        Return valor.ToString("##,##0.00")
+    End Function
+
+#End Region
+
+    <Fact>
+    Public Sub SeAbreDesdeElMenuYCadaPestanaMuestraAlPacienteElegido()
+        Dim tc As TabControl = Ctl(Of TabControl)("TCPaciente")
+        Assert.Equal({"TPDatos", "TPCuenta", "TPHC", "TPFotos", "TPCita"}, tc.TabPages.Cast(Of TabPage).Select(Function(t) t.Name).ToArray)
+        Assert.Contains(Ctl(Of ComboBox)("cboPacientes").Items.Cast(Of Paciente), Function(x) x.PIdPaciente = p2.PIdPaciente)
+
+        Dim mensajes As Integer = Respondiendo(DialogResult.OK,
+            Sub()
+                ElegirPaciente(p1)
+                Assert.Equal(p1.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+                ElegirPaciente(p2)
+                Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+                For Each nombre As String In {"TPCuenta", "TPHC", "TPFotos", "TPCita", "TPDatos"}
+                    Pestana(nombre)
+                Next
+            End Sub)
+
+        Assert.Equal(0, mensajes)
+        Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+    End Sub
+
+    <Fact>
+    Public Sub GuardarModificaAlPacienteYSuControl()
+        ElegirPaciente(p1)
+        Ctl(Of TextBox)("txtTelefono").Text = "26001234"
+        Ctl(Of ComboBox)("CboMesesContoles").Text = "6"
+
+        Assert.Equal(1, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("BtnGuardar"))))
+
+        Assert.Equal("26001234", Fachada.instancia.CargarPacienteXId(p1.PIdPaciente).PTelefono)
+        Assert.Equal(6, CType(Fachada.instancia.CargarControlsXPaciente(p1.PIdPaciente)(0), Dominio.Control).PCada)
+
+        ' "-" takes the check-up away.
+        Ctl(Of ComboBox)("CboMesesContoles").Text = "-"
+        Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("BtnGuardar")))
+        Assert.Empty(Fachada.instancia.CargarControlsXPaciente(p1.PIdPaciente))
+    End Sub
+
+    <Fact>
+    Public Sub MovimientoSeAgregaModificaYEliminaConSusSaldos()
+        ElegirPaciente(p1)
+        Pestana("TPCuenta")
+        ElegirOdontologo("cboOdontologos1")
+        Dim grilla As DataGridView = Ctl(Of DataGridView)("dgvCuentasCorrientes")
+
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Consulta"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 150
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento"))))
+
+        Dim mov As Movimiento = Assert.Single(Movimientos(p1))
+        Assert.Equal("Consulta", mov.PDescripcion)
+        Assert.Equal(1, grilla.Rows.Count)
+        Assert.Equal(Importe(150), Ctl(Of Label)("lblSaldoPesos").Text)
+
+        ' Selecting the row loads it into the editor; a credit of 40 replaces the debit.
+        grilla.Rows(0).Selected = True
+        Assert.Equal("Consulta", Ctl(Of RichTextBox)("txtDescripcion").Text)
+        Ctl(Of RadioButton)("optCredito").Checked = True
+        Ctl(Of NumericUpDown)("txtMonto").Value = 40
+        Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnModificarMovimiento")))
+        mov = Assert.Single(Movimientos(p1))
+        Assert.Equal(40D, mov.PHaber)
+        Assert.Equal(Importe(-40), Ctl(Of Label)("lblSaldoPesos").Text)
+
+        grilla.Rows(0).Selected = True
+        Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("btnELiminarMovimiento"))))
+        Assert.Empty(Movimientos(p1))
+        Assert.Equal(0, grilla.Rows.Count)
+        Assert.Equal(Importe(0), Ctl(Of Label)("lblSaldoPesos").Text)
+    End Sub
+
+    <Fact>
+    Public Sub VaciarCuentaBorraTodosLosMovimientos()
+        ElegirPaciente(p1)
+        Pestana("TPCuenta")
+        ElegirOdontologo("cboOdontologos1")
+        For Each monto As Decimal In {10D, 20D}
+            Ctl(Of RichTextBox)("txtDescripcion").Text = "Sesión"
+            Ctl(Of NumericUpDown)("txtMonto").Value = monto
+            Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento")))
+        Next
+        Assert.Equal(2, Movimientos(p1).Count)
+
+        Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("btnLimpiarCuenta"))))
+
+        Assert.Empty(Movimientos(p1))
+        Assert.Equal(0, Ctl(Of DataGridView)("dgvCuentasCorrientes").Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Right click on a tooth opens the floating menu; "Arreglos" shows its repaired picture and
+    ''' stores the state; a movement on a tooth marks it repaired too.
+    ''' </summary>
+    <Fact>
+    Public Sub PiezaSeMarcaArregladaDesdeElMenuYConUnMovimiento()
+        ElegirPaciente(p1)
+        Pestana("TPCuenta")
+        Dim d11 As PictureBox = Ctl(Of PictureBox)("d11")
+        Dim menu As MenuStrip = Ctl(Of MenuStrip)("MenuStrip")
+
+        SoltarBoton(d11, MouseButtons.Right)
+        Assert.True(menu.Visible)
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() menu.Items("ArreglosToolStripMenuItem").PerformClick()))
+
+        Assert.False(menu.Visible)
+        Assert.False(d11.Visible)
+        Assert.True(Ctl(Of PictureBox)("d11a").Visible)
+        Dim estado = Function(n As Integer) Fachada.instancia.CargarDientesXPaciente(p1.PIdPaciente).Cast(Of Diente).First(Function(d) d.PNumero = n).PEstado
+        Assert.Equal(Diente.MODIFICADO, estado(11))
+
+        ElegirOdontologo("cboOdontologos1")
+        Ctl(Of ComboBox)("cboPieza").Text = "36"
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Arreglo"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 10
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento"))))
+        Assert.Equal(36, Assert.Single(Movimientos(p1)).PNroPieza)
+        Assert.Equal(Diente.MODIFICADO, estado(36))
+        Assert.True(Ctl(Of PictureBox)("d36a").Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CitaSeAgregaDesdeLaFichaYSeMarcaLaAsistencia()
+        ElegirPaciente(p1)
+        Pestana("TPCita")
+        ElegirOdontologo("cboOdontologos")
+
+        Dim modales As List(Of String) = ConModales(Sub() Clic(Ctl(Of Button)("BtnAgregarCita")),
+            Sub(f)
+                If TypeOf f Is IUABMCita Then
+                    f.Controls.Find("txtHoraSeleccionada", True)(0).Text = "10:00"
+                    CType(f.Controls.Find("btnGuardar", True)(0), Button).PerformClick()
+                Else
+                    f.Close()
+                End If
+            End Sub)
+
+        Assert.Equal({"IUABMCita"}, modales.ToArray)
+        Dim cita As Cita = Assert.Single(Fachada.instancia.CargarCitasXPaciente(p1.PIdPaciente).Cast(Of Cita))
+        Dim grilla As DataGridView = Ctl(Of DataGridView)("DGVCitas")
+        Assert.Equal(1, grilla.Rows.Count)
+
+        grilla.Rows(0).Selected = True
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAsistio"))))
+
+        Assert.Equal(Cita.ASISTIO, Fachada.instancia.CargarCitaXId(cita.PIdCita).Pasistencia)
+        Assert.Equal("1", Ctl(Of Label)("lblCantAsistio").Text)
+        Assert.Equal(Color.Green, grilla.Rows(0).Cells(7).Style.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub CuotaSeAgregaYSeQuita()
+        ElegirPaciente(p1)
+        Ctl(Of TextBox)("txtDescripcionCuota").Text = "Ortodoncia"
+        Ctl(Of NumericUpDown)("NUDValorCuota").Value = 500
+        Ctl(Of NumericUpDown)("NUDCantidadCuotas").Value = 10
+        Ctl(Of ComboBox)("CboDiacuota").Text = "5"
+
+        ' The question about generating this month's movement is answered No.
+        Assert.Equal(1, Respondiendo(DialogResult.No, Sub() Clic(Ctl(Of Button)("BtnAgregarCuota"))))
+
+        Dim cuota As Cuota = Assert.Single(Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente).Cast(Of Cuota))
+        Assert.Equal("Ortodoncia", cuota.PDescripcion)
+        Assert.Equal(5, cuota.PDia)
+        Assert.True(cuota.PActiva)
+        Assert.Empty(Movimientos(p1))
+        Dim grilla As DataGridView = Ctl(Of DataGridView)("DGVCuotas")
+        Assert.Equal(1, grilla.Rows.Count)
+
+        grilla.Rows(0).Selected = True
+        Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("BtnQuitarCuota"))))
+
+        Assert.Empty(Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente))
+        Assert.Equal(0, grilla.Rows.Count)
+    End Sub
+End Class
