@@ -195,15 +195,17 @@ Public Class PacienteTests
         Assert.Equal(1, grilla.Rows.Count)
         Assert.Equal(Importe(150), Ctl(Of Label)("lblSaldoPesos").Text)
 
-        ' Selecting the row loads it into the editor; a credit of 40 replaces the debit.
+        ' Selecting the row loads it into the editor, where it is changed.
         grilla.Rows(0).Selected = True
         Assert.Equal("Consulta", Ctl(Of RichTextBox)("txtDescripcion").Text)
-        Ctl(Of RadioButton)("optCredito").Checked = True
-        Ctl(Of NumericUpDown)("txtMonto").Value = 40
-        Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnModificarMovimiento")))
+        Assert.Equal(150D, Ctl(Of NumericUpDown)("txtMonto").Value)
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Consulta y limpieza"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 200
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnModificarMovimiento"))))
         mov = Assert.Single(Movimientos(p1))
-        Assert.Equal(40D, mov.PHaber)
-        Assert.Equal(Importe(-40), Ctl(Of Label)("lblSaldoPesos").Text)
+        Assert.Equal("Consulta y limpieza", mov.PDescripcion)
+        Assert.Equal(200D, mov.PDebe)
+        Assert.Equal(Importe(200), Ctl(Of Label)("lblSaldoPesos").Text)
 
         grilla.Rows(0).Selected = True
         Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("btnELiminarMovimiento"))))
