@@ -261,6 +261,37 @@ Public Class PacienteTests
         Assert.Equal(36, Assert.Single(Movimientos(p1)).PNroPieza)
         Assert.Equal(Diente.MODIFICADO, estado(36))
         Assert.True(Ctl(Of PictureBox)("d36a").Visible)
+
+        ' A left click on a tooth lists only its movements; a second click lists them all again.
+        Dim grilla As DataGridView = Ctl(Of DataGridView)("dgvCuentasCorrientes")
+        SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
+        Assert.Equal(0, grilla.Rows.Count)
+        SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
+        Assert.Equal(1, grilla.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ImprimirMuestraElEstadoDeCuenta()
+        ElegirPaciente(p1)
+        Pestana("TPCuenta")
+        ElegirOdontologo("cboOdontologos1")
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Consulta"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 100
+        Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento")))
+
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("Btnimprimir"))))
+
+        Assert.Contains(iu.MdiParent.MdiChildren, Function(f) TypeOf f Is IUInformes AndAlso f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub EliminarPacienteLoBorra()
+        ElegirPaciente(p2)
+
+        Assert.Equal(2, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("SimpleButton1"))))
+
+        Assert.DoesNotContain(Fachada.instancia.CargarPacientes.Cast(Of Paciente), Function(x) x.PIdPaciente = p2.PIdPaciente)
+        Assert.DoesNotContain(Ctl(Of ComboBox)("cboPacientes").Items.Cast(Of Paciente), Function(x) x.PIdPaciente = p2.PIdPaciente)
     End Sub
 
     <Fact>
