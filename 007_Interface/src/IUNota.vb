@@ -41,7 +41,7 @@ Public Class IUNota
         Me.lblNota.Text = unaNota.PTexto
 
         'Nota asociada
-        Unanota = unaNota
+        Me.Unanota = unaNota
 
     End Sub
 
