@@ -28,6 +28,8 @@ Namespace DevExpress.XtraEditors
             laApariencia = New AppearanceObject(Me)
             Me.TextImageRelation = TextImageRelation.ImageBeforeText
             Me.UseVisualStyleBackColor = True
+            ' The skin draws the text in its own colour, not in the form's (IUInformes has white text).
+            Me.ForeColor = SystemColors.ControlText
         End Sub
 
         Public ReadOnly Property Appearance As AppearanceObject
