@@ -124,7 +124,7 @@ Public Class IUInformes
         rpt.SetDataSource(ds)
         Dim txt As TextObject
         txt = rpt.Section1.ReportObjects("txtPaciente")
-        txt.Text = "Peciente " + Paciente
+        txt.Text = "Paciente " + Paciente
         txt = rpt.Section1.ReportObjects("txtAsistio")
         txt.Text = "Asistió: " + CantAsistencia
         txt = rpt.Section1.ReportObjects("txtFalto")
