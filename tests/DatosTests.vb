@@ -121,10 +121,11 @@ Public Class DatosTests
             NuevoMovimientoLaboratorio(cuenta.IdCuenta, New Date(2024, 1, 1))
             NuevoMovimientoLaboratorio(cuenta.IdCuenta, New Date(2024, 2, 1))
 
+            Dim delPaciente As Integer = unPMovimiento.CargarMovimientosXCuentaCorriente(cuenta.IdCuenta).MOVIMIENTOS.Count
             Assert.True(unPCuentaLab.VaciarCuenta(cuenta.IdCuenta))
 
             Assert.Equal(0, unPMovimientoLab.CargarMovimientosXCuentaCorriente(cuenta.IdCuenta).MOVIMIENTOS_LABORATORIOS.Count)
-            Assert.Equal(1, unPMovimiento.CargarMovimientosXCuentaCorriente(cuenta.IdCuenta).MOVIMIENTOS.Count)
+            Assert.Equal(delPaciente, unPMovimiento.CargarMovimientosXCuentaCorriente(cuenta.IdCuenta).MOVIMIENTOS.Count)
         Finally
             unPMovimiento.Eliminar(movPaciente)
             unPCuentaLab.Eliminar(ds)

@@ -2,10 +2,6 @@ Imports Dominio
 Imports Servicios
 Imports [Interface]
 
-' The form tests share Application.OpenForms (each closes what is open at its end), so test
-' classes must not run at the same time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The forms of issue 5 as their callers open them, behind the licence gate: the caller's form
 ''' is built (not its login), its button handler runs, and the modal dialog it opens is filled
