@@ -16,13 +16,20 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>
-    ''' Closes the main windows a test left open (closing each one closes its child forms).
+    ''' Closes the main windows this test left open (closing each one closes its child forms).
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal).ToList
             f.Close()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The open forms made on this test's thread (other test classes may run at the same time).
+    ''' </summary>
+    Private Function Mias() As IEnumerable(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+    End Function
 
     ''' <summary>
     ''' A user of the given type with its own name; an ODONTOLOGO gets its dentist as the
@@ -49,11 +56,22 @@ Public Class LoginTests
     End Function
 
     Private Function VentanaPrincipal() As MDIPrinicipal
-        Return Application.OpenForms.OfType(Of MDIPrinicipal).LastOrDefault
+        Return Mias().OfType(Of MDIPrinicipal).LastOrDefault
     End Function
 
     Private Function Menu(ByVal m As MDIPrinicipal, ByVal nombre As String) As ToolStripItem
-        Return CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find(nombre, True)(0)
+        Return Menu(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items, nombre)
+    End Function
+
+    Private Function Menu(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = nombre Then Return item
+            If TypeOf item Is ToolStripMenuItem Then
+                Dim hallado As ToolStripItem = Menu(CType(item, ToolStripMenuItem).DropDownItems, nombre)
+                If hallado IsNot Nothing Then Return hallado
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>
@@ -64,7 +82,7 @@ Public Class LoginTests
         Dim modal As Form = Nothing
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
+                                   For Each f As Form In Mias()
                                        If f.Modal Then
                                            modal = f
                                            reloj.Stop()
@@ -74,8 +92,11 @@ Public Class LoginTests
                                    Next
                                End Sub
         reloj.Start()
-        accion()
-        reloj.Stop()
+        Try
+            accion()
+        Finally
+            reloj.Dispose()
+        End Try
         Return modal
     End Function
 
@@ -117,12 +138,12 @@ Public Class LoginTests
     <Fact>
     Public Sub ClaveIncorrectaLoDiceYNoEntra()
         Dim u As Usuario = NuevoUsuario(3, TipoUsuario.GESTOR)
-        Dim antes As Integer = Application.OpenForms.OfType(Of MDIPrinicipal).Count
+        Dim antes As Integer = Mias().OfType(Of MDIPrinicipal).Count
 
         Dim login As IULogin = Entrar(u.PNombreUsuario, CLAVE & "x")
 
         Assert.Equal("Usuario y/o clave incorrectos.", login.Controls.Find("lblMsg", True)(0).Text)
-        Assert.Equal(antes, Application.OpenForms.OfType(Of MDIPrinicipal).Count)
+        Assert.Equal(antes, Mias().OfType(Of MDIPrinicipal).Count)
     End Sub
 
     ''' <summary>
@@ -152,8 +173,10 @@ Public Class LoginTests
         Dim modal As Form = CerrandoModal(Sub() item.PerformClick())
 
         If modal IsNot Nothing Then
-            ' Configuraciones and the About box are dialogs.
-            Assert.Equal(formulario, modal.GetType.Name)
+            ' Configuraciones and the About box are dialogs; any other modal is a message box.
+            ' (Mono's message box keeps its text in a private field.)
+            Dim mensaje As Reflection.FieldInfo = modal.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.True(modal.GetType.Name = formulario, modal.GetType.Name & ": " & If(mensaje Is Nothing, modal.Text, mensaje.GetValue(modal)))
         Else
             Assert.Contains(m.MdiChildren, Function(f) f.GetType.Name = formulario AndAlso f.Visible)
         End If
