@@ -26,10 +26,17 @@ Public Class PacienteTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal)
             f.Close()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The open forms made on this test's thread (other test classes may run at the same time).
+    ''' </summary>
+    Private Shared Function Mias() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+    End Function
 
 #Region "Ayudas"
 
@@ -67,7 +74,7 @@ Public Class PacienteTests
         login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
         login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
         login.login()
-        Dim m As MDIPrinicipal = Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        Dim m As MDIPrinicipal = Mias().OfType(Of MDIPrinicipal).Last
         CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("PacientesToolStripMenuItem", True)(0).PerformClick()
         Return m.MdiChildren.OfType(Of IUGestionPaciente).Single
     End Function
@@ -95,7 +102,7 @@ Public Class PacienteTests
         Dim vistos As New List(Of Form)
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   For Each f As Form In Mias()
                                        If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
                                            vistos.Add(f)
                                            f.BeginInvoke(Sub() responder(f))
