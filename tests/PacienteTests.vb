@@ -170,6 +170,31 @@ Public Class PacienteTests
     End Sub
 
     <Fact>
+    Public Sub NuevoPacienteQuedaElegidoEnLaFicha()
+        Dim apellido As String = Unico("Nuevo")
+
+        Dim modales As List(Of String) = ConModales(Sub() Clic(Ctl(Of Button)("btnCrearPaciente")),
+            Sub(f)
+                If TypeOf f Is IUABMPacientes Then
+                    f.Controls.Find("txtNombre", True)(0).Text = "Carla"
+                    f.Controls.Find("txtApellido", True)(0).Text = apellido
+                    Dim cbo As ComboBox = CType(f.Controls.Find("cboOdontologos", True)(0), ComboBox)
+                    cbo.SelectedItem = cbo.Items.Cast(Of Odontologo).First(Function(x) x.PIdOdontologo = od.PIdOdontologo)
+                    CType(f.Controls.Find("BtnGuardar", True)(0), Button).PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            End Sub)
+
+        ' The dialog, then its message.
+        Assert.Equal(2, modales.Count)
+        Assert.Equal("IUABMPacientes", modales(0))
+        Assert.Contains(Fachada.instancia.CargarPacientes.Cast(Of Paciente), Function(x) x.PApellido = apellido)
+        Assert.Equal(apellido, CType(Ctl(Of ComboBox)("cboPacientes").SelectedItem, Paciente).PApellido)
+        Assert.Equal(apellido, Ctl(Of TextBox)("txtApellido").Text)
+    End Sub
+
+    <Fact>
     Public Sub GuardarModificaAlPacienteYSuControl()
         ElegirPaciente(p1)
         Ctl(Of TextBox)("txtTelefono").Text = "26001234"
