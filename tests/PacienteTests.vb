@@ -33,9 +33,16 @@ Public Class PacienteTests
 
     ''' <summary>
     ''' The open forms made on this test's thread (other test classes may run at the same time).
+    ''' The main window's background threads may open a form meanwhile: then it reads the list
+    ''' again.
     ''' </summary>
     Private Shared Function Mias() As List(Of Form)
-        Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
     End Function
 
 #Region "Ayudas"
