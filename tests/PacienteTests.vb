@@ -174,6 +174,8 @@ Public Class PacienteTests
 
         Assert.Equal(0, mensajes)
         Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+        ' A manager's account tab takes the patient's dentist.
+        Assert.Equal(od.PIdOdontologo, CType(Ctl(Of ComboBox)("cboOdontologos1").SelectedItem, Odontologo).PIdOdontologo)
     End Sub
 
     <Fact>
