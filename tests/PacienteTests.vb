@@ -26,10 +26,24 @@ Public Class PacienteTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal)
             f.Close()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The open forms made on this test's thread (other test classes may run at the same time).
+    ''' The main window's background threads may open a form meanwhile: then it reads the list
+    ''' again.
+    ''' </summary>
+    Private Shared Function Mias() As List(Of Form)
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
+    End Function
 
 #Region "Ayudas"
 
@@ -67,7 +81,7 @@ Public Class PacienteTests
         login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
         login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
         login.login()
-        Dim m As MDIPrinicipal = Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        Dim m As MDIPrinicipal = Mias().OfType(Of MDIPrinicipal).Last
         CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("PacientesToolStripMenuItem", True)(0).PerformClick()
         Return m.MdiChildren.OfType(Of IUGestionPaciente).Single
     End Function
@@ -95,7 +109,7 @@ Public Class PacienteTests
         Dim vistos As New List(Of Form)
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   For Each f As Form In Mias()
                                        If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
                                            vistos.Add(f)
                                            f.BeginInvoke(Sub() responder(f))
@@ -160,6 +174,33 @@ Public Class PacienteTests
 
         Assert.Equal(0, mensajes)
         Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+        ' A manager's account tab takes the patient's dentist.
+        Assert.Equal(od.PIdOdontologo, CType(Ctl(Of ComboBox)("cboOdontologos1").SelectedItem, Odontologo).PIdOdontologo)
+    End Sub
+
+    <Fact>
+    Public Sub NuevoPacienteQuedaElegidoEnLaFicha()
+        Dim apellido As String = Unico("Nuevo")
+
+        Dim modales As List(Of String) = ConModales(Sub() Clic(Ctl(Of Button)("btnCrearPaciente")),
+            Sub(f)
+                If TypeOf f Is IUABMPacientes Then
+                    f.Controls.Find("txtNombre", True)(0).Text = "Carla"
+                    f.Controls.Find("txtApellido", True)(0).Text = apellido
+                    Dim cbo As ComboBox = CType(f.Controls.Find("cboOdontologos", True)(0), ComboBox)
+                    cbo.SelectedItem = cbo.Items.Cast(Of Odontologo).First(Function(x) x.PIdOdontologo = od.PIdOdontologo)
+                    CType(f.Controls.Find("BtnGuardar", True)(0), Button).PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            End Sub)
+
+        ' The dialog, then its message.
+        Assert.Equal(2, modales.Count)
+        Assert.Equal("IUABMPacientes", modales(0))
+        Assert.Contains(Fachada.instancia.CargarPacientes.Cast(Of Paciente), Function(x) x.PApellido = apellido)
+        Assert.Equal(apellido, CType(Ctl(Of ComboBox)("cboPacientes").SelectedItem, Paciente).PApellido)
+        Assert.Equal(apellido, Ctl(Of TextBox)("txtApellido").Text)
     End Sub
 
     <Fact>
