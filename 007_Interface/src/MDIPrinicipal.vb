@@ -159,9 +159,11 @@ Public Class MDIPrinicipal
         listaErroresSMS = Fachada.instancia.CargarRecordatoriosErrorSMSXFecha(Now())
         If listaErroresSMS.Count > 0 Then
             NotifyIconErrorSMS.BalloonTipTitle = "Error en el envió de SMS"
-            NotifyIconErrorSMS.BalloonTipText = "Han ocurrido " & CStr(listaErroresSMS.Count) & "errores al enviar recordatorios SMS. Para ver el reporte de errores  haga clic aquí."
+            NotifyIconErrorSMS.BalloonTipText = "Han ocurrido " & CStr(listaErroresSMS.Count) & " errores al enviar recordatorios SMS. Para ver el reporte de errores  haga clic aquí."
             ' The timeout argument is in milliseconds.
-            NotifyIconErrorSMS.ShowBalloonTip(20)
+            ' El globo se muestra desde el hilo de la ventana: con Mono es una ventana, y este hilo
+            ' termina sin atender sus mensajes (no se dibujaba ni respondía al clic).
+            Me.BeginInvoke(New MethodInvoker(Sub() NotifyIconErrorSMS.ShowBalloonTip(20)))
         End If
     End Sub
 
