@@ -155,7 +155,7 @@ Public Class UpdateTests
         End Using
     End Function
 
-    Private Sub Ejecutar(ByVal baseDatos As String, ByVal sql As String, ParamArray parametros() As (String, Object))
+    Friend Shared Sub Ejecutar(ByVal baseDatos As String, ByVal sql As String, ParamArray parametros() As (String, Object))
         Using cn As New MySqlConnection("server=127.0.0.1;port=3306;user id=myodonto;password=myodonto;database=" & baseDatos)
             cn.Open()
             Using cmd As New MySqlCommand(sql, cn)

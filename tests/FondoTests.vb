@@ -1,0 +1,76 @@
+Imports Dominio
+Imports Servicios
+Imports [Interface]
+
+''' <summary>
+''' C15: the work MDIPrinicipal starts on its own threads when it loads, behind the licence gate (the
+''' main window built with a loaded user, as IULogin.login builds it).
+''' </summary>
+Public Class FondoTests
+    Implements IDisposable
+
+    Public Sub New()
+        Entorno.Preparar()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the windows this test opened (the main window closes its children and the tray icon).
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) Not x.InvokeRequired).ToList
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' An instalment due today becomes a debit in the patient's account when the main window loads;
+    ''' a reminder whose SMS failed today shows the tray balloon, and a click on it opens the SMS
+    ''' report with that reminder.
+    ''' </summary>
+    <Fact>
+    Public Sub AlCargarGeneraLaCuotaDelDiaYElGloboAbreElInformeSMS()
+        Dim unOdontologo As Odontologo = NuevoOdontologo()
+        Dim unaCuota As Cuota = Nothing
+        Dim unRecordatorio As Recordatorio = Nothing
+        Try
+            Dim unPaciente As Paciente = NuevoPaciente(unOdontologo)
+            unaCuota = New Cuota(unPaciente, "Ortodoncia", 1200, True, 3, Date.Today.Day, Date.Today.AddMonths(-1), 0)
+            Fachada.instancia.GuardarCuota(unaCuota)
+            Dim unaCita As New CitaPaciente(Date.Today, "10:00", "10:30", Date.Today, "08:00", unPaciente, unOdontologo, "Control", 2)
+            Fachada.instancia.GuardarCita(unaCita)
+            unRecordatorio = New Recordatorio("Recuerde su cita", Date.Today, "08:00", False, unaCita, "Número inválido")
+            Fachada.instancia.GuardarRecordatorio(unRecordatorio)
+
+            Dim m As New MDIPrinicipal(NuevoUsuario(TipoUsuario.GESTOR, "clave1"), Nothing)
+            m.Show()
+            m.ProcesoCuotas.Join()
+            m.ProcesoErroresSMS.Join()
+            Application.DoEvents()
+
+            Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(unPaciente)
+            Dim debito As Movimiento = Fachada.instancia.CargarMovimientosXCuentaCorriente(cuenta).Cast(Of Movimiento).Single()
+            Assert.Equal("Ortodoncia", debito.PDescripcion)
+            Assert.Equal(1200D, debito.PDebe)
+            Assert.Equal(Date.Today, debito.PFecha)
+            Assert.Equal(1, Fachada.instancia.CargarCuotasXPaciente(unPaciente.PIdPaciente).Cast(Of Cuota).Single().PMovimientosGenerados)
+
+            ' Under Mono the balloon is a form; it must belong to the window's thread, which draws it
+            ' and takes its click.
+            Dim globo As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType.Name = "BalloonWindow" AndAlso Not f.InvokeRequired)
+            Assert.True(globo.Visible)
+            Assert.StartsWith("Han ocurrido ", globo.Text)
+            globo.GetType.GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(globo, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
+
+            Dim informe As Form = Assert.Single(m.MdiChildren, Function(f) TypeOf f Is IUInformes AndAlso f.Visible)
+            Dim visor As Object = informe.Controls.Find("CrystalReportViewer", True)(0)
+            Dim datos As DataSet = visor.ReportSource.DataSourceDataSet
+            Dim fila As DataRow = datos.Tables("RECORDATORIOS").Rows.Cast(Of DataRow).Single(Function(r) CInt(r("IdRecordatorio")) = unRecordatorio.PIdRecordatorio)
+            Assert.Equal("Número inválido", fila("MensajeError"))
+            Assert.Equal(unPaciente.PNombre, fila("NombrePaciente"))
+        Finally
+            If unRecordatorio IsNot Nothing Then Intentar(Sub() unRecordatorio.Eliminar())
+            If unaCuota IsNot Nothing Then Intentar(Sub() UpdateTests.Ejecutar("myodonto", "DELETE FROM CUOTAS_GENERADAS WHERE IdCuota=@c", ("@c", unaCuota.PIdCuota)))
+            BorrarOdontologo(unOdontologo)
+        End Try
+    End Sub
+End Class
