@@ -42,6 +42,7 @@ Public Class FondoTests
             Fachada.instancia.GuardarRecordatorio(unRecordatorio)
 
             Dim m As New MDIPrinicipal(NuevoUsuario(TipoUsuario.GESTOR, "clave1"), Nothing)
+            Dim antes As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList
             m.Show()
             m.ProcesoCuotas.Join()
             m.ProcesoErroresSMS.Join()
@@ -56,9 +57,9 @@ Public Class FondoTests
 
             ' Under Mono the balloon is a form; it must belong to the window's thread, which draws it
             ' and takes its click.
-            Dim globo As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType.Name = "BalloonWindow" AndAlso Not f.InvokeRequired)
+            Dim globo As Form = Application.OpenForms.Cast(Of Form).Except(antes).Single(Function(f) f.GetType.Name = "BalloonWindow" AndAlso Not f.InvokeRequired)
             Assert.True(globo.Visible)
-            Assert.StartsWith("Han ocurrido ", globo.Text)
+            Assert.Matches("^Han ocurrido \d+ errores al enviar recordatorios SMS", globo.Text)
             globo.GetType.GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(globo, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
 
             Dim informe As Form = Assert.Single(m.MdiChildren, Function(f) TypeOf f Is IUInformes AndAlso f.Visible)
