@@ -87,34 +87,6 @@ Public Class PacienteTests
         GetType(System.Windows.Forms.Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(boton, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>
-    ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
-    ''' would answer it). Returns the names of the modal forms seen, in order.
-    ''' </summary>
-    Private Shared Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
-        Dim vistos As New List(Of Form)
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
-                                           vistos.Add(f)
-                                           f.BeginInvoke(Sub() responder(f))
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        accion()
-        reloj.Stop()
-        Return vistos.Select(Function(f) f.GetType.Name).ToList
-    End Function
-
-    ''' <summary>
-    ''' Answers every message box of accion with the given button; returns how many there were.
-    ''' </summary>
-    Private Shared Function Respondiendo(ByVal respuesta As DialogResult, ByVal accion As Action) As Integer
-        Return ConModales(accion, Sub(f) f.DialogResult = respuesta).Count
-    End Function
-
     Private Sub ElegirPaciente(ByVal p As Paciente)
         Dim cbo As ComboBox = Ctl(Of ComboBox)("cboPacientes")
         cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = p.PIdPaciente)

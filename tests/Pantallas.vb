@@ -1,0 +1,65 @@
+Imports [Interface]
+
+''' <summary>
+''' What the form tests do as a user does: log in behind the licence gate, open a form from the
+''' main window's menu, answer the modal forms (message boxes, dialogs) an action opens.
+''' </summary>
+Public Module Pantallas
+
+    ''' <summary>
+    ''' Logs in through IULogin.login; the login form is never shown, so its start-up checks (the
+    ''' licence gate) do not run. Returns the main window it opens.
+    ''' </summary>
+    Public Function Entrar(ByVal usuario As String, ByVal clave As String) As MDIPrinicipal
+        Dim login As New IULogin
+        login.Controls.Find("txtUsuarioNombre", True)(0).Text = usuario
+        login.Controls.Find("txtUsuarioPassword", True)(0).Text = clave
+        login.login()
+        Return Application.OpenForms.OfType(Of MDIPrinicipal).Last
+    End Function
+
+    ''' <summary>
+    ''' Clicks the main window's menu item; returns the child form of type T it shows.
+    ''' </summary>
+    Public Function AbrirDesdeElMenu(Of T As Form)(ByVal m As MDIPrinicipal, ByVal item As String) As T
+        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find(item, True)(0).PerformClick()
+        Return m.MdiChildren.OfType(Of T).Single(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>
+    ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
+    ''' would answer it). Returns the names of the modal forms seen, in order.
+    ''' </summary>
+    Public Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
+        Dim vistos As New List(Of Form)
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
+                                           vistos.Add(f)
+                                           f.BeginInvoke(Sub() responder(f))
+                                       End If
+                                   Next
+                               End Sub
+        reloj.Start()
+        accion()
+        reloj.Stop()
+        Return vistos.Select(Function(f) f.GetType.Name).ToList
+    End Function
+
+    ''' <summary>
+    ''' Answers every message box of accion with the given button; returns how many there were.
+    ''' </summary>
+    Public Function Respondiendo(ByVal respuesta As DialogResult, ByVal accion As Action) As Integer
+        Return ConModales(accion, Sub(f) f.DialogResult = respuesta).Count
+    End Function
+
+    ''' <summary>
+    ''' The data the report viewer of an IUInformes shows (the Crystal stand-in's ReportDocument).
+    ''' </summary>
+    Public Function DatosDelInforme(ByVal informe As IUInformes) As DataSet
+        Dim visor As CrystalDecisions.Windows.Forms.CrystalReportViewer = CType(informe.Controls.Find("CrystalReportViewer", True)(0), CrystalDecisions.Windows.Forms.CrystalReportViewer)
+        Return CType(visor.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSourceDataSet
+    End Function
+
+End Module
