@@ -22,8 +22,23 @@ Public Module Pantallas
     ''' Clicks the main window's menu item; returns the child form of type T it shows.
     ''' </summary>
     Public Function AbrirDesdeElMenu(Of T As Form)(ByVal m As MDIPrinicipal, ByVal item As String) As T
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find(item, True)(0).PerformClick()
+        Opcion(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items, item).PerformClick()
         Return m.MdiChildren.OfType(Of T).Single(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>
+    ''' The menu item of that name, in the menus and their submenus (under Mono, Items.Find does
+    ''' not look into the submenus).
+    ''' </summary>
+    Private Function Opcion(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = nombre Then Return item
+            If TypeOf item Is ToolStripMenuItem Then
+                Dim hallado As ToolStripItem = Opcion(CType(item, ToolStripMenuItem).DropDownItems, nombre)
+                If hallado IsNot Nothing Then Return hallado
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>
