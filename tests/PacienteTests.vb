@@ -79,7 +79,7 @@ Public Class PacienteTests
     ''' <summary>
     ''' Raises the control's Click event, so the handler its Handles clause joins runs.
     ''' </summary>
-    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
+    Friend Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
         GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
@@ -91,7 +91,7 @@ Public Class PacienteTests
     ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
     ''' would answer it). Returns the names of the modal forms seen, in order.
     ''' </summary>
-    Private Shared Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
+    Friend Shared Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
         Dim vistos As New List(Of Form)
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()

@@ -16,12 +16,12 @@ Partial Public Class IUAgenda
                 Dim HorariosXOdontologo As ArrayList = Servicios.Fachada.Instancia.CargarHorariosXOdontologo(unOdontologo.PIdOdontologo)
                 For Each horario As Dominio.Horario In HorariosXOdontologo
                     ' Only consecutive rows with the same day are grouped: the day text is left
-                    ' blank after the first row of a group, while the last column always keeps it.
+                    ' blank after the first row of a group (the grid has four columns: id, day, from, to).
                     ' If the list is not ordered by day, a day shows up again.
                     If tempDia = horario.PDia Then
-                        dgvHorariosOdontologos.Rows.Add(horario.PIdHorario, "", horario.PHoraDesde, horario.PHoraHasta, horario.PDia)
+                        dgvHorariosOdontologos.Rows.Add(horario.PIdHorario, "", horario.PHoraDesde, horario.PHoraHasta)
                     Else
-                        dgvHorariosOdontologos.Rows.Add(horario.PIdHorario, horario.PDia, horario.PHoraDesde, horario.PHoraHasta, horario.PDia)
+                        dgvHorariosOdontologos.Rows.Add(horario.PIdHorario, horario.PDia, horario.PHoraDesde, horario.PHoraHasta)
                     End If
                     tempDia = horario.PDia
                 Next

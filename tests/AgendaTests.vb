@@ -1,0 +1,177 @@
+Imports System.Globalization
+Imports System.Threading
+Imports Dominio
+Imports Servicios
+Imports [Interface]
+Imports DevExpress.XtraScheduler
+Imports DevExpress.Utils.Menu
+
+''' <summary>
+''' La agenda (C4) como la abre la ventana principal, detrás de la licencia: un gestor entra por
+''' IULogin.login, el menú Agenda abre IUAgenda y se usa como lo hace un usuario (botones, clics en el
+''' calendario y su menú contextual); el resultado se lee por la Fachada.
+''' </summary>
+Public Class AgendaTests
+    Implements IDisposable
+
+    Private Const CLAVE As String = "clave1"
+
+    Private ReadOnly cultura As CultureInfo
+    Private ReadOnly od As Odontologo
+    Private ReadOnly pac As Paciente
+    Private ReadOnly iu As IUAgenda
+
+    Public Sub New()
+        Entorno.Preparar()
+        ' Los días de los horarios se guardan en castellano: la agenda corre en la cultura de la clínica.
+        cultura = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-UY")
+        od = NuevoOdontologo()
+        For Each dia As String In {Horario.LUNES, Horario.MARTES, Horario.MIERCOLES, Horario.JUEVES, Horario.VIERNES, Horario.SABADO, Horario.DOMINGO}
+            Fachada.instancia.GuardarHorario(New Horario(dia, "08:00", "20:00", od))
+        Next
+        pac = NuevoPaciente(od)
+        iu = AbrirAgenda()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Abiertos()
+            If Not f.InvokeRequired Then f.Close()
+        Next
+        BorrarOdontologo(od)
+        Thread.CurrentThread.CurrentCulture = cultura
+    End Sub
+
+    Private Shared Sub Foto(ByVal nombre As String)
+        If Environment.GetEnvironmentVariable("AGENDA_FOTOS") Is Nothing Then Return
+        Application.DoEvents()
+        Process.Start("import", "-window root /tmp/agenda_" & nombre & ".png").WaitForExit()
+    End Sub
+
+    Private Shared Function AbrirAgenda() As IUAgenda
+        Dim clinica As New Clinica
+        clinica.PIdClinica = 1
+        Dim u As New Usuario(Unico("g"), CLAVE, clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
+        Fachada.instancia.GuardarUsuario(u)
+        Dim login As New IULogin
+        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
+        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
+        login.login()
+        Dim m As MDIPrinicipal = Abiertos().OfType(Of MDIPrinicipal).Last
+        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("CitasToolStripMenuItem", True)(0).PerformClick()
+        Return m.MdiChildren.OfType(Of IUAgenda).Single
+    End Function
+
+    ''' <summary>
+    ''' Los formularios abiertos (otro hilo de la ventana principal puede abrir uno a la vez).
+    ''' </summary>
+    Private Shared Function Abiertos() As List(Of Form)
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).ToList
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
+    End Function
+
+    Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
+        Return CType(iu.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    Private ReadOnly Property Calendario As SchedulerControl
+        Get
+            Return Ctl(Of SchedulerControl)("SCControlCalendario")
+        End Get
+    End Property
+
+    Private Shared Sub Raton(ByVal c As System.Windows.Forms.Control, ByVal metodo As String, ByVal boton As MouseButtons, ByVal p As Point)
+        GetType(System.Windows.Forms.Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(boton, 1, p.X, p.Y, 0)})
+    End Sub
+
+    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons, ByVal p As Point)
+        Raton(c, "OnMouseDown", boton, p)
+        Raton(c, "OnMouseUp", boton, p)
+    End Sub
+
+    ''' <summary>
+    ''' Busca con clics el punto del calendario donde está la cita y lo devuelve (la deja elegida).
+    ''' </summary>
+    Private Function PuntoDeLaCita(ByVal idCita As Integer) As Point
+        Dim sc As SchedulerControl = Calendario
+        sc.Refresh()
+        For y As Integer = 50 To sc.ClientSize.Height - 1 Step 5
+            For x As Integer = 60 To sc.ClientSize.Width - 30 Step 20
+                Clic(sc, MouseButtons.Left, New Point(x, y))
+                If sc.SelectedAppointments.Count = 1 AndAlso CInt(sc.SelectedAppointments(0).CustomFields("IdCita")) = idCita Then Return New Point(x, y)
+            Next
+        Next
+        Throw New Exception("La cita " & idCita & " no se ve en el calendario.")
+    End Function
+
+    ''' <summary>
+    ''' Clic derecho sobre la cita: devuelve el menú que arma IUAgenda para ella.
+    ''' </summary>
+    Private Function MenuDeLaCita(ByVal idCita As Integer) As DXPopupMenu
+        Dim p As Point = PuntoDeLaCita(idCita)
+        Dim menu As DXPopupMenu = Nothing
+        Dim tomar As PreparePopupMenuEventHandler = Sub(s, e) menu = e.Menu
+        AddHandler Calendario.PreparePopupMenu, tomar
+        Clic(Calendario, MouseButtons.Right, p)
+        RemoveHandler Calendario.PreparePopupMenu, tomar
+        Return menu
+    End Function
+
+    Private Shared Function Elemento(ByVal items As DXMenuItemCollection, ByVal texto As String) As DXMenuItem
+        Return items.First(Function(i) i.Caption.Trim = texto)
+    End Function
+
+    Private Sub ElegirOdontologo()
+        Dim cbo As ComboBox = Ctl(Of ComboBox)("cboOdontologos")
+        cbo.SelectedItem = cbo.Items.Cast(Of Odontologo).First(Function(x) x.PIdOdontologo = od.PIdOdontologo)
+    End Sub
+
+    Private Function Citas() As List(Of Cita)
+        Return Fachada.instancia.CargarCitasXOdontologo(od).Cast(Of Cita).ToList
+    End Function
+
+    <Fact>
+    Public Sub AgendaDeUnOdontologo()
+        Dim hoy As Date = Date.Today
+        Dim primera As New CitaPaciente(hoy, "09:00", "09:30", hoy, "08:00", pac, od, "Control", 1)
+        Fachada.instancia.GuardarCita(primera)
+        Dim otra As New CitaPaciente(hoy.AddDays(1), "10:00", "10:45", hoy, "08:00", pac, od, "", 2)
+        Fachada.instancia.GuardarCita(otra)
+
+        ElegirOdontologo()
+        Foto("1_cargada")
+        Dim almacen As SchedulerStorage = Calendario.Storage
+        Assert.Equal(2, almacen.Appointments.Count)
+
+        ' Nueva cita con la búsqueda de horarios libres.
+        Dim modales As List(Of String) = PacienteTests.ConModales(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
+            Sub(f)
+                If TypeOf f Is IUABMCita Then
+                    Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+                    CType(c("btnMaximizarMinimizar"), Button).PerformClick()
+                    CType(c("dtpFecha"), DateTimePicker).Value = hoy
+                    c("txtAPartirDe").Text = "09:00"
+                    CType(c("cboIntervalos"), ComboBox).Text = "30"
+                    CType(c("btnBuscarHorarios"), Button).PerformClick()
+                    Foto("2_busqueda")
+                    Dim g As DataGridView = CType(c("dgvHora"), DataGridView)
+                    g.CurrentCell = g.Rows(0).Cells(0)
+                    Dim cbo As ComboBox = CType(c("cboPacientes"), ComboBox)
+                    cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
+                    Foto("3_cita")
+                    CType(c("btnGuardar"), Button).PerformClick()
+                Else
+                    Foto("x_" & f.GetType.Name)
+                    f.Close()
+                End If
+            End Sub)
+        Assert.Equal({"IUABMCita"}, modales.ToArray)
+        Dim nueva As Cita = Citas().Single(Function(c) c.PIdCita <> primera.PIdCita AndAlso c.PIdCita <> otra.PIdCita)
+        Assert.Equal("09:30", nueva.PHoraDesde)
+        Assert.Equal(3, almacen.Appointments.Count)
+    End Sub
+End Class
