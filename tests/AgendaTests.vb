@@ -134,6 +134,35 @@ Public Class AgendaTests
         Return Fachada.instancia.CargarCitasXOdontologo(od).Cast(Of Cita).ToList
     End Function
 
+    ''' <summary>
+    ''' Corre accion respondiendo sus ventanas modales: cada diálogo de la agenda con su respuesta; un
+    ''' mensaje (que la prueba no espera) se guarda y cierra también el diálogo que lo abrió.
+    ''' </summary>
+    Private Function Respondiendo(ByVal accion As Action, ByVal respuesta As Action(Of Form)) As List(Of String)
+        Dim mensajes As New List(Of String)
+        Dim vistos As List(Of String) = PacienteTests.ConModales(accion,
+            Sub(f)
+                Foto(vistos_n.ToString & "_" & f.GetType.Name)
+                vistos_n += 1
+                Dim texto As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If texto Is Nothing OrElse CStr(texto.GetValue(f)).StartsWith("¿") Then
+                    respuesta(f)
+                Else
+                    mensajes.Add(CStr(texto.GetValue(f)))
+                    For Each m As Form In Abiertos().Where(Function(x) x.Modal).Reverse
+                        m.Close()
+                    Next
+                End If
+            End Sub)
+        Assert.Empty(mensajes)
+        Return vistos
+    End Function
+    Private Shared vistos_n As Integer = 10
+
+    Private Shared Function Hallar(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
     <Fact>
     Public Sub AgendaDeUnOdontologo()
         Dim hoy As Date = Date.Today
@@ -148,30 +177,82 @@ Public Class AgendaTests
         Assert.Equal(2, almacen.Appointments.Count)
 
         ' Nueva cita con la búsqueda de horarios libres.
-        Dim modales As List(Of String) = PacienteTests.ConModales(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
+        Dim modales As List(Of String) = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
             Sub(f)
-                If TypeOf f Is IUABMCita Then
-                    Dim c = Function(n As String) f.Controls.Find(n, True)(0)
-                    CType(c("btnMaximizarMinimizar"), Button).PerformClick()
-                    CType(c("dtpFecha"), DateTimePicker).Value = hoy
-                    c("txtAPartirDe").Text = "09:00"
-                    CType(c("cboIntervalos"), ComboBox).Text = "30"
-                    CType(c("btnBuscarHorarios"), Button).PerformClick()
-                    Foto("2_busqueda")
-                    Dim g As DataGridView = CType(c("dgvHora"), DataGridView)
-                    g.CurrentCell = g.Rows(0).Cells(0)
-                    Dim cbo As ComboBox = CType(c("cboPacientes"), ComboBox)
-                    cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
-                    Foto("3_cita")
-                    CType(c("btnGuardar"), Button).PerformClick()
-                Else
-                    Foto("x_" & f.GetType.Name)
-                    f.Close()
-                End If
+                Hallar(Of Button)(f, "btnMaximizarMinimizar").PerformClick()
+                Hallar(Of DateTimePicker)(f, "dtpFecha").Value = hoy
+                Hallar(Of MaskedTextBox)(f, "txtAPartirDe").Text = "09:00"
+                Hallar(Of ComboBox)(f, "cboIntervalos").Text = "30"
+                Hallar(Of Button)(f, "btnBuscarHorarios").PerformClick()
+                Dim g As DataGridView = Hallar(Of DataGridView)(f, "dgvHora")
+                g.CurrentCell = g.Rows(0).Cells(0)
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+                Dim cbo As ComboBox = Hallar(Of ComboBox)(f, "cboPacientes")
+                cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
+                Foto("3_cita")
+                Hallar(Of Button)(f, "btnGuardar").PerformClick()
             End Sub)
         Assert.Equal({"IUABMCita"}, modales.ToArray)
         Dim nueva As Cita = Citas().Single(Function(c) c.PIdCita <> primera.PIdCita AndAlso c.PIdCita <> otra.PIdCita)
         Assert.Equal("09:30", nueva.PHoraDesde)
+        Assert.Equal("10:00", nueva.PHoraHasta)
         Assert.Equal(3, almacen.Appointments.Count)
+
+        ' Nuevo evento.
+        modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevoEvento")),
+            Sub(f)
+                Hallar(Of MaskedTextBox)(f, "txtHoraDesde").Text = "12:00"
+                Hallar(Of MaskedTextBox)(f, "txtHoraHasta").Text = "13:00"
+                Hallar(Of TextBox)(f, "txtObservaciones").Text = "Congreso"
+                Foto("4_evento")
+                Hallar(Of Button)(f, "btnGuardar").PerformClick()
+            End Sub)
+        Assert.Equal({"IUABMEvento"}, modales.ToArray)
+        Dim evento As Cita = Citas().Single(Function(c) c.PObservaciones = "Congreso")
+        Assert.IsNotType(Of CitaPaciente)(evento)
+        Assert.Equal(4, almacen.Appointments.Count)
+        Foto("5_con_evento")
+
+        ' Menú de la cita: modificar.
+        Dim menu As DXPopupMenu = MenuDeLaCita(primera.PIdCita)
+        Foto("6_menu")
+        Assert.Equal({"Modificar", "Eliminar", "Asistencia"}, menu.Items.Skip(menu.Items.Count - 3).Select(Function(i) i.Caption.Trim).ToArray)
+        modales = Respondiendo(Sub() Elemento(menu.Items, "Modificar").GenerateClickEvent(),
+            Sub(f)
+                Hallar(Of MaskedTextBox)(f, "txtHoraSeleccionada").Text = "11:00"
+                Hallar(Of Button)(f, "btnGuardar").PerformClick()
+            End Sub)
+        Assert.Equal({"IUABMCita"}, modales.ToArray)
+        Assert.Equal("11:00", Fachada.instancia.CargarCitaXId(primera.PIdCita).PHoraDesde)
+
+        ' Asistencia.
+        menu = MenuDeLaCita(primera.PIdCita)
+        Dim asistencia As DXSubMenuItem = CType(Elemento(menu.Items, "Asistencia"), DXSubMenuItem)
+        Assert.Empty(Respondiendo(Sub() Elemento(asistencia.Items, "Faltó").GenerateClickEvent(), Sub(f) f.Close()))
+        Assert.Equal(Cita.FALTO, Fachada.instancia.CargarCitaXId(primera.PIdCita).Pasistencia)
+        Foto("7_falto")
+
+        ' El menú de un evento no tiene asistencia.
+        menu = MenuDeLaCita(evento.PIdCita)
+        Assert.DoesNotContain(menu.Items, Function(i) i.Caption.Trim = "Asistencia")
+
+        ' Semana: la cita de mañana se elimina desde su menú.
+        PacienteTests.Clic(Ctl(Of Button)("btnSemana"))
+        Assert.Equal(SchedulerViewType.WorkWeek, Calendario.ActiveViewType)
+        Foto("8_semana")
+        menu = MenuDeLaCita(otra.PIdCita)
+        modales = Respondiendo(Sub() Elemento(menu.Items, "Eliminar").GenerateClickEvent(), Sub(f) f.DialogResult = DialogResult.Yes)
+        Assert.Equal(1, modales.Count)
+        Assert.Null(Fachada.instancia.CargarCitaXId(otra.PIdCita))
+
+        PacienteTests.Clic(Ctl(Of Button)("btnMes"))
+        Assert.Equal(SchedulerViewType.Month, Calendario.ActiveViewType)
+        Foto("9_mes")
+        PacienteTests.Clic(Ctl(Of Button)("btnDay"))
+        Assert.Equal(SchedulerViewType.Day, Calendario.ActiveViewType)
+
+        ' Vista previa de impresión.
+        modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("Btnimprimir")), Sub(f) f.Close())
+        Assert.Equal(1, modales.Count)
     End Sub
 End Class
