@@ -16,16 +16,12 @@ Public Class AgendaTests
 
     Private Const CLAVE As String = "clave1"
 
-    Private ReadOnly cultura As CultureInfo
     Private ReadOnly od As Odontologo
     Private ReadOnly pac As Paciente
     Private ReadOnly iu As IUAgenda
 
     Public Sub New()
         Entorno.Preparar()
-        ' Los días de los horarios se guardan en castellano: la agenda corre en la cultura de la clínica.
-        cultura = Thread.CurrentThread.CurrentCulture
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-UY")
         od = NuevoOdontologo()
         For Each dia As String In {Horario.LUNES, Horario.MARTES, Horario.MIERCOLES, Horario.JUEVES, Horario.VIERNES, Horario.SABADO, Horario.DOMINGO}
             Fachada.instancia.GuardarHorario(New Horario(dia, "08:00", "20:00", od))
@@ -39,13 +35,6 @@ Public Class AgendaTests
             If Not f.InvokeRequired Then f.Close()
         Next
         BorrarOdontologo(od)
-        Thread.CurrentThread.CurrentCulture = cultura
-    End Sub
-
-    Private Shared Sub Foto(ByVal nombre As String)
-        If Environment.GetEnvironmentVariable("AGENDA_FOTOS") Is Nothing Then Return
-        Application.DoEvents()
-        Process.Start("import", "-window root /tmp/agenda_" & nombre & ".png").WaitForExit()
     End Sub
 
     Private Shared Function AbrirAgenda() As IUAgenda
@@ -116,7 +105,7 @@ Public Class AgendaTests
         Dim menu As DXPopupMenu = Nothing
         Dim tomar As PreparePopupMenuEventHandler = Sub(s, e) menu = e.Menu
         AddHandler Calendario.PreparePopupMenu, tomar
-        Clic(Calendario, MouseButtons.Right, p)
+        Assert.Empty(Respondiendo(Sub() Clic(Calendario, MouseButtons.Right, p), Sub(f) f.Close()))
         RemoveHandler Calendario.PreparePopupMenu, tomar
         Return menu
     End Function
@@ -142,8 +131,6 @@ Public Class AgendaTests
         Dim mensajes As New List(Of String)
         Dim vistos As List(Of String) = PacienteTests.ConModales(accion,
             Sub(f)
-                Foto(vistos_n.ToString & "_" & f.GetType.Name)
-                vistos_n += 1
                 Dim texto As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 If texto Is Nothing OrElse CStr(texto.GetValue(f)).StartsWith("¿") Then
                     respuesta(f)
@@ -157,102 +144,103 @@ Public Class AgendaTests
         Assert.Empty(mensajes)
         Return vistos
     End Function
-    Private Shared vistos_n As Integer = 10
 
     Private Shared Function Hallar(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
         Return CType(f.Controls.Find(nombre, True)(0), T)
     End Function
 
     <Fact>
-    Public Sub AgendaDeUnOdontologo()
-        Dim hoy As Date = Date.Today
-        Dim primera As New CitaPaciente(hoy, "09:00", "09:30", hoy, "08:00", pac, od, "Control", 1)
-        Fachada.instancia.GuardarCita(primera)
-        Dim otra As New CitaPaciente(hoy.AddDays(1), "10:00", "10:45", hoy, "08:00", pac, od, "", 2)
-        Fachada.instancia.GuardarCita(otra)
+    Public Sub SemanaDeUnOdontologoConCitasEventoMenuAsistenciaVistasEImpresion()
+        ' Los días de los horarios se guardan en castellano: la agenda corre en la cultura de la clínica.
+        Dim cultura As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("es-UY")
+        Try
+            Dim hoy As Date = Date.Today
+            Dim primera As New CitaPaciente(hoy, "09:00", "09:30", hoy, "08:00", pac, od, "Control", 1)
+            Fachada.instancia.GuardarCita(primera)
+            ' Otro día de la misma semana (que empieza el lunes).
+            Dim otra As New CitaPaciente(If(hoy.DayOfWeek = DayOfWeek.Sunday, hoy.AddDays(-1), hoy.AddDays(1)), "10:00", "10:45", hoy, "08:00", pac, od, "", 2)
+            Fachada.instancia.GuardarCita(otra)
 
-        ElegirOdontologo()
-        Foto("1_cargada")
-        Dim almacen As SchedulerStorage = Calendario.Storage
-        Assert.Equal(2, almacen.Appointments.Count)
+            Assert.Empty(Respondiendo(AddressOf ElegirOdontologo, Sub(f) f.Close()))
+            Assert.Equal(7, Ctl(Of DataGridView)("dgvHorariosOdontologos").Rows.Count)
+            Dim almacen As SchedulerStorage = Calendario.Storage
+            Assert.Equal(2, almacen.Appointments.Count)
 
-        ' Nueva cita con la búsqueda de horarios libres.
-        Dim modales As List(Of String) = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
-            Sub(f)
-                Hallar(Of Button)(f, "btnMaximizarMinimizar").PerformClick()
-                Hallar(Of DateTimePicker)(f, "dtpFecha").Value = hoy
-                Hallar(Of MaskedTextBox)(f, "txtAPartirDe").Text = "09:00"
-                Hallar(Of ComboBox)(f, "cboIntervalos").Text = "30"
-                Hallar(Of Button)(f, "btnBuscarHorarios").PerformClick()
-                Dim g As DataGridView = Hallar(Of DataGridView)(f, "dgvHora")
-                g.CurrentCell = g.Rows(0).Cells(0)
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
-                Dim cbo As ComboBox = Hallar(Of ComboBox)(f, "cboPacientes")
-                cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
-                Foto("3_cita")
-                Hallar(Of Button)(f, "btnGuardar").PerformClick()
-            End Sub)
-        Assert.Equal({"IUABMCita"}, modales.ToArray)
-        Dim nueva As Cita = Citas().Single(Function(c) c.PIdCita <> primera.PIdCita AndAlso c.PIdCita <> otra.PIdCita)
-        Assert.Equal("09:30", nueva.PHoraDesde)
-        Assert.Equal("10:00", nueva.PHoraHasta)
-        Assert.Equal(3, almacen.Appointments.Count)
+            ' Nueva cita con la búsqueda de horarios libres.
+            Dim modales As List(Of String) = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
+                Sub(f)
+                    Hallar(Of Button)(f, "btnMaximizarMinimizar").PerformClick()
+                    Hallar(Of DateTimePicker)(f, "dtpFecha").Value = hoy
+                    Hallar(Of MaskedTextBox)(f, "txtAPartirDe").Text = "09:00"
+                    Hallar(Of ComboBox)(f, "cboIntervalos").Text = "30"
+                    Hallar(Of Button)(f, "btnBuscarHorarios").PerformClick()
+                    Dim g As DataGridView = Hallar(Of DataGridView)(f, "dgvHora")
+                    g.CurrentCell = g.Rows(0).Cells(0)
+                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+                    Dim cbo As ComboBox = Hallar(Of ComboBox)(f, "cboPacientes")
+                    cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
+                    Hallar(Of Button)(f, "btnGuardar").PerformClick()
+                End Sub)
+            Assert.Equal({"IUABMCita"}, modales.ToArray)
+            Dim nueva As Cita = Citas().Single(Function(c) c.PIdCita <> primera.PIdCita AndAlso c.PIdCita <> otra.PIdCita)
+            Assert.Equal("09:30", nueva.PHoraDesde)
+            Assert.Equal("10:00", nueva.PHoraHasta)
+            Assert.Equal(3, almacen.Appointments.Count)
 
-        ' Nuevo evento.
-        modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevoEvento")),
-            Sub(f)
-                Hallar(Of MaskedTextBox)(f, "txtHoraDesde").Text = "12:00"
-                Hallar(Of MaskedTextBox)(f, "txtHoraHasta").Text = "13:00"
-                Hallar(Of TextBox)(f, "txtObservaciones").Text = "Congreso"
-                Foto("4_evento")
-                Hallar(Of Button)(f, "btnGuardar").PerformClick()
-            End Sub)
-        Assert.Equal({"IUABMEvento"}, modales.ToArray)
-        Dim evento As Cita = Citas().Single(Function(c) c.PObservaciones = "Congreso")
-        Assert.IsNotType(Of CitaPaciente)(evento)
-        Assert.Equal(4, almacen.Appointments.Count)
-        Foto("5_con_evento")
+            ' Nuevo evento.
+            modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevoEvento")),
+                Sub(f)
+                    Hallar(Of MaskedTextBox)(f, "txtHoraDesde").Text = "12:00"
+                    Hallar(Of MaskedTextBox)(f, "txtHoraHasta").Text = "13:00"
+                    Hallar(Of TextBox)(f, "txtObservaciones").Text = "Congreso"
+                    Hallar(Of Button)(f, "btnGuardar").PerformClick()
+                End Sub)
+            Assert.Equal({"IUABMEvento"}, modales.ToArray)
+            Dim evento As Cita = Citas().Single(Function(c) c.PObservaciones = "Congreso")
+            Assert.IsNotType(Of CitaPaciente)(evento)
+            Assert.Equal(4, almacen.Appointments.Count)
 
-        ' Menú de la cita: modificar.
-        Dim menu As DXPopupMenu = MenuDeLaCita(primera.PIdCita)
-        Foto("6_menu")
-        Assert.Equal({"Modificar", "Eliminar", "Asistencia"}, menu.Items.Skip(menu.Items.Count - 3).Select(Function(i) i.Caption.Trim).ToArray)
-        modales = Respondiendo(Sub() Elemento(menu.Items, "Modificar").GenerateClickEvent(),
-            Sub(f)
-                Hallar(Of MaskedTextBox)(f, "txtHoraSeleccionada").Text = "11:00"
-                Hallar(Of Button)(f, "btnGuardar").PerformClick()
-            End Sub)
-        Assert.Equal({"IUABMCita"}, modales.ToArray)
-        Assert.Equal("11:00", Fachada.instancia.CargarCitaXId(primera.PIdCita).PHoraDesde)
+            ' Menú de la cita: modificar.
+            Dim menu As DXPopupMenu = MenuDeLaCita(primera.PIdCita)
+            Assert.Equal({"Modificar", "Eliminar", "Asistencia"}, menu.Items.Skip(menu.Items.Count - 3).Select(Function(i) i.Caption.Trim).ToArray)
+            modales = Respondiendo(Sub() Elemento(menu.Items, "Modificar").GenerateClickEvent(),
+                Sub(f)
+                    Hallar(Of MaskedTextBox)(f, "txtHoraSeleccionada").Text = "11:00"
+                    Hallar(Of Button)(f, "btnGuardar").PerformClick()
+                End Sub)
+            Assert.Equal({"IUABMCita"}, modales.ToArray)
+            Assert.Equal("11:00", Fachada.instancia.CargarCitaXId(primera.PIdCita).PHoraDesde)
 
-        ' Asistencia.
-        menu = MenuDeLaCita(primera.PIdCita)
-        Dim asistencia As DXSubMenuItem = CType(Elemento(menu.Items, "Asistencia"), DXSubMenuItem)
-        Assert.Empty(Respondiendo(Sub() Elemento(asistencia.Items, "Faltó").GenerateClickEvent(), Sub(f) f.Close()))
-        Assert.Equal(Cita.FALTO, Fachada.instancia.CargarCitaXId(primera.PIdCita).Pasistencia)
-        Foto("7_falto")
+            ' Asistencia.
+            menu = MenuDeLaCita(primera.PIdCita)
+            Dim asistencia As DXSubMenuItem = CType(Elemento(menu.Items, "Asistencia"), DXSubMenuItem)
+            Assert.Empty(Respondiendo(Sub() Elemento(asistencia.Items, "Faltó").GenerateClickEvent(), Sub(f) f.Close()))
+            Assert.Equal(Cita.FALTO, Fachada.instancia.CargarCitaXId(primera.PIdCita).Pasistencia)
 
-        ' El menú de un evento no tiene asistencia.
-        menu = MenuDeLaCita(evento.PIdCita)
-        Assert.DoesNotContain(menu.Items, Function(i) i.Caption.Trim = "Asistencia")
+            ' El menú de un evento no tiene asistencia.
+            menu = MenuDeLaCita(evento.PIdCita)
+            Assert.DoesNotContain(menu.Items, Function(i) i.Caption.Trim = "Asistencia")
 
-        ' Semana: la cita de mañana se elimina desde su menú.
-        PacienteTests.Clic(Ctl(Of Button)("btnSemana"))
-        Assert.Equal(SchedulerViewType.WorkWeek, Calendario.ActiveViewType)
-        Foto("8_semana")
-        menu = MenuDeLaCita(otra.PIdCita)
-        modales = Respondiendo(Sub() Elemento(menu.Items, "Eliminar").GenerateClickEvent(), Sub(f) f.DialogResult = DialogResult.Yes)
-        Assert.Equal(1, modales.Count)
-        Assert.Null(Fachada.instancia.CargarCitaXId(otra.PIdCita))
+            ' Semana: la otra cita se elimina desde su menú.
+            PacienteTests.Clic(Ctl(Of Button)("btnSemana"))
+            Assert.Equal(SchedulerViewType.WorkWeek, Calendario.ActiveViewType)
+            menu = MenuDeLaCita(otra.PIdCita)
+            modales = Respondiendo(Sub() Elemento(menu.Items, "Eliminar").GenerateClickEvent(), Sub(f) f.DialogResult = DialogResult.Yes)
+            Assert.Equal(1, modales.Count)
+            Assert.Null(Fachada.instancia.CargarCitaXId(otra.PIdCita))
 
-        PacienteTests.Clic(Ctl(Of Button)("btnMes"))
-        Assert.Equal(SchedulerViewType.Month, Calendario.ActiveViewType)
-        Foto("9_mes")
-        PacienteTests.Clic(Ctl(Of Button)("btnDay"))
-        Assert.Equal(SchedulerViewType.Day, Calendario.ActiveViewType)
+            PacienteTests.Clic(Ctl(Of Button)("btnMes"))
+            Assert.Equal(SchedulerViewType.Month, Calendario.ActiveViewType)
+            PacienteTests.Clic(Ctl(Of Button)("btnDay"))
+            Assert.Equal(SchedulerViewType.Day, Calendario.ActiveViewType)
 
-        ' Vista previa de impresión.
-        modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("Btnimprimir")), Sub(f) f.Close())
-        Assert.Equal(1, modales.Count)
+            ' Vista previa de impresión.
+            modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("Btnimprimir")), Sub(f) f.Close())
+            Assert.Equal(1, modales.Count)
+        Finally
+            Thread.CurrentThread.CurrentCulture = cultura
+        End Try
     End Sub
+
 End Class
