@@ -93,7 +93,7 @@ Public Class PacienteTests
     ''' <summary>
     ''' Raises the control's Click event, so the handler its Handles clause joins runs.
     ''' </summary>
-    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
+    Friend Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
         GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
