@@ -160,13 +160,9 @@ Partial Public Class IUConfig
         txtOdontologoUsuario.Text = ""
         txtOdontologoPassword.Text = ""
         cboOdontologoClinicas.SelectedItem = UnUsuario.PUnaClinica
-        cboOdontologos.Items.Clear()
-        cboOdontologos.Items.AddRange(listaOdontologos.ToArray)
-        cboOdontologos.Text = ""
+        LlenarCombo(cboOdontologos, listaOdontologos)
         ' The working-hours section picks from the same dentists.
-        cboHorariosOdontolgos.Items.Clear()
-        cboHorariosOdontolgos.Items.AddRange(listaOdontologos.ToArray)
-        cboHorariosOdontolgos.Text = ""
+        LlenarCombo(cboHorariosOdontolgos, listaOdontologos)
     End Sub
 
     Private Sub limpiarUsuarios()
@@ -175,9 +171,7 @@ Partial Public Class IUConfig
         txtUsuarioPassword.Text = ""
         cboUsuarioTipoUsuario.SelectedIndex = -1
         cboUsuarioClinicas.SelectedItem = UnUsuario.PUnaClinica
-        cboUsuarios.Items.Clear()
-        cboUsuarios.Items.AddRange(listaUsuarios.ToArray)
-        cboUsuarios.Text = ""
+        LlenarCombo(cboUsuarios, listaUsuarios)
     End Sub
 
     Private Sub limpiarHorarios()
@@ -198,26 +192,20 @@ Partial Public Class IUConfig
         txtContactoLaboratorio.Text = ""
         txtMailLaboratorio.Text = ""
         txtObservacionesLaboratorio.Text = ""
-        cboLaboratorios.Items.Clear()
-        cboLaboratorios.Items.AddRange(ListaLaboratorios.ToArray)
-        cboLaboratorios.Text = ""
+        LlenarCombo(cboLaboratorios, ListaLaboratorios)
     End Sub
 
     Private Sub limpiarConvenios()
         ConvenioSeleccionado = Nothing
         txtConvenioNombre.Text = ""
         txtConvenioContacto.Text = ""
-        cboConvenios.Items.Clear()
-        cboConvenios.Items.AddRange(listaConvenios.ToArray)
-        cboConvenios.Text = ""
+        LlenarCombo(cboConvenios, listaConvenios)
     End Sub
 
     Private Sub limpiarEspecialidades()
         EspecialidadSeleccionado = Nothing
         txtEspecialidadNombre.Text = ""
-        cboEspecialidades.Items.Clear()
-        cboEspecialidades.Items.AddRange(listaEspecialidades.ToArray)
-        cboEspecialidades.Text = ""
+        LlenarCombo(cboEspecialidades, listaEspecialidades)
     End Sub
 
     ''' <summary>
@@ -408,9 +396,7 @@ Partial Public Class IUConfig
 
     Private Sub dgvHorariosOdontologos_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvHorariosOdontologos.SelectionChanged
         If dgvHorariosOdontologos.SelectedRows.Count > 0 Then
-            cboHorariosDia.SelectedItem = dgvHorariosOdontologos.SelectedRows(0).Cells("DiaOculto").Value
-            txtHorarioDesde.Text = dgvHorariosOdontologos.SelectedRows(0).Cells("Column7").Value
-            txtHorarioHasta.Text = dgvHorariosOdontologos.SelectedRows(0).Cells("Column8").Value
+            MostrarHorarioDeLaGrilla(dgvHorariosOdontologos, cboHorariosDia, txtHorarioDesde, txtHorarioHasta)
         Else
             limpiarHorarios()
         End If
@@ -540,9 +526,7 @@ Partial Public Class IUConfig
     Private Sub btnConvenioAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvenioAgregar.Click
         Try
             MyBase.Cursor = Cursors.WaitCursor
-            Dim unConvenio As New Convenio
-            unConvenio.PNombre = txtConvenioNombre.Text
-            unConvenio.PContacto = txtConvenioContacto.Text
+            Dim unConvenio As Convenio = ConvenioDelFormulario(txtConvenioNombre, txtConvenioContacto)
             Fachada.instancia.GuardarConvenio(unConvenio)
             listaConvenios.Add(unConvenio)
             limpiarConvenios()
@@ -558,10 +542,8 @@ Partial Public Class IUConfig
         Try
             If Not ConvenioSeleccionado Is Nothing Then
                 MyBase.Cursor = Cursors.WaitCursor
-                Dim unConvenio As New Convenio
+                Dim unConvenio As Convenio = ConvenioDelFormulario(txtConvenioNombre, txtConvenioContacto)
                 unConvenio.PIdConvenio = ConvenioSeleccionado.PIdConvenio
-                unConvenio.PNombre = txtConvenioNombre.Text
-                unConvenio.PContacto = txtConvenioContacto.Text
                 Fachada.instancia.ModificarConvenio(unConvenio)
                 listaConvenios(listaConvenios.IndexOf(ConvenioSeleccionado)) = unConvenio
                 limpiarConvenios()

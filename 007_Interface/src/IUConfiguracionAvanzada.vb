@@ -29,9 +29,7 @@ Partial Public Class IUConfiguracion
         txtContactoLaboratorio.Text = ""
         txtMailLaboratorio.Text = ""
         txtObservacionesLaboratorio.Text = ""
-        cboLaboratorios.Items.Clear()
-        cboLaboratorios.Items.AddRange(ListaLaboratorios.ToArray)
-        cboLaboratorios.Text = ""
+        LlenarCombo(cboLaboratorios, ListaLaboratorios)
     End Sub
 
     Private Sub limpiarOdontologos()
@@ -42,12 +40,8 @@ Partial Public Class IUConfiguracion
         txtOdontologoUsuario.Text = ""
         txtOdontologoPassword.Text = ""
         cboOdontologoClinicas.SelectedIndex = -1
-        cboOdontologos.Items.Clear()
-        cboOdontologos.Items.AddRange(listaOdontologos.ToArray)
-        cboOdontologos.Text = ""
-        cboHorariosOdontolgos.Items.Clear()
-        cboHorariosOdontolgos.Items.AddRange(listaOdontologos.ToArray)
-        cboHorariosOdontolgos.Text = ""
+        LlenarCombo(cboOdontologos, listaOdontologos)
+        LlenarCombo(cboHorariosOdontolgos, listaOdontologos)
     End Sub
 
     Private Sub limpiarUsuarios()
@@ -56,9 +50,7 @@ Partial Public Class IUConfiguracion
         txtUsuarioPassword.Text = ""
         cboUsuarioTipoUsuario.SelectedIndex = -1
         cboUsuarioClinicas.SelectedIndex = -1
-        cboUsuarios.Items.Clear()
-        cboUsuarios.Items.AddRange(listaUsuarios.ToArray)
-        cboUsuarios.Text = ""
+        LlenarCombo(cboUsuarios, listaUsuarios)
     End Sub
 
     Private Sub limpiarHorarios()
@@ -74,9 +66,7 @@ Partial Public Class IUConfiguracion
         ConvenioSeleccionado = Nothing
         txtConvenioNombre.Text = ""
         txtConvenioContacto.Text = ""
-        cboConvenios.Items.Clear()
-        cboConvenios.Items.AddRange(listaConvenios.ToArray)
-        cboConvenios.Text = ""
+        LlenarCombo(cboConvenios, listaConvenios)
     End Sub
 
     '::: Odontólogos :::'
@@ -239,9 +229,7 @@ Partial Public Class IUConfiguracion
 
     Private Sub dgvHorariosOdontologos_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvHorariosOdontologos.SelectionChanged
         If dgvHorariosOdontologos.SelectedRows.Count > 0 Then
-            cboHorariosDia.SelectedItem = dgvHorariosOdontologos.SelectedRows(0).Cells("DiaOculto").Value
-            txtHorarioDesde.Text = dgvHorariosOdontologos.SelectedRows(0).Cells("Column7").Value
-            txtHorarioHasta.Text = dgvHorariosOdontologos.SelectedRows(0).Cells("Column8").Value
+            MostrarHorarioDeLaGrilla(dgvHorariosOdontologos, cboHorariosDia, txtHorarioDesde, txtHorarioHasta)
         Else
             limpiarHorarios()
         End If
@@ -307,9 +295,7 @@ Partial Public Class IUConfiguracion
     Private Sub btnConvenioAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvenioAgregar.Click
         Try
             MyBase.Cursor = Cursors.WaitCursor
-            Dim unConvenio As New Convenio
-            unConvenio.PNombre = txtConvenioNombre.Text
-            unConvenio.PContacto = txtConvenioContacto.Text
+            Dim unConvenio As Convenio = ConvenioDelFormulario(txtConvenioNombre, txtConvenioContacto)
             Servicios.Fachada.instancia.GuardarConvenio(unConvenio)
             listaConvenios.Add(unConvenio)
             limpiarConvenios()
@@ -325,10 +311,8 @@ Partial Public Class IUConfiguracion
         Try
             If Not ConvenioSeleccionado Is Nothing Then
                 MyBase.Cursor = Cursors.WaitCursor
-                Dim unConvenio As New Convenio
+                Dim unConvenio As Convenio = ConvenioDelFormulario(txtConvenioNombre, txtConvenioContacto)
                 unConvenio.PIdConvenio = ConvenioSeleccionado.PIdConvenio
-                unConvenio.PNombre = txtConvenioNombre.Text
-                unConvenio.PContacto = txtConvenioContacto.Text
                 Servicios.Fachada.instancia.ModificarConvenio(unConvenio)
                 listaConvenios(listaConvenios.IndexOf(ConvenioSeleccionado)) = unConvenio
                 limpiarConvenios()
