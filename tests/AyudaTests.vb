@@ -29,15 +29,8 @@ Public Class AyudaTests
         Next
         Environment.CurrentDirectory = carpeta
 
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        u = New Usuario("a" & Guid.NewGuid.ToString("N").Substring(0, 12), "clave1", clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
-        Fachada.instancia.GuardarUsuario(u)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = "clave1"
-        login.login()
-        m = Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        u = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
+        m = Entrar(u.PNombreUsuario, "clave1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -49,10 +42,8 @@ Public Class AyudaTests
 
     <Fact>
     Public Sub ManualEHistorialSeEntreganAlSistema()
-        Dim ayuda As ToolStripMenuItem = CType(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items("AyudaToolStripMenuItem"), ToolStripMenuItem)
-
-        ayuda.DropDownItems("ManualDeUsuarioToolStripMenuItem1").PerformClick()
-        ayuda.DropDownItems("HistorialDeActualizacionesToolStripMenuItem").PerformClick()
+        Opcion(m, "ManualDeUsuarioToolStripMenuItem1").PerformClick()
+        Opcion(m, "HistorialDeActualizacionesToolStripMenuItem").PerformClick()
 
         ' The stand-ins run apart from the program; their lines are waited for.
         Dim abiertos As String = IO.Path.Combine(carpeta, "abiertos")

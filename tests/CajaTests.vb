@@ -22,7 +22,7 @@ Public Class CajaTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each m As MDIPrinicipal In Application.OpenForms.OfType(Of MDIPrinicipal).ToList
+        For Each m As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal)
             m.Close()
         Next
         BorrarOdontologo(od)

@@ -29,9 +29,9 @@ Public Class ConfiguracionTests
     End Sub
 
     Private Sub Responder(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms
+        For Each f As Form In Mias()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
-                mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                mensajes.Add(TextoDelMensaje(f))
                 f.DialogResult = DialogResult.Yes
                 Exit For
             End If
@@ -82,10 +82,6 @@ Public Class ConfiguracionTests
     Private Shared Sub Clic(ByVal iu As Form, ByVal boton As String)
         GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of System.Windows.Forms.Control)(iu, boton), New Object() {EventArgs.Empty})
     End Sub
-
-    Private Shared Function Unico(ByVal prefijo As String) As String
-        Return prefijo & Now.Ticks Mod 100000000
-    End Function
 
     Private Function UltimoMensaje() As String
         Return mensajes(mensajes.Count - 1)
@@ -207,13 +203,11 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub Horarios_agrega_modifica_y_elimina_en_la_grilla_del_odontologo()
         ' A dentist of this test's own.
-        Dim usuario As String = Unico("ho")
-        Dim od As New Odontologo("Horario" & usuario, "Apellido", "", New ArrayList, New Usuario(usuario, "clave", New Clinica With {.PIdClinica = 1}, Fachada.instancia.CargarTipoUsuarioXNombre(TipoUsuario.ODONTOLOGO)))
-        Fachada.instancia.GuardarOdontologo(od)
+        Dim od As Odontologo = NuevoOdontologo()
         Try
             Dim iu As IUConfig = AbrirComoAdministrador()
             Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "dgvHorariosOdontologos")
-            Elegir(iu, "cboHorariosOdontolgos", "Horario" & usuario)
+            Elegir(iu, "cboHorariosOdontolgos", od.PNombre)
             Assert.Equal(0, dgv.Rows.Count)
 
             Elegir(iu, "cboHorariosDia", Horario.MARTES)
@@ -235,7 +229,7 @@ Public Class ConfiguracionTests
             Assert.Empty(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo))
             Assert.Equal(0, dgv.Rows.Count)
         Finally
-            Fachada.instancia.EliminarOdontologo(od)
+            BorrarOdontologo(od)
         End Try
     End Sub
 

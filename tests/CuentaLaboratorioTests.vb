@@ -20,7 +20,7 @@ Public Class CuentaLaboratorioTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each m As MDIPrinicipal In Application.OpenForms.OfType(Of MDIPrinicipal).ToList
+        For Each m As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal)
             m.Close()
         Next
         BorrarLaboratorio(lab)
@@ -53,7 +53,7 @@ Public Class CuentaLaboratorioTests
                     CType(f.Controls.Find("BtnGuardar", True)(0), Button).PerformClick()
                 Else
                     f.Close()
-                    For Each d As Form In Application.OpenForms.OfType(Of IUAgregarMovimientoLaboratorio).ToList
+                    For Each d As Form In Mias().OfType(Of IUAgregarMovimientoLaboratorio)
                         d.Close()
                     Next
                 End If

@@ -26,17 +26,11 @@ Public Class ExcelTests
         Directory.CreateDirectory(carpeta)
         od = NuevoOdontologo()
         admin = NuevoUsuario(TipoUsuario.ADMINISTRADOR, CLAVE)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = admin.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
-        login.login()
-        Dim m As MDIPrinicipal = Application.OpenForms.OfType(Of MDIPrinicipal).Last
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("ExcelToolStripMenuItem1", True)(0).PerformClick()
-        iu = m.MdiChildren.OfType(Of IUExprotarExcel).Single
+        iu = AbrirDesdeElMenu(Of IUExprotarExcel)(Entrar(admin.PNombreUsuario, CLAVE), "ExcelToolStripMenuItem1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As Form In Mias()
             f.Close()
         Next
         BorrarOdontologo(od)
@@ -62,26 +56,17 @@ Public Class ExcelTests
     ''' </summary>
     Private Function Pulsar(ByVal boton As String, ByVal archivo As String) As List(Of String)
         Dim mensajes As New List(Of String)
-        Dim vistos As New List(Of Form)
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
-                                           vistos.Add(f)
-                                           Dim texto As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           If texto IsNot Nothing Then
-                                               mensajes.Add(CStr(texto.GetValue(f)))
-                                               f.BeginInvoke(Sub() f.DialogResult = DialogResult.Yes)
-                                           Else
-                                               f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(carpeta, archivo)
-                                               f.BeginInvoke(Sub() CType(f.AcceptButton, Button).PerformClick())
-                                           End If
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        Ctl(Of Button)(boton).PerformClick()
-        reloj.Stop()
+        ConModales(Sub() Ctl(Of Button)(boton).PerformClick(),
+                   Sub(f)
+                       Dim texto As String = TextoDelMensaje(f)
+                       If texto IsNot Nothing Then
+                           mensajes.Add(texto)
+                           f.DialogResult = DialogResult.Yes
+                       Else
+                           f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(carpeta, archivo)
+                           CType(f.AcceptButton, Button).PerformClick()
+                       End If
+                   End Sub)
         Return mensajes
     End Function
 

@@ -17,7 +17,7 @@ Public Class FondoTests
     ''' Closes the windows this test opened (the main window closes its children and the tray icon).
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) Not x.InvokeRequired).ToList
+        For Each f As Form In Mias()
             f.Close()
         Next
     End Sub
@@ -42,7 +42,7 @@ Public Class FondoTests
             Fachada.instancia.GuardarRecordatorio(unRecordatorio)
 
             Dim m As New MDIPrinicipal(NuevoUsuario(TipoUsuario.GESTOR, "clave1"), Nothing)
-            Dim antes As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList
+            Dim antes As List(Of Form) = Mias()
             m.Show()
             m.ProcesoCuotas.Join()
             m.ProcesoErroresSMS.Join()
@@ -57,17 +57,17 @@ Public Class FondoTests
 
             ' Under Mono the balloon is a form; it must belong to the window's thread, which draws it
             ' and takes its click.
-            Dim globo As Form = Application.OpenForms.Cast(Of Form).Except(antes).Single(Function(f) f.GetType.Name = "BalloonWindow" AndAlso Not f.InvokeRequired)
+            Dim globo As Form = Mias().Except(antes).Single(Function(f) f.GetType.Name = "BalloonWindow")
             Assert.True(globo.Visible)
             Assert.Matches("^Han ocurrido \d+ errores al enviar recordatorios SMS", globo.Text)
             globo.GetType.GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(globo, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
 
-            Dim informe As Form = Assert.Single(m.MdiChildren, Function(f) TypeOf f Is IUInformes AndAlso f.Visible)
-            Dim visor As Object = informe.Controls.Find("CrystalReportViewer", True)(0)
-            Dim datos As DataSet = visor.ReportSource.DataSourceDataSet
-            Dim fila As DataRow = datos.Tables("RECORDATORIOS").Rows.Cast(Of DataRow).Single(Function(r) CInt(r("IdRecordatorio")) = unRecordatorio.PIdRecordatorio)
-            Assert.Equal("Número inválido", fila("MensajeError"))
-            Assert.Equal(unPaciente.PNombre, fila("NombrePaciente"))
+            ' The SMS report: today's reminders with their appointment and error.
+            Dim informe As IUInformes = CType(Assert.Single(m.MdiChildren, Function(f) TypeOf f Is IUInformes AndAlso f.Visible), IUInformes)
+            Assert.IsType(Of EntidadesDeNegocio.CRMensajeDeTexto)(Reporte(informe))
+            Dim fila As DataRow = DatosDelInforme(informe).Tables("RECORDATORIOS").Rows.Cast(Of DataRow).Single(Function(r) CInt(r("IdRecordatorio")) = unRecordatorio.PIdRecordatorio)
+            Assert.Equal({unPaciente.PNombre, unPaciente.PApellido, unPaciente.PCelular, "Número inválido", unOdontologo.PApellido, "10:00"},
+                         {fila("NombrePaciente"), fila("ApellidoPaciente"), fila("Celular"), fila("MensajeError"), fila("ApellidoOdontologo"), fila("HoraCita")})
         Finally
             If unRecordatorio IsNot Nothing Then Intentar(Sub() unRecordatorio.Eliminar())
             If unaCuota IsNot Nothing Then Intentar(Sub() UpdateTests.Ejecutar("myodonto", "DELETE FROM CUOTAS_GENERADAS WHERE IdCuota=@c", ("@c", unaCuota.PIdCuota)))

@@ -10,21 +10,32 @@ Imports [Interface]
 Public Class FormulariosTests
     Implements IDisposable
 
+    ' The rows a test makes, removed at its end.
+    Private od As Odontologo
+    Private gestor As Usuario
+    Private lab As Laboratorio
+    Private contacto As Contacto
+    Private mail As String
+
     Public Sub New()
         Entorno.Preparar()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As Form In Mias()
             f.Close()
         Next
+        If od IsNot Nothing Then BorrarOdontologo(od)
+        If lab IsNot Nothing Then BorrarLaboratorio(lab)
+        If gestor IsNot Nothing Then Intentar(Sub() Fachada.instancia.EliminarUsuario(gestor))
+        If contacto IsNot Nothing Then Intentar(Sub() Fachada.instancia.EliminarContacto(contacto))
+        If mail IsNot Nothing Then
+            UpdateTests.Ejecutar("gestion", "DELETE FROM invoice WHERE client_id IN (SELECT id FROM client WHERE email=@m)", ("@m", mail))
+            UpdateTests.Ejecutar("gestion", "DELETE FROM client WHERE email=@m", ("@m", mail))
+        End If
     End Sub
 
 #Region "Ayudas"
-
-    Private Shared Function Unico(ByVal prefijo As String) As String
-        Return prefijo & Guid.NewGuid.ToString("N").Substring(0, 10)
-    End Function
 
     ''' <summary>
     ''' Raises a button's Click handler (Private in the form) as a click would.
@@ -49,7 +60,7 @@ Public Class FormulariosTests
         Dim espera As Integer = 0
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   For Each f As Form In Mias()
                                        If Not f.Modal OrElse Not f.Visible Then Continue For
                                        If TypeOf f Is T Then
                                            If Not vistos.Contains(f) Then
@@ -64,41 +75,19 @@ Public Class FormulariosTests
                                                End If
                                            End If
                                        Else
-                                           cerrados.Add("mensaje: " & f.Text)
+                                           cerrados.Add("mensaje: " & If(TextoDelMensaje(f), f.Text))
                                            f.Close()
                                        End If
                                    Next
                                End Sub
         reloj.Start()
-        accion()
-        reloj.Stop()
+        Try
+            accion()
+        Finally
+            reloj.Dispose()
+        End Try
         If vistos.Count = 0 Then cerrados.Add("no se abrió " & GetType(T).Name)
         Return cerrados
-    End Function
-
-    Private Shared Function NuevoOdontologo() As Odontologo
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        Dim u As New Usuario(Unico("f"), "clave1", clinica, New TipoUsuario(1, TipoUsuario.ODONTOLOGO))
-        Dim od As New Odontologo("Prueba", "Formularios", "prueba@example.com", New ArrayList, u)
-        Fachada.instancia.GuardarOdontologo(od)
-        Return od
-    End Function
-
-    Private Shared Function NuevoGestor() As Usuario
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        Dim u As New Usuario(Unico("g"), "clave1", clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
-        Fachada.instancia.GuardarUsuario(u)
-        Return u
-    End Function
-
-    Private Shared Function NuevoPaciente(ByVal od As Odontologo) As Paciente
-        Dim convenio As New Convenio
-        convenio.PIdConvenio = 1
-        Dim p As New Paciente(Unico("P"), "Formularios", "", "099000000", "Calle 1", "24000000", "p@example.com", New Date(1990, 1, 1), "", "", "", "", "", "", "", "", convenio, False, "", "", od, "", "", "", "", "")
-        Fachada.instancia.GuardarPaciente(p)
-        Return p
     End Function
 
 #End Region
@@ -109,7 +98,7 @@ Public Class FormulariosTests
     ''' </summary>
     <Fact>
     Public Sub ControlesDarCitaGuardaLaCitaYCorreElControl()
-        Dim od As Odontologo = NuevoOdontologo()
+        od = NuevoOdontologo()
         Dim fecha As Date = Date.Today.AddDays(3)
         ' The dentist works the day of the check-up (the day's name as the program writes it).
         Fachada.instancia.GuardarHorario(New Horario(fecha.ToString("dddd"), "08:00", "20:00", od))
@@ -146,19 +135,13 @@ Public Class FormulariosTests
     ''' </summary>
     <Fact>
     Public Sub TrabajoSeAgregaYSeModifica()
-        Dim od As Odontologo = NuevoOdontologo()
+        od = NuevoOdontologo()
         Dim p As Paciente = NuevoPaciente(od)
-        Dim lab As New Laboratorio
-        lab.PNombre = Unico("Lab")
-        lab.PTelefono = "24003333"
-        lab.PContacto = ""
-        lab.PDireccion = ""
-        lab.PMail = ""
-        lab.PObservaciones = ""
-        Fachada.instancia.GuardarLaboratorio(lab)
-        Dim descripcion As String = Unico("Corona ")
+        lab = NuevoLaboratorio()
+        Dim descripcion As String = Unico("Corona")
+        gestor = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
 
-        Dim iu As New IUTrabajosLaboratorio(NuevoGestor(), Nothing)
+        Dim iu As New IUTrabajosLaboratorio(gestor, Nothing)
         iu.CargarDatos()
         iu.Show()
         Dim cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnAgregar_Click"),
@@ -202,7 +185,7 @@ Public Class FormulariosTests
     ''' </summary>
     <Fact>
     Public Sub ContactoSeAgregaYSeModifica()
-        Dim nombre As String = Unico("Contacto ")
+        Dim nombre As String = Unico("Contacto")
         Dim iu As New IUDirectorio
         iu.CargarContactos()
         iu.CargarListaContactos()
@@ -218,6 +201,7 @@ Public Class FormulariosTests
                                                     End Sub)
         Assert.Empty(cerrados)
         Dim nuevo As Contacto = Fachada.instancia.CargarContactos.Cast(Of Contacto).Single(Function(c) c.PNombre = nombre)
+        contacto = nuevo
         Assert.Equal("Proveedores", nuevo.PCategoria)
         Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = nombre)
 
@@ -243,14 +227,15 @@ Public Class FormulariosTests
     ''' </summary>
     <Fact>
     Public Sub FotosAgregadasSeGuardanParaElPaciente()
-        Dim od As Odontologo = NuevoOdontologo()
+        od = NuevoOdontologo()
         Dim p As Paciente = NuevoPaciente(od)
-        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath, Unico("img") & ".bmp")
+        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath, Unico("img").Replace(" ", "") & ".bmp")
         Using bm As New Bitmap(40, 30)
             bm.Save(archivo, Imaging.ImageFormat.Bmp)
         End Using
 
-        Dim iu As New IUGestionPaciente(NuevoGestor(), Nothing)
+        gestor = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
+        Dim iu As New IUGestionPaciente(gestor, Nothing)
         iu.pPacienteSeleccionado = p
         Dim cerrados = ConDialogo(Of IUAgregarImagenes)(Sub() Pulsar(iu, "SimpleButton2_Click"),
                                                         Sub(d)
@@ -276,9 +261,10 @@ Public Class FormulariosTests
     <InlineData("btnContinuar_Click", True)>
     <InlineData("btnSalir_Click", False)>
     Public Sub FacturasImpagasSeListanYSeSigueOSeSale(ByVal boton As String, ByVal sigue As Boolean)
-        Dim cliG As New ClienteGestion(0, "Prueba", "Facturas", "clave1", Unico("f") & "@example.com", "Clinica", "Uruguay")
+        mail = Instalacion.MailNuevo()
+        Dim cliG As New ClienteGestion(0, "Prueba", "Facturas", "clave1", mail, "Clinica", "Uruguay")
         FuncionesGestion.AgregarClienteGestion(cliG)
-        Dim f As New Factura(cliG.pId, "A", Unico(""), "", False, "USD", "Vendedor", "v@example.com", "Prueba", "Facturas", "Uruguay", cliG.pMail, Date.Today.AddDays(10), Date.Today, Date.Today)
+        Dim f As New Factura(cliG.pId, "A", Unico("F"), "", False, "USD", "Vendedor", "v@example.com", "Prueba", "Facturas", "Uruguay", cliG.pMail, Date.Today.AddDays(10), Date.Today, Date.Today)
         FuncionesGestion.agregarFactura(f)
 
         Dim login As New IULogin

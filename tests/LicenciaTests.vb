@@ -52,7 +52,7 @@ Public Class LicenciaTests
         Dim espera As Integer = 0
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   For Each f As Form In Mias()
                                        If Not f.Modal OrElse Not f.Visible OrElse Not pasos.ContainsKey(f.GetType.Name) Then Continue For
                                        If Not vistos.Contains(f) Then
                                            vistos.Add(f)

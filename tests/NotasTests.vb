@@ -14,15 +14,8 @@ Public Class NotasTests
 
     Public Sub New()
         Entorno.Preparar()
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        u = New Usuario("n" & Guid.NewGuid.ToString("N").Substring(0, 12), "clave1", clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
-        Fachada.instancia.GuardarUsuario(u)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = "clave1"
-        login.login()
-        m = Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        u = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
+        m = Entrar(u.PNombreUsuario, "clave1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -34,7 +27,7 @@ Public Class NotasTests
     End Sub
 
     Private Sub AbrirNotas()
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items("NotasToolStripMenuItem").PerformClick()
+        Opcion(m, "NotasToolStripMenuItem").PerformClick()
     End Sub
 
     Private Function Notas() As List(Of IUNota)

@@ -12,79 +12,37 @@ Public Class PacienteTests
 
     Private Const CLAVE As String = "clave1"
 
-    Private od As Odontologo
-    Private p1 As Paciente
-    Private p2 As Paciente
-    Private iu As IUGestionPaciente
+    Private ReadOnly od As Odontologo
+    Private ReadOnly p1 As Paciente
+    Private ReadOnly p2 As Paciente
+    Private ReadOnly gestor As Usuario
+    Private ReadOnly iu As IUGestionPaciente
 
+    ''' <summary>
+    ''' A dentist with two patients; a manager (GESTOR) logs in and opens the Pacientes menu.
+    ''' </summary>
     Public Sub New()
         Entorno.Preparar()
         od = NuevoOdontologo()
-        p1 = NuevoPaciente("Ana")
-        p2 = NuevoPaciente("Beto")
-        iu = AbrirFichaDePacientes()
+        p1 = NuevoPaciente(od)
+        p2 = NuevoPaciente(od)
+        gestor = NuevoUsuario(TipoUsuario.GESTOR, CLAVE)
+        iu = AbrirDesdeElMenu(Of IUGestionPaciente)(Entrar(gestor.PNombreUsuario, CLAVE), "PacientesToolStripMenuItem")
     End Sub
 
+    ''' <summary>
+    ''' Closes the main window, then removes the dentist with its patients (those the test made
+    ''' too) and the manager.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As MDIPrinicipal In Mias().OfType(Of MDIPrinicipal)
             f.Close()
         Next
+        BorrarOdontologo(od)
+        Intentar(Sub() Fachada.instancia.EliminarUsuario(gestor))
     End Sub
 
-    ''' <summary>
-    ''' The open forms made on this test's thread (other test classes may run at the same time).
-    ''' The main window's background threads may open a form meanwhile: then it reads the list
-    ''' again.
-    ''' </summary>
-    Private Shared Function Mias() As List(Of Form)
-        Do
-            Try
-                Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
-            Catch ex As InvalidOperationException
-            End Try
-        Loop
-    End Function
-
 #Region "Ayudas"
-
-    Private Shared Function Unico(ByVal prefijo As String) As String
-        Return prefijo & Guid.NewGuid.ToString("N").Substring(0, 10)
-    End Function
-
-    Private Shared Function NuevoOdontologo() As Odontologo
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        Dim u As New Usuario(Unico("o"), CLAVE, clinica, New TipoUsuario(1, TipoUsuario.ODONTOLOGO))
-        Dim o As New Odontologo("Prueba", Unico("Ficha"), "prueba@example.com", New ArrayList, u)
-        Fachada.instancia.GuardarOdontologo(o)
-        Return o
-    End Function
-
-    Private Function NuevoPaciente(ByVal nombre As String) As Paciente
-        Dim convenio As New Convenio
-        convenio.PIdConvenio = 1
-        Dim p As New Paciente(nombre, Unico("Ficha"), "", "099000000", "Calle 1", "24000000", "p@example.com", New Date(1990, 1, 1), "", "", "", "", "", "", "", "", convenio, False, "", "", od, "", "", "", "", "")
-        p.PFoto = "Sin foto"
-        Fachada.instancia.GuardarPaciente(p)
-        Return p
-    End Function
-
-    ''' <summary>
-    ''' A manager (GESTOR) logs in and opens the Pacientes menu; returns the patient file.
-    ''' </summary>
-    Private Shared Function AbrirFichaDePacientes() As IUGestionPaciente
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        Dim u As New Usuario(Unico("g"), CLAVE, clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
-        Fachada.instancia.GuardarUsuario(u)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
-        login.login()
-        Dim m As MDIPrinicipal = Mias().OfType(Of MDIPrinicipal).Last
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("PacientesToolStripMenuItem", True)(0).PerformClick()
-        Return m.MdiChildren.OfType(Of IUGestionPaciente).Single
-    End Function
 
     Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
         Return CType(iu.Controls.Find(nombre, True)(0), T)
@@ -136,16 +94,16 @@ Public Class PacienteTests
         Dim mensajes As Integer = Respondiendo(DialogResult.OK,
             Sub()
                 ElegirPaciente(p1)
-                Assert.Equal(p1.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+                Assert.Equal(p1.PNombre, Ctl(Of TextBox)("txtNombre").Text)
                 ElegirPaciente(p2)
-                Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+                Assert.Equal(p2.PNombre, Ctl(Of TextBox)("txtNombre").Text)
                 For Each nombre As String In {"TPCuenta", "TPHC", "TPFotos", "TPCita", "TPDatos"}
                     Pestana(nombre)
                 Next
             End Sub)
 
         Assert.Equal(0, mensajes)
-        Assert.Equal(p2.PApellido, Ctl(Of TextBox)("txtApellido").Text)
+        Assert.Equal(p2.PNombre, Ctl(Of TextBox)("txtNombre").Text)
         ' A manager's account tab takes the patient's dentist.
         Assert.Equal(od.PIdOdontologo, CType(Ctl(Of ComboBox)("cboOdontologos1").SelectedItem, Odontologo).PIdOdontologo)
     End Sub

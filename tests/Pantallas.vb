@@ -8,22 +8,50 @@ Public Module Pantallas
 
     ''' <summary>
     ''' Logs in through IULogin.login; the login form is never shown, so its start-up checks (the
-    ''' licence gate) do not run. Returns the main window it opens.
+    ''' licence gate) do not run. Returns the main window it opens (Nothing if none).
     ''' </summary>
     Public Function Entrar(ByVal usuario As String, ByVal clave As String) As MDIPrinicipal
+        Ingresar(usuario, clave)
+        Return Mias().OfType(Of MDIPrinicipal).LastOrDefault
+    End Function
+
+    ''' <summary>
+    ''' The login form after IULogin.login with that user and password (its label tells of a refusal).
+    ''' </summary>
+    Public Function Ingresar(ByVal usuario As String, ByVal clave As String) As IULogin
         Dim login As New IULogin
         login.Controls.Find("txtUsuarioNombre", True)(0).Text = usuario
         login.Controls.Find("txtUsuarioPassword", True)(0).Text = clave
         login.login()
-        Return Application.OpenForms.OfType(Of MDIPrinicipal).Last
+        Return login
+    End Function
+
+    ''' <summary>
+    ''' The open forms made on this test's thread (the main window's background threads open forms
+    ''' of their own). Such a thread may open a form while the list is read: then it is read again.
+    ''' </summary>
+    Public Function Mias() As List(Of Form)
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).Where(Function(f) Not f.InvokeRequired).ToList
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
     End Function
 
     ''' <summary>
     ''' Clicks the main window's menu item; returns the child form of type T it shows.
     ''' </summary>
     Public Function AbrirDesdeElMenu(Of T As Form)(ByVal m As MDIPrinicipal, ByVal item As String) As T
-        Opcion(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items, item).PerformClick()
+        Opcion(m, item).PerformClick()
         Return m.MdiChildren.OfType(Of T).Single(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>
+    ''' The main window's menu item of that name.
+    ''' </summary>
+    Public Function Opcion(ByVal m As MDIPrinicipal, ByVal nombre As String) As ToolStripItem
+        Return Opcion(CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items, nombre)
     End Function
 
     ''' <summary>
@@ -43,13 +71,14 @@ Public Module Pantallas
 
     ''' <summary>
     ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
-    ''' would answer it). Returns the names of the modal forms seen, in order.
+    ''' would answer it). Returns the names of the modal forms seen, in order. The timer ends with
+    ''' accion, also when it fails, so it never answers another test's forms.
     ''' </summary>
     Public Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
         Dim vistos As New List(Of Form)
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   For Each f As Form In Mias()
                                        If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
                                            vistos.Add(f)
                                            f.BeginInvoke(Sub() responder(f))
@@ -57,8 +86,11 @@ Public Module Pantallas
                                    Next
                                End Sub
         reloj.Start()
-        accion()
-        reloj.Stop()
+        Try
+            accion()
+        Finally
+            reloj.Dispose()
+        End Try
         Return vistos.Select(Function(f) f.GetType.Name).ToList
     End Function
 
@@ -70,11 +102,26 @@ Public Module Pantallas
     End Function
 
     ''' <summary>
-    ''' The data the report viewer of an IUInformes shows (the Crystal stand-in's ReportDocument).
+    ''' The text of a message box (Mono's keeps it in a private field); Nothing for another form.
+    ''' </summary>
+    Public Function TextoDelMensaje(ByVal f As Form) As String
+        Dim campo As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(campo Is Nothing, Nothing, CStr(campo.GetValue(f)))
+    End Function
+
+    ''' <summary>
+    ''' The report an IUInformes shows (the Crystal stand-in's ReportDocument).
+    ''' </summary>
+    Public Function Reporte(ByVal informe As IUInformes) As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim visor As CrystalDecisions.Windows.Forms.CrystalReportViewer = CType(informe.Controls.Find("CrystalReportViewer", True)(0), CrystalDecisions.Windows.Forms.CrystalReportViewer)
+        Return CType(visor.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+    End Function
+
+    ''' <summary>
+    ''' The data the report viewer of an IUInformes shows.
     ''' </summary>
     Public Function DatosDelInforme(ByVal informe As IUInformes) As DataSet
-        Dim visor As CrystalDecisions.Windows.Forms.CrystalReportViewer = CType(informe.Controls.Find("CrystalReportViewer", True)(0), CrystalDecisions.Windows.Forms.CrystalReportViewer)
-        Return CType(visor.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).DataSourceDataSet
+        Return Reporte(informe).DataSourceDataSet
     End Function
 
 End Module

@@ -159,10 +159,9 @@ Public Class Avisos
     End Sub
 
     Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each f As Form In Mias()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                Dim campos = f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Textos.Add(CStr(campos.First(Function(c) c.Name = "msgbox_text").GetValue(f)))
+                Textos.Add(TextoDelMensaje(f))
                 f.DialogResult = respuesta
             End If
         Next
