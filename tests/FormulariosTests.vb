@@ -49,44 +49,26 @@ Public Class FormulariosTests
     End Function
 
     ''' <summary>
-    ''' Runs accion. The first modal T it opens is handed to enDialogo, which fills it and presses
-    ''' its button; any other modal form (a MsgBox on an error) is closed and its caption kept, and
-    ''' a T still open two seconds after enDialogo is closed too, so a failing test never hangs.
-    ''' Returns what was closed that way: empty when the dialog did its job.
+    ''' Runs accion (through ConModales). Each modal T it opens is handed to enDialogo, which fills it
+    ''' and presses its button; any other modal form (a MsgBox on an error) is closed and its text
+    ''' kept, as is a T ConModales had to close. Returns what was closed that way: empty when the
+    ''' dialog did its job.
     ''' </summary>
     Private Shared Function ConDialogo(Of T As Form)(ByVal accion As Action, ByVal enDialogo As Action(Of T)) As List(Of String)
         Dim cerrados As New List(Of String)
-        Dim vistos As New List(Of Form)
-        Dim espera As Integer = 0
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Mias()
-                                       If Not f.Modal OrElse Not f.Visible Then Continue For
-                                       If TypeOf f Is T Then
-                                           If Not vistos.Contains(f) Then
-                                               vistos.Add(f)
-                                               Dim d As T = CType(f, T)
-                                               f.BeginInvoke(Sub() enDialogo(d))
-                                           Else
-                                               espera += 1
-                                               If espera > 10 Then
-                                                   cerrados.Add(f.Text & " quedó abierto")
-                                                   f.Close()
-                                               End If
-                                           End If
-                                       Else
-                                           cerrados.Add("mensaje: " & If(TextoDelMensaje(f), f.Text))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Dispose()
-        End Try
-        If vistos.Count = 0 Then cerrados.Add("no se abrió " & GetType(T).Name)
+        Dim abierto As Boolean = False
+        Dim vistos As List(Of String) = ConModales(accion,
+                                                   Sub(f)
+                                                       If TypeOf f Is T Then
+                                                           abierto = True
+                                                           enDialogo(CType(f, T))
+                                                       Else
+                                                           cerrados.Add("mensaje: " & If(TextoDelMensaje(f), f.Text))
+                                                           f.Close()
+                                                       End If
+                                                   End Sub)
+        cerrados.AddRange(vistos.Where(Function(n) n.EndsWith(" quedó abierto")))
+        If Not abierto Then cerrados.Add("no se abrió " & GetType(T).Name)
         Return cerrados
     End Function
 

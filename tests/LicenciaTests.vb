@@ -43,33 +43,14 @@ Public Class LicenciaTests
     End Sub
 
     ''' <summary>
-    ''' Runs accion; each modal dialog it opens whose type has a step gets that step once, from a timer on
-    ''' this thread as a user's click; one still open three seconds after its step is closed, so a failing
-    ''' test never hangs. Message boxes are left to Avisos. Returns the dialogs met, in order.
+    ''' Runs accion through ConModales; each modal dialog it opens whose type has a step gets that step,
+    ''' as a user's click. Message boxes are left to Avisos. Returns the other modal forms met, in order.
     ''' </summary>
     Private Function Respondiendo(ByVal accion As Action, ByVal pasos As Dictionary(Of String, Action(Of Form))) As List(Of String)
-        Dim vistos As New List(Of Form)
-        Dim espera As Integer = 0
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Mias()
-                                       If Not f.Modal OrElse Not f.Visible OrElse Not pasos.ContainsKey(f.GetType.Name) Then Continue For
-                                       If Not vistos.Contains(f) Then
-                                           vistos.Add(f)
-                                           f.BeginInvoke(Sub() pasos(f.GetType.Name)(f))
-                                       Else
-                                           espera += 1
-                                           If espera > 15 Then f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        Try
-            accion()
-        Finally
-            reloj.Dispose()
-        End Try
-        Return vistos.Select(Function(f) f.GetType.Name).ToList
+        Return ConModales(accion,
+                          Sub(f)
+                              If pasos.ContainsKey(f.GetType.Name) Then pasos(f.GetType.Name)(f)
+                          End Sub).Where(Function(n) n <> "MessageBoxForm").ToList
     End Function
 
     ''' <summary>

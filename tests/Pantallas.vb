@@ -70,18 +70,31 @@ Public Module Pantallas
     End Function
 
     ''' <summary>
-    ''' Runs accion; each modal form it opens is handed to responder (from a timer, as a user
-    ''' would answer it). Returns the names of the modal forms seen, in order. The timer ends with
-    ''' accion, also when it fails, so it never answers another test's forms.
+    ''' Runs accion; each modal form it opens is handed to responder once (from a timer, as a user
+    ''' would answer it). One still open three seconds after that is closed, so a failing test never
+    ''' hangs. Returns the names of the modal forms seen, in order, those closed that way marked
+    ''' " quedó abierto". The timer ends with accion, also when it fails, so it never answers
+    ''' another test's forms.
     ''' </summary>
     Public Function ConModales(ByVal accion As Action, ByVal responder As Action(Of Form)) As List(Of String)
         Dim vistos As New List(Of Form)
+        Dim esperas As New List(Of Integer)
+        Dim abiertos As New List(Of Form)
         Dim reloj As New Timer With {.Interval = 200}
         AddHandler reloj.Tick, Sub()
                                    For Each f As Form In Mias()
-                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       Dim i As Integer = vistos.IndexOf(f)
+                                       If i < 0 Then
                                            vistos.Add(f)
+                                           esperas.Add(0)
                                            f.BeginInvoke(Sub() responder(f))
+                                       Else
+                                           esperas(i) += 1
+                                           If esperas(i) = 15 Then
+                                               abiertos.Add(f)
+                                               f.Close()
+                                           End If
                                        End If
                                    Next
                                End Sub
@@ -91,7 +104,7 @@ Public Module Pantallas
         Finally
             reloj.Dispose()
         End Try
-        Return vistos.Select(Function(f) f.GetType.Name).ToList
+        Return vistos.Select(Function(f) f.GetType.Name & If(abiertos.Contains(f), " quedó abierto", "")).ToList
     End Function
 
     ''' <summary>
