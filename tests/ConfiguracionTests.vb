@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Dominio
 Imports Servicios
 Imports [Interface]
@@ -80,7 +79,7 @@ Public Class ConfiguracionTests
     End Sub
 
     Private Shared Sub Clic(ByVal iu As Form, ByVal boton As String)
-        GetType(System.Windows.Forms.Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl(Of System.Windows.Forms.Control)(iu, boton), New Object() {EventArgs.Empty})
+        Pantallas.Clic(Ctl(Of System.Windows.Forms.Control)(iu, boton))
     End Sub
 
     Private Function UltimoMensaje() As String

@@ -104,7 +104,7 @@ Public Class ExcelTests
     ''' </summary>
     <Fact>
     Public Sub CadaExportacionEscribeLosDatosDeLaBase()
-        Dim unContacto As New Contacto
+        Dim unContacto As Contacto = Nothing
         Try
             Dim p As Paciente = NuevoPaciente(od)
             Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(p)
@@ -113,14 +113,7 @@ Public Class ExcelTests
             Fachada.instancia.GuardarCita(New CitaPaciente(manana, "09:30", "10:00", Date.Today, "08:00", p, od, "Control", 2))
             Dim unaCaja As Caja = NuevaCaja(od)
             Fachada.instancia.AgregarMovimientoACaja(unaCaja, New CajaMovimiento("Materiales", Date.Today, 30, CajaMovimiento.EGRESO, unaCaja, Pesos, General))
-            unContacto.PNombre = Unico("Contacto")
-            unContacto.PTelefono = "2400 1111"
-            unContacto.PCategoria = "Proveedor"
-            unContacto.PDireccion = "Calle 3"
-            unContacto.PFax = ""
-            unContacto.PMail = "contacto@prueba.uy"
-            unContacto.PPaginaWeb = "www.prueba.uy"
-            Fachada.instancia.GuardarContacto(unContacto)
+            unContacto = NuevoContacto()
 
             Dim h As ExcelWorksheet = Exportar("optExportarPacientes", "pacientes.xlsx")
             Dim r As Integer = Fila(h, "A", p.PNombre)
@@ -149,10 +142,10 @@ Public Class ExcelTests
 
             h = Exportar("optExportarDirectorio", "directorio.xlsx")
             r = Fila(h, "A", unContacto.PNombre)
-            Assert.Equal({"2400 1111", "Proveedor", "Calle 3", "contacto@prueba.uy", "www.prueba.uy"},
+            Assert.Equal({unContacto.PTelefono, unContacto.PCategoria, unContacto.PDireccion, unContacto.PMail, unContacto.PPaginaWeb},
                          {h.Cells("B" & r).Text, h.Cells("C" & r).Text, h.Cells("D" & r).Text, h.Cells("F" & r).Text, h.Cells("G" & r).Text})
         Finally
-            If unContacto.PIdContacto <> 0 Then Intentar(Sub() Fachada.instancia.EliminarContacto(unContacto))
+            If unContacto IsNot Nothing Then Intentar(Sub() Fachada.instancia.EliminarContacto(unContacto))
         End Try
     End Sub
 

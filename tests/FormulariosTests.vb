@@ -37,13 +37,6 @@ Public Class FormulariosTests
 
 #Region "Ayudas"
 
-    ''' <summary>
-    ''' Raises a button's Click handler (Private in the form) as a click would.
-    ''' </summary>
-    Private Shared Sub Pulsar(ByVal f As Form, ByVal manejador As String)
-        f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
     Private Shared Function Ctl(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
         Return CType(f.Controls.Find(nombre, True)(0), T)
     End Function

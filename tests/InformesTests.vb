@@ -51,8 +51,7 @@ Public Class InformesTests
         Dim iu As IUInformePacientes = AbrirDesdeElMenu(Of IUInformePacientes)(m, "InformeDePacientesToolStripMenuItem")
         iu.Controls.Find("txtFiltroNombre", True)(0).Text = p.PApellido
 
-        Dim imprimir As Reflection.MethodInfo = GetType(IUInformePacientes).GetMethod("Btnimprimir_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        imprimir.Invoke(iu, {iu, EventArgs.Empty})
+        Pulsar(iu, "Btnimprimir_Click")
 
         Dim fila As DataRow = Assert.Single(Informe(Of EntidadesDeNegocio.CRInformePacientes).Tables("Pacientes").Rows.Cast(Of DataRow))
         Assert.Equal({p.PIdPaciente.ToString, "Ana " & p.PApellido, p.PCi, "099123456", od.PNombre & " " & od.PApellido},

@@ -72,11 +72,11 @@ Public Class LicenciaTests
                                     New Dictionary(Of String, Action(Of Form)) From {
                                         {"IUAvisoLicenciaPrueba", Sub(d)
                                                                       aviso = d.Controls.Find("Label1", True)(0).Text
-                                                                      Instalacion.Invocar(d, "btnAceptar_Click")
+                                                                      Pulsar(d, "btnAceptar_Click")
                                                                   End Sub},
                                         {"IUAmpliarLicencia", Sub(d)
                                                                   DirectCast(d.Controls.Find("Rb2", True)(0), RadioButton).Checked = True
-                                                                  Instalacion.Invocar(d, "btnAceptar_Click")
+                                                                  Pulsar(d, "btnAceptar_Click")
                                                               End Sub}})
             Assert.Contains(mail, avisos.Textos.Last())
         End Using
@@ -107,7 +107,7 @@ Public Class LicenciaTests
 
         Dim abiertos = Respondiendo(Sub() sigue = login.LicenciaPruebaVencida(cliG, cliO),
                                     New Dictionary(Of String, Action(Of Form)) From {
-                                        {"IULicenciaVencida", Sub(d) Instalacion.Invocar(d, "btnSalir_Click")}})
+                                        {"IULicenciaVencida", Sub(d) Pulsar(d, "btnSalir_Click")}})
 
         Assert.Equal({"IULicenciaVencida"}, abiertos)
         Assert.False(sigue)

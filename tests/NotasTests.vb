@@ -34,13 +34,6 @@ Public Class NotasTests
         Return m.MdiChildren.OfType(Of IUNota).Where(Function(n) n.Visible).ToList
     End Function
 
-    ''' <summary>
-    ''' Raises a handler of the note (Private, as a click on its picture or label would).
-    ''' </summary>
-    Private Shared Sub Pulsar(ByVal n As IUNota, ByVal manejador As String)
-        n.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(n, {n, EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub NotaSeEscribeMueveGuardaReabreYBorra()
         AbrirNotas()

@@ -48,13 +48,6 @@ Public Class PacienteTests
         Return CType(iu.Controls.Find(nombre, True)(0), T)
     End Function
 
-    ''' <summary>
-    ''' Raises the control's Click event, so the handler its Handles clause joins runs.
-    ''' </summary>
-    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control)
-        GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub SoltarBoton(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons)
         GetType(System.Windows.Forms.Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(boton, 1, 5, 5, 0)})
     End Sub

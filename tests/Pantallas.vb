@@ -115,6 +115,20 @@ Public Module Pantallas
     End Function
 
     ''' <summary>
+    ''' Raises a form's event handler (Private in the form) as the click or event would.
+    ''' </summary>
+    Public Sub Pulsar(ByVal f As Form, ByVal manejador As String)
+        f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Raises the control's Click event, so the handler its Handles clause joins runs.
+    ''' </summary>
+    Public Sub Clic(ByVal c As System.Windows.Forms.Control)
+        GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box (Mono's keeps it in a private field); Nothing for another form.
     ''' </summary>
     Public Function TextoDelMensaje(ByVal f As Form) As String

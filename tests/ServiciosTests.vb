@@ -90,6 +90,22 @@ Public Module DatosDePrueba
     End Function
 
     ''' <summary>
+    ''' Un contacto del directorio, como lo da de alta IUABMContacto.
+    ''' </summary>
+    Public Function NuevoContacto() As Contacto
+        Dim unContacto As New Contacto
+        unContacto.PNombre = Unico("Contacto")
+        unContacto.PTelefono = "2400 1111"
+        unContacto.PCategoria = "Proveedor"
+        unContacto.PDireccion = "Calle 3"
+        unContacto.PFax = ""
+        unContacto.PMail = "contacto@prueba.uy"
+        unContacto.PPaginaWeb = "www.prueba.uy"
+        Fachada.instancia.GuardarContacto(unContacto)
+        Return unContacto
+    End Function
+
+    ''' <summary>
     ''' Limpieza: un fallo aquí no cambia el resultado de la prueba.
     ''' </summary>
     Public Sub Intentar(ByVal accion As Action)
@@ -312,15 +328,7 @@ Public Class ServiciosTests
     ''' </summary>
     <Fact>
     Public Sub ContactoSeGuardaModificaYElimina()
-        Dim unContacto As New Contacto
-        unContacto.PNombre = Unico("Contacto")
-        unContacto.PTelefono = "2400 1111"
-        unContacto.PCategoria = "Proveedor"
-        unContacto.PDireccion = "Calle 3"
-        unContacto.PFax = ""
-        unContacto.PMail = "contacto@prueba.uy"
-        unContacto.PPaginaWeb = "www.prueba.uy"
-        Fachada.instancia.GuardarContacto(unContacto)
+        Dim unContacto As Contacto = NuevoContacto()
         Dim buscado As New Contacto
         buscado.PIdContacto = unContacto.PIdContacto
         Try

@@ -68,13 +68,13 @@ Public Class SetupTests
 
         ' Answering No to the confirmation writes nothing
         Using New Avisos(DialogResult.No)
-            Instalacion.Invocar(f, "BtnSiguiente_Click")
+            Pulsar(f, "BtnSiguiente_Click")
         End Using
         Assert.Equal(0, Instalacion.Consultar("gestion", "SELECT * FROM invoice WHERE client_id=@c", "@c", cliG.pId).Rows.Count)
 
         DirectCast(f.Controls.Find("Rb3", True)(0), RadioButton).Checked = True
         Using avisos As New Avisos(DialogResult.Yes)
-            Instalacion.Invocar(f, "BtnSiguiente_Click")
+            Pulsar(f, "BtnSiguiente_Click")
             Assert.Contains(mail, avisos.Textos.Last())
         End Using
         Dim factura = Instalacion.Consultar("gestion", "SELECT * FROM invoice WHERE client_id=@c", "@c", cliG.pId)
@@ -103,7 +103,7 @@ Public Class SetupTests
             f.Controls.Find("txtNro", True)(0).Text = ""
             f.Controls.Find("TxtMail", True)(0).Text = caso.Item1
             Using avisos As New Avisos(DialogResult.OK)
-                Instalacion.Invocar(f, "Button3_Click")
+                Pulsar(f, "Button3_Click")
                 Assert.Equal(caso.Item3, avisos.Textos.SingleOrDefault())
             End Using
             Assert.Equal(caso.Item2, Instalacion.Texto(f, "txtNro"))
@@ -122,7 +122,7 @@ Public Class SetupTests
         Dim escrito As String = Instalacion.CapturarConfig(
             Sub()
                 Using avisos As New Avisos(DialogResult.OK)
-                    Instalacion.Invocar(f, "btoSiguiente_Click")
+                    Pulsar(f, "btoSiguiente_Click")
                     Assert.Equal("No se a encontrado un cliente con el Nro. especificado.", avisos.Textos.Single())
                 End Using
             End Sub)
@@ -133,7 +133,7 @@ Public Class SetupTests
             Sub()
                 ' The main program is not beside the test host: starting it fails with a message
                 Using New Avisos(DialogResult.OK)
-                    Instalacion.Invocar(f, "btoSiguiente_Click")
+                    Pulsar(f, "btoSiguiente_Click")
                 End Using
             End Sub)
         Dim lineas As String() = escrito.Split({vbCrLf, vbLf}, StringSplitOptions.None)
@@ -228,7 +228,7 @@ Public Module Instalacion
                 ' Behind the registration the main program is started: it is not beside the test host,
                 ' which the form reports in a message
                 Using New Avisos(DialogResult.OK)
-                    Invocar(f, "BtnSiguiente_Click")
+                    Pulsar(f, "BtnSiguiente_Click")
                 End Using
             End Sub)
         Return (CStr(Consultar("central", "SELECT nro_cliente FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)(0)), escrito)
@@ -268,10 +268,6 @@ Public Module Instalacion
             End Try
         End SyncLock
     End Function
-
-    Public Sub Invocar(ByVal f As Form, ByVal manejador As String)
-        f.GetType().GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
-    End Sub
 
     Public Function Texto(ByVal f As Form, ByVal control As String) As String
         Return f.Controls.Find(control, True)(0).Text
