@@ -30,7 +30,7 @@ Public Class CajaTests
     End Sub
 
     Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
-        Return CType(iu.Controls.Find(nombre, True)(0), T)
+        Return Pantallas.Ctl(Of T)(iu, nombre)
     End Function
 
     Private Sub Clic(ByVal boton As String)

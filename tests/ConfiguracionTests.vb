@@ -64,10 +64,6 @@ Public Class ConfiguracionTests
         Return iu
     End Function
 
-    Private Shared Function Ctl(Of T As System.Windows.Forms.Control)(ByVal iu As Form, ByVal nombre As String) As T
-        Return DirectCast(iu.Controls.Find(nombre, True)(0), T)
-    End Function
-
     Private Shared Sub Escribir(ByVal iu As Form, ByVal nombre As String, ByVal texto As String)
         Ctl(Of System.Windows.Forms.Control)(iu, nombre).Text = texto
     End Sub

@@ -37,10 +37,6 @@ Public Class FormulariosTests
 
 #Region "Ayudas"
 
-    Private Shared Function Ctl(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
-        Return CType(f.Controls.Find(nombre, True)(0), T)
-    End Function
-
     ''' <summary>
     ''' Runs accion (through ConModales). Each modal T it opens is handed to enDialogo, which fills it
     ''' and presses its button; any other modal form (a MsgBox on an error) is closed and its text

@@ -45,7 +45,7 @@ Public Class PacienteTests
 #Region "Ayudas"
 
     Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
-        Return CType(iu.Controls.Find(nombre, True)(0), T)
+        Return Pantallas.Ctl(Of T)(iu, nombre)
     End Function
 
     Private Shared Sub SoltarBoton(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons)

@@ -115,6 +115,13 @@ Public Module Pantallas
     End Function
 
     ''' <summary>
+    ''' The form's control of that name, in its containers too.
+    ''' </summary>
+    Public Function Ctl(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    ''' <summary>
     ''' Raises a form's event handler (Private in the form) as the click or event would.
     ''' </summary>
     Public Sub Pulsar(ByVal f As Form, ByVal manejador As String)
