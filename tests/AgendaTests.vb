@@ -31,36 +31,15 @@ Public Class AgendaTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Abiertos()
-            If Not f.InvokeRequired Then f.Close()
+        For Each f As Form In Mias()
+            f.Close()
         Next
         BorrarOdontologo(od)
     End Sub
 
     Private Shared Function AbrirAgenda() As IUAgenda
-        Dim clinica As New Clinica
-        clinica.PIdClinica = 1
-        Dim u As New Usuario(Unico("g"), CLAVE, clinica, New TipoUsuario(3, TipoUsuario.GESTOR))
-        Fachada.instancia.GuardarUsuario(u)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = u.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
-        login.login()
-        Dim m As MDIPrinicipal = Abiertos().OfType(Of MDIPrinicipal).Last
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("CitasToolStripMenuItem", True)(0).PerformClick()
-        Return m.MdiChildren.OfType(Of IUAgenda).Single
-    End Function
-
-    ''' <summary>
-    ''' Los formularios abiertos (otro hilo de la ventana principal puede abrir uno a la vez).
-    ''' </summary>
-    Private Shared Function Abiertos() As List(Of Form)
-        Do
-            Try
-                Return Application.OpenForms.Cast(Of Form).ToList
-            Catch ex As InvalidOperationException
-            End Try
-        Loop
+        Dim u As Usuario = NuevoUsuario(TipoUsuario.GESTOR, CLAVE)
+        Return AbrirDesdeElMenu(Of IUAgenda)(Entrar(u.PNombreUsuario, CLAVE), "CitasToolStripMenuItem")
     End Function
 
     Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
@@ -77,7 +56,7 @@ Public Class AgendaTests
         GetType(System.Windows.Forms.Control).GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(boton, 1, p.X, p.Y, 0)})
     End Sub
 
-    Private Shared Sub Clic(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons, ByVal p As Point)
+    Private Shared Sub ClicDeRaton(ByVal c As System.Windows.Forms.Control, ByVal boton As MouseButtons, ByVal p As Point)
         Raton(c, "OnMouseDown", boton, p)
         Raton(c, "OnMouseUp", boton, p)
     End Sub
@@ -90,7 +69,7 @@ Public Class AgendaTests
         sc.Refresh()
         For y As Integer = 50 To sc.ClientSize.Height - 1 Step 5
             For x As Integer = 60 To sc.ClientSize.Width - 30 Step 20
-                Clic(sc, MouseButtons.Left, New Point(x, y))
+                ClicDeRaton(sc, MouseButtons.Left, New Point(x, y))
                 If sc.SelectedAppointments.Count = 1 AndAlso CInt(sc.SelectedAppointments(0).CustomFields("IdCita")) = idCita Then Return New Point(x, y)
             Next
         Next
@@ -105,7 +84,7 @@ Public Class AgendaTests
         Dim menu As DXPopupMenu = Nothing
         Dim tomar As PreparePopupMenuEventHandler = Sub(s, e) menu = e.Menu
         AddHandler Calendario.PreparePopupMenu, tomar
-        Assert.Empty(Respondiendo(Sub() Clic(Calendario, MouseButtons.Right, p), Sub(f) f.Close()))
+        Assert.Empty(Respondiendo(Sub() ClicDeRaton(Calendario, MouseButtons.Right, p), Sub(f) f.Close()))
         RemoveHandler Calendario.PreparePopupMenu, tomar
         Return menu
     End Function
@@ -136,7 +115,7 @@ Public Class AgendaTests
                     respuesta(f)
                 Else
                     mensajes.Add(CStr(texto.GetValue(f)))
-                    For Each m As Form In Abiertos().Where(Function(x) x.Modal).Reverse
+                    For Each m As Form In Mias().Where(Function(x) x.Modal).Reverse
                         m.Close()
                     Next
                 End If
@@ -168,7 +147,7 @@ Public Class AgendaTests
             Assert.Equal(2, almacen.Appointments.Count)
 
             ' Nueva cita con la búsqueda de horarios libres.
-            Dim modales As List(Of String) = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevaCita")),
+            Dim modales As List(Of String) = Respondiendo(Sub() Clic(Ctl(Of Button)("btnNuevaCita")),
                 Sub(f)
                     Hallar(Of Button)(f, "btnMaximizarMinimizar").PerformClick()
                     Hallar(Of DateTimePicker)(f, "dtpFecha").Value = hoy
@@ -189,7 +168,7 @@ Public Class AgendaTests
             Assert.Equal(3, almacen.Appointments.Count)
 
             ' Nuevo evento.
-            modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("btnNuevoEvento")),
+            modales = Respondiendo(Sub() Clic(Ctl(Of Button)("btnNuevoEvento")),
                 Sub(f)
                     Hallar(Of MaskedTextBox)(f, "txtHoraDesde").Text = "12:00"
                     Hallar(Of MaskedTextBox)(f, "txtHoraHasta").Text = "13:00"
@@ -223,20 +202,20 @@ Public Class AgendaTests
             Assert.DoesNotContain(menu.Items, Function(i) i.Caption.Trim = "Asistencia")
 
             ' Semana: la otra cita se elimina desde su menú.
-            PacienteTests.Clic(Ctl(Of Button)("btnSemana"))
+            Clic(Ctl(Of Button)("btnSemana"))
             Assert.Equal(SchedulerViewType.WorkWeek, Calendario.ActiveViewType)
             menu = MenuDeLaCita(otra.PIdCita)
             modales = Respondiendo(Sub() Elemento(menu.Items, "Eliminar").GenerateClickEvent(), Sub(f) f.DialogResult = DialogResult.Yes)
             Assert.Equal(1, modales.Count)
             Assert.Null(Fachada.instancia.CargarCitaXId(otra.PIdCita))
 
-            PacienteTests.Clic(Ctl(Of Button)("btnMes"))
+            Clic(Ctl(Of Button)("btnMes"))
             Assert.Equal(SchedulerViewType.Month, Calendario.ActiveViewType)
-            PacienteTests.Clic(Ctl(Of Button)("btnDay"))
+            Clic(Ctl(Of Button)("btnDay"))
             Assert.Equal(SchedulerViewType.Day, Calendario.ActiveViewType)
 
             ' Vista previa de impresión.
-            modales = Respondiendo(Sub() PacienteTests.Clic(Ctl(Of Button)("Btnimprimir")), Sub(f) f.Close())
+            modales = Respondiendo(Sub() Clic(Ctl(Of Button)("Btnimprimir")), Sub(f) f.Close())
             Assert.Equal(1, modales.Count)
         Finally
             Thread.CurrentThread.CurrentCulture = cultura

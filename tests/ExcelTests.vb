@@ -26,17 +26,11 @@ Public Class ExcelTests
         Directory.CreateDirectory(carpeta)
         od = NuevoOdontologo()
         admin = NuevoUsuario(TipoUsuario.ADMINISTRADOR, CLAVE)
-        Dim login As New IULogin
-        login.Controls.Find("txtUsuarioNombre", True)(0).Text = admin.PNombreUsuario
-        login.Controls.Find("txtUsuarioPassword", True)(0).Text = CLAVE
-        login.login()
-        Dim m As MDIPrinicipal = Application.OpenForms.OfType(Of MDIPrinicipal).Last
-        CType(m.Controls.Find("MenuStrip", True)(0), MenuStrip).Items.Find("ExcelToolStripMenuItem1", True)(0).PerformClick()
-        iu = m.MdiChildren.OfType(Of IUExprotarExcel).Single
+        iu = AbrirDesdeElMenu(Of IUExprotarExcel)(Entrar(admin.PNombreUsuario, CLAVE), "ExcelToolStripMenuItem1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each f As Form In Mias()
             f.Close()
         Next
         BorrarOdontologo(od)
@@ -47,7 +41,7 @@ Public Class ExcelTests
 #Region "Ayudas"
 
     Private Function Ctl(Of T As System.Windows.Forms.Control)(ByVal nombre As String) As T
-        Return CType(iu.Controls.Find(nombre, True)(0), T)
+        Return Pantallas.Ctl(Of T)(iu, nombre)
     End Function
 
     Private Sub Pestana(ByVal nombre As String)
@@ -62,26 +56,17 @@ Public Class ExcelTests
     ''' </summary>
     Private Function Pulsar(ByVal boton As String, ByVal archivo As String) As List(Of String)
         Dim mensajes As New List(Of String)
-        Dim vistos As New List(Of Form)
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso f.Visible AndAlso Not vistos.Contains(f) Then
-                                           vistos.Add(f)
-                                           Dim texto As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           If texto IsNot Nothing Then
-                                               mensajes.Add(CStr(texto.GetValue(f)))
-                                               f.BeginInvoke(Sub() f.DialogResult = DialogResult.Yes)
-                                           Else
-                                               f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(carpeta, archivo)
-                                               f.BeginInvoke(Sub() CType(f.AcceptButton, Button).PerformClick())
-                                           End If
-                                       End If
-                                   Next
-                               End Sub
-        reloj.Start()
-        Ctl(Of Button)(boton).PerformClick()
-        reloj.Stop()
+        ConModales(Sub() Ctl(Of Button)(boton).PerformClick(),
+                   Sub(f)
+                       Dim texto As String = TextoDelMensaje(f)
+                       If texto IsNot Nothing Then
+                           mensajes.Add(texto)
+                           f.DialogResult = DialogResult.Yes
+                       Else
+                           f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(carpeta, archivo)
+                           CType(f.AcceptButton, Button).PerformClick()
+                       End If
+                   End Sub)
         Return mensajes
     End Function
 
@@ -119,7 +104,7 @@ Public Class ExcelTests
     ''' </summary>
     <Fact>
     Public Sub CadaExportacionEscribeLosDatosDeLaBase()
-        Dim unContacto As New Contacto
+        Dim unContacto As Contacto = Nothing
         Try
             Dim p As Paciente = NuevoPaciente(od)
             Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(p)
@@ -128,14 +113,7 @@ Public Class ExcelTests
             Fachada.instancia.GuardarCita(New CitaPaciente(manana, "09:30", "10:00", Date.Today, "08:00", p, od, "Control", 2))
             Dim unaCaja As Caja = NuevaCaja(od)
             Fachada.instancia.AgregarMovimientoACaja(unaCaja, New CajaMovimiento("Materiales", Date.Today, 30, CajaMovimiento.EGRESO, unaCaja, Pesos, General))
-            unContacto.PNombre = Unico("Contacto")
-            unContacto.PTelefono = "2400 1111"
-            unContacto.PCategoria = "Proveedor"
-            unContacto.PDireccion = "Calle 3"
-            unContacto.PFax = ""
-            unContacto.PMail = "contacto@prueba.uy"
-            unContacto.PPaginaWeb = "www.prueba.uy"
-            Fachada.instancia.GuardarContacto(unContacto)
+            unContacto = NuevoContacto()
 
             Dim h As ExcelWorksheet = Exportar("optExportarPacientes", "pacientes.xlsx")
             Dim r As Integer = Fila(h, "A", p.PNombre)
@@ -164,10 +142,10 @@ Public Class ExcelTests
 
             h = Exportar("optExportarDirectorio", "directorio.xlsx")
             r = Fila(h, "A", unContacto.PNombre)
-            Assert.Equal({"2400 1111", "Proveedor", "Calle 3", "contacto@prueba.uy", "www.prueba.uy"},
+            Assert.Equal({unContacto.PTelefono, unContacto.PCategoria, unContacto.PDireccion, unContacto.PMail, unContacto.PPaginaWeb},
                          {h.Cells("B" & r).Text, h.Cells("C" & r).Text, h.Cells("D" & r).Text, h.Cells("F" & r).Text, h.Cells("G" & r).Text})
         Finally
-            If unContacto.PIdContacto <> 0 Then Intentar(Sub() Fachada.instancia.EliminarContacto(unContacto))
+            If unContacto IsNot Nothing Then Intentar(Sub() Fachada.instancia.EliminarContacto(unContacto))
         End Try
     End Sub
 
