@@ -5,6 +5,8 @@
 ''' <summary>
 ''' The code reads Config.ini and ConfigGlob.ini from Application.StartupPath, which under
 ''' dotnet test is the test host's folder: each test class calls Preparar to put them there.
+''' Mono's file dialogs open on the Desktop folder when the folder they last used is gone (the tests
+''' delete theirs), and a fresh machine has no Desktop: Preparar makes it, as a user's machine has it.
 ''' </summary>
 Public Module Entorno
     Private preparado As Boolean
@@ -15,6 +17,7 @@ Public Module Entorno
         For Each nombre As String In {"Config.ini", "ConfigGlob.ini"}
             IO.File.Copy(IO.Path.Combine(origen, nombre), IO.Path.Combine(Application.StartupPath, nombre), True)
         Next
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         preparado = True
     End Sub
 End Module
