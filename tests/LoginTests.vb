@@ -50,6 +50,17 @@ Public Class LoginTests
     End Function
 
     <Fact>
+    Public Sub SinConfigIniIniciaElProgramaDeConfiguracion()
+        Using carpeta As New CarpetaDePrograma()
+            Using p As Process = carpeta.Iniciar("MyOdonto.exe", "")
+                Assert.True(p.WaitForExit(60000))
+            End Using
+            ' The setup program it started runs up to its own start check (no internet here)
+            Assert.True(carpeta.Ventana("MyOdontoConfig"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoginAbreLaVentanaPrincipalConElUsuarioYSusMenus()
         Dim u As Usuario = NuevoUsuario(TipoUsuario.GESTOR)
 

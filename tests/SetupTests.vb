@@ -33,25 +33,29 @@ Public Class SetupTests
     <Fact>
     Public Sub RegistroDeUnClienteNuevo()
         Dim mail As String = Instalacion.MailNuevo()
-        Dim r = Instalacion.Registrar(mail)
+        Using carpeta As New CarpetaDePrograma()
+            Dim r = Instalacion.Registrar(carpeta, mail)
 
-        Dim c = Instalacion.Consultar("central", "SELECT * FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)
-        Assert.Equal(r.Nro, CStr(c("nro_cliente")))
-        Assert.Equal("Ana Perez", CStr(c("Nombre")))
-        Assert.True(CBool(c("Habilitado")))
-        Assert.True(CBool(c("dePrueba")))
-        Assert.Equal("127.0.0.1", CStr(c("Server")))
-        Dim g = Instalacion.Consultar("gestion", "SELECT * FROM client WHERE email=@m", "@m", mail).Rows(0)
-        Assert.Equal(New CifSha1().Cifrar("clave1", "UTF-8"), CStr(g("pass")))
-        Assert.Equal("Uruguay", CStr(g("country")))
-        Dim m = Instalacion.Consultar("central", "SELECT * FROM MAILS WHERE Destino=@m", "@m", mail)
-        Assert.Equal(1, m.Rows.Count)
-        Assert.Contains(r.Nro, CStr(m.Rows(0)("Cuerpo")))
+            Dim c = Instalacion.Consultar("central", "SELECT * FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)
+            Assert.Equal("Ana Perez", CStr(c("Nombre")))
+            Assert.True(CBool(c("Habilitado")))
+            Assert.True(CBool(c("dePrueba")))
+            Assert.Equal("127.0.0.1", CStr(c("Server")))
+            Dim g = Instalacion.Consultar("gestion", "SELECT * FROM client WHERE email=@m", "@m", mail).Rows(0)
+            Assert.Equal(New CifSha1().Cifrar("clave1", "UTF-8"), CStr(g("pass")))
+            Assert.Equal("Uruguay", CStr(g("country")))
+            Dim m = Instalacion.Consultar("central", "SELECT * FROM MAILS WHERE Destino=@m", "@m", mail)
+            Assert.Equal(1, m.Rows.Count)
+            Assert.Contains(r.Nro, CStr(m.Rows(0)("Cuerpo")))
 
-        ' Config.ini as 001 reads it: the client's database, created and loaded from the clinic schema
-        Dim bd = Instalacion.ConConfig(r.ConfigIni, Function() Datos.Persistente.EjecutarSQL("SELECT DATABASE() AS bd, COUNT(*) AS n FROM MONEDAS", Nothing, "t"))
-        Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")), ignoreCase:=True)
-        Assert.Equal(2L, CLng(bd.Tables("t").Rows(0)("n")))
+            ' Config.ini as 001 reads it: the client's database, created and loaded from the clinic schema
+            Dim bd = Instalacion.ConConfig(r.ConfigIni, Function() Datos.Persistente.EjecutarSQL("SELECT DATABASE() AS bd, COUNT(*) AS n FROM MONEDAS", Nothing, "t"))
+            Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")), ignoreCase:=True)
+            Assert.Equal(2L, CLng(bd.Tables("t").Rows(0)("n")))
+
+            ' The clinic program it started runs on that Config.ini up to its own gate message
+            Assert.True(carpeta.Ventana("MyOdonto"))
+        End Using
     End Sub
 
     <Fact>
@@ -112,13 +116,8 @@ Public Class SetupTests
 
     <Fact>
     Public Sub ConfiguraEstaPcParaUnCliente()
-        Dim fun As New Funciones()
-        Dim nro As String = fun.GenerarNroCliente()
-        fun.AgregarCliente(New Cliente(0, nro, "Ana Perez", New Programa(6), "", "", True,
-                                       Date.Today.ToShortDateString(), True, Instalacion.MailNuevo(), 0, False, "127.0.0.1", "Uruguay", 0))
         Dim f As New IUCliente()
-
-        f.Controls.Find("txtNro", True)(0).Text = "NO" & nro
+        f.Controls.Find("txtNro", True)(0).Text = "NO" & New Funciones().GenerarNroCliente()
         Dim escrito As String = Instalacion.CapturarConfig(
             Sub()
                 Using avisos As New Avisos(DialogResult.OK)
@@ -128,18 +127,25 @@ Public Class SetupTests
             End Sub)
         Assert.Null(escrito)
 
-        f.Controls.Find("txtNro", True)(0).Text = nro
-        escrito = Instalacion.CapturarConfig(
-            Sub()
-                ' The main program is not beside the test host: starting it fails with a message
-                Using New Avisos(DialogResult.OK)
-                    Pulsar(f, "btoSiguiente_Click")
-                End Using
-            End Sub)
-        Dim lineas As String() = escrito.Split({vbCrLf, vbLf}, StringSplitOptions.None)
-        Assert.Equal(f.Encripta("127.0.0.1"), lineas(3))
-        Assert.Equal(f.Encripta("valledor_" & nro), lineas(9))
-        Assert.Equal(f.Encripta(nro), lineas(11))
+        ' A client registered on another PC (its database made there), set up on this one
+        Using otraPc As New CarpetaDePrograma(), carpeta As New CarpetaDePrograma()
+            Dim nro As String = Instalacion.Registrar(otraPc, Instalacion.MailNuevo()).Nro
+            Using p As Process = carpeta.Iniciar("Arranque.exe", "IUCliente txtNro=" & nro & " btoSiguiente_Click")
+                Assert.True(p.WaitForExit(120000))
+                Assert.Equal(1, p.ExitCode)
+            End Using
+            Assert.True(carpeta.Ventana("MyOdonto"))
+            escrito = IO.File.ReadAllText(IO.Path.Combine(carpeta.Ruta, "Config.ini"))
+            Dim lineas As String() = escrito.Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal(f.Encripta("127.0.0.1"), lineas(3))
+            Assert.Equal(f.Encripta("valledor_" & nro), lineas(9))
+            Assert.Equal(f.Encripta(nro), lineas(11))
+
+            ' Behind the gate, a login on that Config.ini reaches the main window
+            Dim principal = Instalacion.ConConfig(escrito, Function() Entrar("admin", "admin"))
+            Assert.NotNull(principal)
+            principal.Close()
+        End Using
     End Sub
 End Class
 
@@ -218,20 +224,16 @@ Public Module Instalacion
     End Function
 
     ''' <summary>
-    ''' A trial registration through IURegistro "Siguiente": returns the client number and the Config.ini
-    ''' it wrote (the file in StartupPath is put back afterwards, as other tests read it).
+    ''' A trial registration as a user makes it: IURegistro "Siguiente" in the setup program's own process
+    ''' in the program folder, which ends it. Returns the client number and the Config.ini it wrote.
     ''' </summary>
-    Public Function Registrar(ByVal mail As String) As (Nro As String, ConfigIni As String)
-        Dim f As IURegistro = FormRegistro("Ana", "Perez", mail, mail, "Uruguay")
-        Dim escrito As String = CapturarConfig(
-            Sub()
-                ' Behind the registration the main program is started: it is not beside the test host,
-                ' which the form reports in a message
-                Using New Avisos(DialogResult.OK)
-                    Pulsar(f, "BtnSiguiente_Click")
-                End Using
-            End Sub)
-        Return (CStr(Consultar("central", "SELECT nro_cliente FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)(0)), escrito)
+    Public Function Registrar(ByVal carpeta As CarpetaDePrograma, ByVal mail As String) As (Nro As String, ConfigIni As String)
+        Using p As Process = carpeta.Iniciar("Arranque.exe", "IURegistro txtNombre=Ana txtapellido=Perez TxtMail=" & mail & " txtConfirmacionMail=" & mail & " txtPass=clave1 CboPais=Uruguay BtnSiguiente_Click")
+            Assert.True(p.WaitForExit(120000))
+            Assert.Equal(1, p.ExitCode)
+        End Using
+        Return (CStr(Consultar("central", "SELECT nro_cliente FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)(0)),
+                IO.File.ReadAllText(IO.Path.Combine(carpeta.Ruta, "Config.ini")))
     End Function
 
     ''' <summary>
@@ -284,3 +286,59 @@ Public Module Instalacion
         End Using
     End Function
 End Module
+
+''' <summary>
+''' The programs as installed on a client's PC: a copy of bin/ (without Config.ini) in a folder of its
+''' own, the setup program's hosts pointed at this machine (bin/MyOdontoConfig.exe.config), and beside
+''' them the test helper Arranque.exe with those settings. The programs run there in processes of their
+''' own, as a user starts them; Terminar (and the end of the folder) ends each process started there.
+''' </summary>
+Public Class CarpetaDePrograma
+    Implements IDisposable
+    Public ReadOnly Ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), "prog" & Guid.NewGuid().ToString("N").Substring(0, 8))
+
+    Public Sub New()
+        Process.Start("cp", "-a """ & IO.Path.Combine(Instalacion.Raiz, "bin") & """ """ & Ruta & """").WaitForExit()
+        IO.File.Delete(IO.Path.Combine(Ruta, "Config.ini"))
+        Dim config As String = IO.Path.Combine(Ruta, "MyOdontoConfig.exe.config")
+        IO.File.WriteAllText(config, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(config), "<value>[^<]*</value>", "<value>127.0.0.1</value>"))
+        IO.File.Copy(config, IO.Path.Combine(Ruta, "Arranque.exe.config"))
+        IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(CarpetaDePrograma).Assembly.CodeBase).LocalPath), "Arranque.exe"), IO.Path.Combine(Ruta, "Arranque.exe"))
+    End Sub
+
+    ''' <summary>Starts the program (a path inside the folder) with mono, from the folder.</summary>
+    Public Function Iniciar(ByVal programa As String, ByVal argumentos As String) As Process
+        Return Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Ruta, programa) & """ " & argumentos) With {.UseShellExecute = False, .WorkingDirectory = Ruta})
+    End Function
+
+    ''' <summary>
+    ''' Whether a window of that title shows within 30 seconds, or the given half seconds (a program's
+    ''' message boxes carry its name).
+    ''' </summary>
+    Public Function Ventana(ByVal titulo As String, Optional ByVal intentos As Integer = 60) As Boolean
+        For i As Integer = 1 To intentos
+            Dim arbol As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim ventanas As String = arbol.StandardOutput.ReadToEnd()
+            arbol.WaitForExit()
+            If ventanas.Contains("""" & titulo & """:") Then Return True
+            Threading.Thread.Sleep(500)
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Ends every process started from the folder, and waits until they are gone.</summary>
+    Public Sub Terminar()
+        Process.Start("pkill", "-f " & Ruta).WaitForExit()
+        For i As Integer = 1 To 50
+            Dim quedan As Process = Process.Start("pgrep", "-f " & Ruta)
+            quedan.WaitForExit()
+            If quedan.ExitCode <> 0 Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Terminar()
+        IO.Directory.Delete(Ruta, True)
+    End Sub
+End Class

@@ -3,8 +3,8 @@ Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' The updater (004) run as IULogin.AutoUpdate runs it: UpDate.exe in the Update folder of a program
 ''' folder, started with its six arguments, against a local FTP server standing in for the maker's.
-''' The client is registered through the setup program; the program and its updates are this test's own
-''' rows in the central database.
+''' The client is registered through the setup program in that folder; the program and its updates are
+''' this test's own rows in the central database.
 ''' </summary>
 Public Class UpdateTests
     Implements IDisposable
@@ -12,23 +12,23 @@ Public Class UpdateTests
     Private Const UsuarioFtp As String = "actualizaciones@ralrevia.example"
     Private Const ClaveFtp As String = "CONTRASENIA_FTP"
     Private ReadOnly temporal As String = IO.Path.Combine(IO.Path.GetTempPath(), "u1" & Guid.NewGuid().ToString("N").Substring(0, 8))
-    Private ReadOnly carpetaPrograma As String = IO.Path.Combine(temporal, "prog")
+    Private ReadOnly carpeta As New CarpetaDePrograma()
     Private ReadOnly carpetaFtp As String = IO.Path.Combine(temporal, "ftp")
     Private ReadOnly idPrograma As Integer = New Random().Next(100000, 900000)
     Private servidorFtp As Process
 
     Public Sub New()
         Entorno.Preparar()
-        Instalacion.Preparar()
     End Sub
 
     <Fact>
     Public Sub AplicaLasActualizacionesPendientesYReiniciaElPrograma()
         Dim mail As String = Instalacion.MailNuevo()
-        Dim registro = Instalacion.Registrar(mail)
+        Dim registro = Instalacion.Registrar(carpeta, mail)
+        ' The clinic program the registration started is closed, as IULogin.AutoUpdate ends it
+        carpeta.Terminar()
         Dim nombre As String = "Prueba" & idPrograma
         Dim bdCliente As String = "valledor_" & registro.Nro
-        Instalar(registro.ConfigIni)
 
         ' One pending update of program and database, its files on the FTP server as the code asks
         Dim carpetaVersion As String = IO.Path.Combine(carpetaFtp, nombre, "Updates", "1.0." & idPrograma)
@@ -48,23 +48,25 @@ Public Class UpdateTests
         Try
             Dim puerto As Integer = IniciarFtp()
 
+            ' The program started again runs up to its own gate message
             Assert.Equal(1, Actualizar(puerto, registro.Nro))
-            Dim leeme As String = IO.Path.Combine(carpetaPrograma, "Plantillas", "leeme.txt")
+            Assert.True(carpeta.Ventana("MyOdonto"))
+            carpeta.Terminar()
+            Dim leeme As String = IO.Path.Combine(carpeta.Ruta, "Plantillas", "leeme.txt")
             Assert.Equal("version " & idPrograma, IO.File.ReadAllText(leeme))
             Assert.Equal(idPrograma, CInt(Consultar(bdCliente, "SELECT Id FROM PRUEBA_U1").Rows(0)(0)))
             Dim registradas = Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES")
             Assert.Equal(1, registradas.Rows.Count)
             Assert.Equal(idPrograma, CInt(registradas.Rows(0)("id_Actualizacion")))
             Assert.Equal("PC-U1", CStr(registradas.Rows(0)("IdPC")))
-            Assert.Single(Reinicios())
 
             ' Nothing pending any more: nothing is fetched, the program is started again
             IO.File.Delete(leeme)
             Assert.Equal(1, Actualizar(puerto, registro.Nro))
+            Assert.True(carpeta.Ventana("MyOdonto"))
             Assert.False(IO.File.Exists(leeme))
             Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM PRUEBA_U1").Rows.Count)
             Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES").Rows.Count)
-            Assert.Equal(2, Reinicios().Length)
         Finally
             Ejecutar("central", "DELETE FROM ARCHIVOS_ACTUALIZACION WHERE id_actualizacion=@p", ("@p", idPrograma))
             Ejecutar("central", "DELETE FROM ACTUALIZACIONES WHERE id_actualizacion=@p", ("@p", idPrograma))
@@ -74,48 +76,13 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub ConMenosArgumentosMuestraSuError()
-        Instalar(Nothing)
-        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe") & """ 6 " & carpetaPrograma) With {.UseShellExecute = False})
-            Try
-                ' The error waits in a message box titled with the program's name
-                Dim ventana As Boolean = False
-                For i As Integer = 1 To 60
-                    If p.WaitForExit(500) Then Exit For
-                    Dim arbol As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    ventana = arbol.StandardOutput.ReadToEnd().Contains("""UpDate""")
-                    arbol.WaitForExit()
-                    If ventana Then Exit For
-                Next
-                Assert.True(ventana)
-                Assert.False(p.HasExited)
-                Assert.Empty(Reinicios())
-            Finally
-                If Not p.HasExited Then p.Kill()
-            End Try
+        Using p As Process = carpeta.Iniciar(IO.Path.Combine("Update", "UpDate.exe"), "6 " & carpeta.Ruta)
+            ' The error waits in a message box titled with the program's name; the program is not started
+            Assert.True(carpeta.Ventana("UpDate"))
+            Assert.False(p.HasExited)
+            Assert.False(carpeta.Ventana("MyOdonto", 1))
         End Using
     End Sub
-
-    ''' <summary>
-    ''' The program folder: the built Update folder (its UpDate.exe.config pointed at this test's FTP
-    ''' server), Config.ini, and in place of the main program a script that notes each start.
-    ''' </summary>
-    Private Sub Instalar(ByVal configIni As String)
-        Dim origen As String = IO.Path.Combine(Instalacion.Raiz, "bin", "Update")
-        Dim destino As String = IO.Path.Combine(carpetaPrograma, "Update")
-        IO.Directory.CreateDirectory(destino)
-        For Each archivo As String In IO.Directory.GetFiles(origen)
-            IO.File.Copy(archivo, IO.Path.Combine(destino, IO.Path.GetFileName(archivo)))
-        Next
-        If configIni IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(carpetaPrograma, "Config.ini"), configIni)
-        Dim principal As String = IO.Path.Combine(carpetaPrograma, "MyOdonto.exe")
-        IO.File.WriteAllText(principal, "#!/bin/sh" & vbLf & "echo $$ >> """ & IO.Path.Combine(temporal, "reinicios") & """" & vbLf)
-        Process.Start("chmod", "+x """ & principal & """").WaitForExit()
-    End Sub
-
-    Private Function Reinicios() As String()
-        Dim ruta As String = IO.Path.Combine(temporal, "reinicios")
-        Return If(IO.File.Exists(ruta), IO.File.ReadAllLines(ruta), New String() {})
-    End Function
 
     Private Function IniciarFtp() As Integer
         Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -142,15 +109,14 @@ Public Class UpdateTests
 
     ''' <summary>Runs UpDate.exe with the six arguments IULogin.AutoUpdate passes; returns its exit code.</summary>
     Private Function Actualizar(ByVal puerto As Integer, ByVal nro As String) As Integer
-        Dim config As String = IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe.config")
+        Dim config As String = IO.Path.Combine(carpeta.Ruta, "Update", "UpDate.exe.config")
         IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace("ftp://ralrevia.example:21/", "ftp://127.0.0.1:" & puerto & "/"))
-        Dim argumentos As String = String.Join(" ", {CStr(idPrograma), carpetaPrograma.Replace(" ", "$"), "MyOdonto.exe", nro, "PC-U1", "0"})
-        Using p As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(carpetaPrograma, "Update", "UpDate.exe") & """ " & argumentos) With {.UseShellExecute = False})
+        Dim argumentos As String = String.Join(" ", {CStr(idPrograma), carpeta.Ruta.Replace(" ", "$"), "MyOdonto.exe", nro, "PC-U1", "0"})
+        Using p As Process = carpeta.Iniciar(IO.Path.Combine("Update", "UpDate.exe"), argumentos)
             If Not p.WaitForExit(120000) Then
                 p.Kill()
                 Throw New TimeoutException("UpDate.exe no terminó")
             End If
-            Threading.Thread.Sleep(500)
             Return p.ExitCode
         End Using
     End Function
@@ -173,6 +139,7 @@ Public Class UpdateTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If servidorFtp IsNot Nothing AndAlso Not servidorFtp.HasExited Then servidorFtp.Kill()
+        carpeta.Dispose()
         Try
             IO.Directory.Delete(temporal, True)
         Catch ex As IO.IOException

@@ -59,7 +59,7 @@ Public Class IUCliente
             'Crear archivo de configuracion web y ejecutar MyOdonto
             CrearConfigWeb()
 
-            Dim target As String = Application.StartupPath & "\MyOdonto.exe"
+            Dim target As String = IO.Path.Combine(Application.StartupPath, "MyOdonto.exe")
             Shell(target, AppWinStyle.NormalFocus)
             'Instalar Crystal 
             InstalarCrystal()

@@ -74,7 +74,7 @@ Public Class IURegistro
                     Me.Cursor = Cursors.Default
                 End Try
                 Me.Cursor = Cursors.Default
-                Dim myFilePath As String = Application.StartupPath & "\MyOdonto.exe"
+                Dim myFilePath As String = IO.Path.Combine(Application.StartupPath, "MyOdonto.exe")
                 Shell(myFilePath, AppWinStyle.NormalFocus)
                 InstalarCrystal()
 

@@ -141,7 +141,7 @@ Module Inicio
             End If
 
         Next
-        Dim startInfo As New ProcessStartInfo(CarpetaEXE + "\" + Exe)
+        Dim startInfo As New ProcessStartInfo(IO.Path.Combine(CarpetaEXE, Exe))
         Diagnostics.Process.Start(startInfo)
         Environment.Exit(1)
     End Sub

@@ -30,7 +30,7 @@ Public Class IULogin
             'Se aborta el proceso de espera
             ProcesoEspera.Abort()
             'Mostrar mensaje
-            Dim nombreAl As String = Application.StartupPath & "\MyOdontoConfig.exe"
+            Dim nombreAl As String = IO.Path.Combine(Application.StartupPath, "MyOdontoConfig.exe")
 
             Shell(nombreAl, AppWinStyle.NormalFocus)
 
@@ -350,7 +350,7 @@ Public Class IULogin
 
     Public Sub AutoUpdate()
         If HayUpdate() Then
-            Dim info As New System.Diagnostics.ProcessStartInfo(Application.StartupPath & "\Update\UpDate.exe")
+            Dim info As New System.Diagnostics.ProcessStartInfo(IO.Path.Combine(Application.StartupPath, "Update", "UpDate.exe"))
 
             Dim param As String
             Dim PathDestino As String
