@@ -195,34 +195,55 @@ Public Class ConfiguracionTests
         Assert.Null(Fachada.instancia.CargarUsuarioXId(u.PIdUsuario))
     End Sub
 
+    ''' <summary>
+    ''' Configuraciones from the main window, twice, as the window is kept between openings: hours added
+    ''' the first time are in the Horarios section's grid the second time, where they are modified and
+    ''' deleted. The window's steps run while it is shown; what it showed is checked after.
+    ''' </summary>
     <Fact>
     Public Sub Horarios_agrega_modifica_y_elimina_en_la_grilla_del_odontologo()
         ' A dentist of this test's own.
         Dim od As Odontologo = NuevoOdontologo()
         Try
-            Dim iu As IUConfig = AbrirComoAdministrador()
-            Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "dgvHorariosOdontologos")
-            Elegir(iu, "cboHorariosOdontolgos", od.PNombre)
-            Assert.Equal(0, dgv.Rows.Count)
+            Dim m As MDIPrinicipal = Entrar("admin", "admin")
+            abiertos.Add(m)
+            Dim vistos As New List(Of String)
+            Dim configurar = Sub(pasos As Action(Of IUConfig, DataGridView)) ConModales(
+                Sub() Opcion(m, "ConfiguracionesToolStripMenuItem").PerformClick(),
+                Sub(f)
+                    If TypeOf f Is IUConfig Then
+                        pasos(CType(f, IUConfig), Ctl(Of DataGridView)(f, "dgvHorariosOdontologos"))
+                        f.Close()
+                    End If
+                End Sub)
+            Dim grilla = Function(dgv As DataGridView) String.Join(" ", dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value & "-" & r.Cells(3).Value))
 
-            Elegir(iu, "cboHorariosDia", Horario.MARTES)
-            Escribir(iu, "txtHorarioDesde", "09:00")
-            Escribir(iu, "txtHorarioHasta", "12:00")
-            Clic(iu, "btnHorariosAgregar")
-            Dim horarios As ArrayList = Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)
-            Assert.Equal("martes 09:00-12:00", Assert.Single(horarios).ToString())
-            Assert.Equal(1, dgv.Rows.Count)
+            configurar(Sub(iu, dgv)
+                           Ctl(Of ListView)(iu, "ListView1").Items(2).Selected = True
+                           Elegir(iu, "cboHorariosOdontolgos", od.PNombre)
+                           vistos.Add(grilla(dgv))
+                           Elegir(iu, "cboHorariosDia", Horario.MARTES)
+                           Escribir(iu, "txtHorarioDesde", "09:00")
+                           Escribir(iu, "txtHorarioHasta", "12:00")
+                           Clic(iu, "btnHorariosAgregar")
+                           vistos.Add(grilla(dgv))
+                       End Sub)
+            Assert.Equal("martes 09:00-12:00", Assert.Single(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)).ToString())
 
-            dgv.Rows(0).Selected = True
-            Assert.Equal("09:00", Ctl(Of System.Windows.Forms.Control)(iu, "txtHorarioDesde").Text)
-            Escribir(iu, "txtHorarioHasta", "13:30")
-            Clic(iu, "btnHorariosModificar")
-            Assert.Equal("martes 09:00-13:30", Assert.Single(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)).ToString())
-
-            dgv.Rows(0).Selected = True
-            Clic(iu, "btnHorariosEliminar")
+            configurar(Sub(iu, dgv)
+                           vistos.Add(grilla(dgv))
+                           dgv.Rows(0).Selected = True
+                           vistos.Add(Ctl(Of System.Windows.Forms.Control)(iu, "txtHorarioDesde").Text)
+                           Escribir(iu, "txtHorarioHasta", "13:30")
+                           Clic(iu, "btnHorariosModificar")
+                           vistos.Add(grilla(dgv))
+                           dgv.Rows(0).Selected = True
+                           Clic(iu, "btnHorariosEliminar")
+                           vistos.Add(grilla(dgv))
+                       End Sub)
+            Assert.Equal({"", "09:00-12:00", "09:00-12:00", "09:00", "09:00-13:30", ""}, vistos)
             Assert.Empty(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo))
-            Assert.Equal(0, dgv.Rows.Count)
+            Assert.Equal({"El horario se ingresó correctamente.", "El horario se modificó correctamente.", "¿Desea continuar con la operación?", "El horario se eliminó correctamente."}, mensajes)
         Finally
             BorrarOdontologo(od)
         End Try

@@ -64,22 +64,29 @@ Public Class FormulariosTests
 #End Region
 
     ''' <summary>
-    ''' C6: the check-up due in the range is listed; giving the appointment saves it and moves the
-    ''' check-up on by its months, which takes it out of the range and off the grid.
+    ''' C6: the check-up due in the range searched is listed; giving the appointment saves it and moves
+    ''' the check-up on by its months, which takes it out of the range and off the grid.
     ''' </summary>
     <Fact>
     Public Sub ControlesDarCitaGuardaLaCitaYCorreElControl()
         od = NuevoOdontologo()
-        Dim fecha As Date = Date.Today.AddDays(3)
+        ' Past the month the form opens on
+        Dim fecha As Date = Date.Today.AddMonths(1).AddDays(3)
         ' The dentist works the day of the check-up (the day's name as the program writes it).
         Fachada.instancia.GuardarHorario(New Horario(fecha.ToString("dddd"), "08:00", "20:00", od))
         Dim p As Paciente = NuevoPaciente(od)
         Dim unControl As New Dominio.Control(p, 2, fecha)
         Fachada.instancia.GuardarControl(unControl)
 
-        Dim iu As New IUControles(Nothing)
-        iu.CargarDatos()
-        iu.Show()
+        ' A manager opens Controles from the main window and searches up to that day, with no message
+        gestor = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
+        Dim iu As IUControles = Nothing
+        Assert.Equal(0, Respondiendo(DialogResult.OK,
+                                     Sub()
+                                         iu = AbrirDesdeElMenu(Of IUControles)(Entrar(gestor.PNombreUsuario, "clave1"), "ControlesToolStripMenuItem")
+                                         Ctl(Of DateTimePicker)(iu, "DtpFechaHasta").Value = fecha
+                                         Clic(Ctl(Of Button)(iu, "btnBuscar"))
+                                     End Sub))
         Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "DGVControles")
         Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = unControl.PIdControl)
         Assert.Equal(fecha.ToShortDateString, fila.Cells(5).Value)
@@ -229,8 +236,8 @@ Public Class FormulariosTests
     ''' program go on, "Salir" leaves pagosVerificados False and the login ends the program.
     ''' </summary>
     <Theory>
-    <InlineData("btnContinuar_Click", True)>
-    <InlineData("btnSalir_Click", False)>
+    <InlineData("btnContinuar", True)>
+    <InlineData("btnSalir", False)>
     Public Sub FacturasImpagasSeListanYSeSigueOSeSale(ByVal boton As String, ByVal sigue As Boolean)
         mail = Instalacion.MailNuevo()
         Dim cliG As New ClienteGestion(0, "Prueba", "Facturas", "clave1", mail, "Clinica", "Uruguay")
@@ -240,14 +247,17 @@ Public Class FormulariosTests
 
         Dim login As New IULogin
         Dim filas As String() = Nothing
+        Dim aLaVista As Boolean = False
         Dim cerrados = ConDialogo(Of IUFacturasImpagas)(Sub() login.VerificarPagos(cliG),
                                                         Sub(d)
                                                             filas = Ctl(Of DataGridView)(d, "dgvFacturas").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray
-                                                            Pulsar(d, boton)
+                                                            aLaVista = d.ClientRectangle.Contains(Ctl(Of Button)(d, boton).Bounds)
+                                                            Clic(Ctl(Of Button)(d, boton))
                                                         End Sub)
 
         Assert.Empty(cerrados)
         Assert.Equal({"A" & f.pNr}, filas)
+        Assert.True(aLaVista)
         Assert.Equal(sigue, login.pagosVerificados)
     End Sub
 

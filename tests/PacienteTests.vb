@@ -226,12 +226,19 @@ Public Class PacienteTests
         Assert.Equal(Diente.MODIFICADO, estado(36))
         Assert.True(Ctl(Of PictureBox)("d36a").Visible)
 
-        ' A left click on a tooth lists only its movements; a second click lists them all again.
+        ' A left click on a tooth lists only its movements, and a movement added next is on that tooth.
         Dim grilla As DataGridView = Ctl(Of DataGridView)("dgvCuentasCorrientes")
+        SoltarBoton(Ctl(Of PictureBox)("d36a"), MouseButtons.Left)
+        Assert.Equal(1, grilla.Rows.Count)
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Control"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 5
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento"))))
+        Assert.Equal({36, 36}, Movimientos(p1).Select(Function(m) m.PNroPieza))
+        ' Another tooth lists only its own; a second click on it lists them all again.
         SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
         Assert.Equal(0, grilla.Rows.Count)
         SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
-        Assert.Equal(1, grilla.Rows.Count)
+        Assert.Equal(2, grilla.Rows.Count)
     End Sub
 
     <Fact>

@@ -52,7 +52,7 @@ Public Class IUControles
             'El control trae solo el id del paciente
             unControl.PUnPaciente = Fachada.instancia.BuscarPacienteEnLista(listaPacientes, unControl.PUnPaciente.PIdPaciente)
             If Not unControl.PUnPaciente Is Nothing Then
-                DGVControles.Rows.Add(unControl.PIdControl, unControl.PUnPaciente.ToString, unControl.PUnPaciente.PTelefono, unControl.PUnPaciente.PCelular, unControl.PCada, unControl.PFechaProximo.ToShortDateString)
+                AgregarFila(DGVControles, unControl.PIdControl, unControl.PUnPaciente.ToString, unControl.PUnPaciente.PTelefono, unControl.PUnPaciente.PCelular, unControl.PCada, unControl.PFechaProximo.ToShortDateString)
             End If
         Next
         limpiarDatosPaciente()

@@ -104,18 +104,18 @@ Partial Public Class IUGestionPaciente
                     ' Peso rows fill the first three amount columns and leave the dollar columns
                     ' empty. Cell order is id, description, date, then debit, credit and balance
                     ' in pesos, then the same three in dollars.
-                    dgvCuentasCorrientes.Rows.Add(unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, debe, haber, saldoPeso, "", "", "")
+                    AgregarFila(dgvCuentasCorrientes, unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, debe, haber, saldoPeso, "", "", "")
                 ElseIf PictureDiente Is Nothing Then
-                    dgvCuentasCorrientes.Rows.Add(unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, debe, haber, saldoPeso, "", "", "")
+                    AgregarFila(dgvCuentasCorrientes, unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, debe, haber, saldoPeso, "", "", "")
                 End If
 
             ElseIf unMovimiento.PUnaMoneda.PIdMoneda = unaMonedaDolar.PIdMoneda Then
                 saldoDolar += unMovimiento.GetSaldo
 
                 If (PictureDiente IsNot Nothing) AndAlso (CInt(PictureDiente.Tag) = unMovimiento.PNroPieza) Then
-                    dgvCuentasCorrientes.Rows.Add(unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, "", "", "", debe, haber, saldoDolar)
+                    AgregarFila(dgvCuentasCorrientes, unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, "", "", "", debe, haber, saldoDolar)
                 ElseIf PictureDiente Is Nothing Then
-                    dgvCuentasCorrientes.Rows.Add(unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, "", "", "", debe, haber, saldoDolar)
+                    AgregarFila(dgvCuentasCorrientes, unMovimiento.PIdMovimiento, unMovimiento.PDescripcion, unMovimiento.PFecha.ToShortDateString, "", "", "", debe, haber, saldoDolar)
                 End If
             End If
 
