@@ -130,10 +130,7 @@ Public Class SetupTests
         ' A client registered on another PC (its database made there), set up on this one
         Using otraPc As New CarpetaDePrograma(), carpeta As New CarpetaDePrograma()
             Dim nro As String = Instalacion.Registrar(otraPc, Instalacion.MailNuevo()).Nro
-            Using p As Process = carpeta.Iniciar("Arranque.exe", "IUCliente txtNro=" & nro & " btoSiguiente_Click")
-                Assert.True(p.WaitForExit(120000))
-                Assert.Equal(1, p.ExitCode)
-            End Using
+            carpeta.Configurar("IUCliente txtNro=" & nro & " btoSiguiente_Click")
             Assert.True(carpeta.Ventana("MyOdonto"))
             escrito = IO.File.ReadAllText(IO.Path.Combine(carpeta.Ruta, "Config.ini"))
             Dim lineas As String() = escrito.Split({vbCrLf, vbLf}, StringSplitOptions.None)
@@ -216,11 +213,16 @@ Public Module Instalacion
 
     Public Function FormRegistro(ByVal nombre As String, ByVal apellido As String, ByVal mail As String, ByVal confirmacion As String, ByVal pais As String) As IURegistro
         Dim f As New IURegistro With {.MdiParent = New MDI()}
-        For Each valor In {("txtNombre", nombre), ("txtapellido", apellido), ("TxtMail", mail), ("txtConfirmacionMail", confirmacion),
-                           ("txtPass", "clave1"), ("CboPais", pais)}
+        For Each valor In CamposDelRegistro(nombre, apellido, mail, confirmacion, pais)
             f.Controls.Find(valor.Item1, True)(0).Text = valor.Item2
         Next
         Return f
+    End Function
+
+    ''' <summary>What is typed into IURegistro's fields (control, text).</summary>
+    Private Function CamposDelRegistro(ByVal nombre As String, ByVal apellido As String, ByVal mail As String, ByVal confirmacion As String, ByVal pais As String) As (String, String)()
+        Return {("txtNombre", nombre), ("txtapellido", apellido), ("TxtMail", mail), ("txtConfirmacionMail", confirmacion),
+                ("txtPass", "clave1"), ("CboPais", pais)}
     End Function
 
     ''' <summary>
@@ -228,10 +230,7 @@ Public Module Instalacion
     ''' in the program folder, which ends it. Returns the client number and the Config.ini it wrote.
     ''' </summary>
     Public Function Registrar(ByVal carpeta As CarpetaDePrograma, ByVal mail As String) As (Nro As String, ConfigIni As String)
-        Using p As Process = carpeta.Iniciar("Arranque.exe", "IURegistro txtNombre=Ana txtapellido=Perez TxtMail=" & mail & " txtConfirmacionMail=" & mail & " txtPass=clave1 CboPais=Uruguay BtnSiguiente_Click")
-            Assert.True(p.WaitForExit(120000))
-            Assert.Equal(1, p.ExitCode)
-        End Using
+        carpeta.Configurar("IURegistro " & String.Join(" ", CamposDelRegistro("Ana", "Perez", mail, mail, "Uruguay").Select(Function(c) c.Item1 & "=" & c.Item2)) & " BtnSiguiente_Click")
         Return (CStr(Consultar("central", "SELECT nro_cliente FROM Clientes WHERE mail=@m", "@m", mail).Rows(0)(0)),
                 IO.File.ReadAllText(IO.Path.Combine(carpeta.Ruta, "Config.ini")))
     End Function
@@ -310,6 +309,17 @@ Public Class CarpetaDePrograma
     Public Function Iniciar(ByVal programa As String, ByVal argumentos As String) As Process
         Return Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Ruta, programa) & """ " & argumentos) With {.UseShellExecute = False, .WorkingDirectory = Ruta})
     End Function
+
+    ''' <summary>
+    ''' The setup program's screen worked by Arranque.exe with these arguments (see Arranque.vb); waits
+    ''' until the setup program ends the process itself at the end of its job.
+    ''' </summary>
+    Public Sub Configurar(ByVal argumentos As String)
+        Using p As Process = Iniciar("Arranque.exe", argumentos)
+            Assert.True(p.WaitForExit(120000))
+            Assert.Equal(1, p.ExitCode)
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Whether a window of that title shows within 30 seconds, or the given half seconds (a program's
