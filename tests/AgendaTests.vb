@@ -155,16 +155,16 @@ Public Class AgendaTests
                     Hallar(Of ComboBox)(f, "cboIntervalos").Text = "30"
                     Hallar(Of Button)(f, "btnBuscarHorarios").PerformClick()
                     Dim g As DataGridView = Hallar(Of DataGridView)(f, "dgvHora")
-                    g.CurrentCell = g.Rows(0).Cells(0)
-                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+                    ' The third free hour, clicked.
+                    ClicEnFila(g, 2)
                     Dim cbo As ComboBox = Hallar(Of ComboBox)(f, "cboPacientes")
                     cbo.SelectedItem = cbo.Items.Cast(Of Paciente).First(Function(x) x.PIdPaciente = pac.PIdPaciente)
                     Hallar(Of Button)(f, "btnGuardar").PerformClick()
                 End Sub)
             Assert.Equal({"IUABMCita"}, modales.ToArray)
             Dim nueva As Cita = Citas().Single(Function(c) c.PIdCita <> primera.PIdCita AndAlso c.PIdCita <> otra.PIdCita)
-            Assert.Equal("09:30", nueva.PHoraDesde)
-            Assert.Equal("10:00", nueva.PHoraHasta)
+            Assert.Equal("10:00", nueva.PHoraDesde)
+            Assert.Equal("10:30", nueva.PHoraHasta)
             Assert.Equal(3, almacen.Appointments.Count)
 
             ' Nuevo evento.

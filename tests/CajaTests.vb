@@ -53,11 +53,11 @@ Public Class CajaTests
     End Sub
 
     ''' <summary>
-    ''' Selects the grid row of the movement, as a click on it does.
+    ''' Clicks the grid row of the movement.
     ''' </summary>
     Private Sub Elegir(ByVal concepto As String)
         Dim dgv As DataGridView = Ctl(Of DataGridView)("dgvCajaMovimientos")
-        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Column1").Value) = concepto).Cells("Column1")
+        ClicEnFila(dgv, dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Column1").Value) = concepto).Index)
     End Sub
 
     Private Function Conceptos() As String()
@@ -88,6 +88,19 @@ Public Class CajaTests
         Agregar("Implante", 10, "optIngreso", "optDolar", especialidad)
         Assert.Equal(Importes(70, 10, 100, 10), Totales())
 
+        ' Each click on a row shows its movement, with no message.
+        Dim vistos As New List(Of String)
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub()
+                                                          For Each concepto As String In {"Consulta", "Materiales", "Consulta"}
+                                                              Elegir(concepto)
+                                                              vistos.Add(Ctl(Of RichTextBox)("txtConcepto").Text)
+                                                          Next
+                                                      End Sub))
+        Assert.Equal({"Consulta", "Materiales", "Consulta"}, vistos)
+        ' A second click on the selected row empties the editor and leaves no row selected; a third selects it again.
+        Elegir("Consulta")
+        Assert.Equal("", Ctl(Of RichTextBox)("txtConcepto").Text)
+        Assert.Empty(Ctl(Of DataGridView)("dgvCajaMovimientos").SelectedRows)
         Elegir("Consulta")
         Ctl(Of NumericUpDown)("txtMonto").Value = 120
         Clic("btnModificarMovimiento")

@@ -232,16 +232,20 @@ Public Class ConfiguracionTests
 
             configurar(Sub(iu, dgv)
                            vistos.Add(grilla(dgv))
-                           dgv.Rows(0).Selected = True
+                           ClicEnFila(dgv, 0)
                            vistos.Add(Ctl(Of System.Windows.Forms.Control)(iu, "txtHorarioDesde").Text)
+                           ' A second click on the row clears the fields (the empty mask "  :") and the selection; a third selects it again.
+                           ClicEnFila(dgv, 0)
+                           vistos.Add(Ctl(Of System.Windows.Forms.Control)(iu, "txtHorarioDesde").Text & dgv.SelectedRows.Count)
+                           ClicEnFila(dgv, 0)
                            Escribir(iu, "txtHorarioHasta", "13:30")
                            Clic(iu, "btnHorariosModificar")
                            vistos.Add(grilla(dgv))
-                           dgv.Rows(0).Selected = True
+                           ClicEnFila(dgv, 0)
                            Clic(iu, "btnHorariosEliminar")
                            vistos.Add(grilla(dgv))
                        End Sub)
-            Assert.Equal({"", "09:00-12:00", "09:00-12:00", "09:00", "09:00-13:30", ""}, vistos)
+            Assert.Equal({"", "09:00-12:00", "09:00-12:00", "09:00", "  :0", "09:00-13:30", ""}, vistos)
             Assert.Empty(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo))
             Assert.Equal({"El horario se ingresó correctamente.", "El horario se modificó correctamente.", "¿Desea continuar con la operación?", "El horario se eliminó correctamente."}, mensajes)
         Finally

@@ -116,13 +116,15 @@ Public Class FormulariosTests
         od = NuevoOdontologo()
         Dim p As Paciente = NuevoPaciente(od)
         lab = NuevoLaboratorio()
-        Dim descripcion As String = Unico("Corona")
+        Dim descripciones As String() = {Unico("Corona"), Unico("Puente")}
         gestor = NuevoUsuario(TipoUsuario.GESTOR, "clave1")
 
         Dim iu As New IUTrabajosLaboratorio(gestor, Nothing)
         iu.CargarDatos()
         iu.Show()
-        Dim cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnAgregar_Click"),
+        Dim cerrados As List(Of String) = Nothing
+        For Each descripcion As String In descripciones
+            cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnAgregar_Click"),
                                                    Sub(d)
                                                        Dim cboLab = Ctl(Of ComboBox)(d, "cboLaboratorio")
                                                        cboLab.SelectedItem = cboLab.Items.Cast(Of Laboratorio).First(Function(l) l.PIdLaboratorio = lab.PIdLaboratorio)
@@ -132,15 +134,26 @@ Public Class FormulariosTests
                                                        Ctl(Of NumericUpDown)(d, "txtCosto").Value = 150
                                                        Pulsar(d, "BtnGuardar_Click")
                                                    End Sub)
-        Assert.Empty(cerrados)
-        Dim nuevo As Trabajo = Fachada.instancia.CargarTrabajos.Cast(Of Trabajo).Single(Function(t) t.PDescripcion = descripcion)
+            Assert.Empty(cerrados)
+        Next
+        Dim nuevo As Trabajo = Fachada.instancia.CargarTrabajos.Cast(Of Trabajo).Single(Function(t) t.PDescripcion = descripciones(0))
         Assert.Equal(150D, nuevo.PCosto)
         Assert.Equal(Trabajo.PEENDIENTE, nuevo.PEstado)
         Assert.Contains(iu.ListaTrabajos.Cast(Of Trabajo), Function(t) t.PIdTrabajo = nuevo.PIdTrabajo)
         Dim dgv As DataGridView = Ctl(Of DataGridView)(iu, "DGVTrabajos")
         Dim fila As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = nuevo.PIdTrabajo)
+        Dim otra As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(6).Value) = descripciones(1))
 
-        dgv.CurrentCell = fila.Cells(5)
+        ' With this job's row clicked, the other's Info icon (column 11) shows the other.
+        ClicEnFila(dgv, fila.Index, 5)
+        Dim mostrado As String = Nothing
+        Assert.Empty(ConDialogo(Of IUInfoTrabajo)(Sub() ClicEnFila(dgv, otra.Index, 11), Sub(d)
+                                                                                              mostrado = Ctl(Of Label)(d, "TxtDescripcion").Text
+                                                                                              d.Close()
+                                                                                          End Sub))
+        Assert.Equal(descripciones(1), mostrado)
+
+        ClicEnFila(dgv, fila.Index, 5)
         Dim cargado As String = Nothing
         cerrados = ConDialogo(Of IUABMTrabajo)(Sub() Pulsar(iu, "btnModificar_Click"),
                                                Sub(d)
@@ -150,7 +163,7 @@ Public Class FormulariosTests
                                                    Pulsar(d, "BtnGuardar_Click")
                                                End Sub)
         Assert.Empty(cerrados)
-        Assert.Equal(descripcion, cargado)
+        Assert.Equal(descripciones(0), cargado)
         Dim modificado As Trabajo = Fachada.instancia.CargarTrabajos.Cast(Of Trabajo).Single(Function(t) t.PIdTrabajo = nuevo.PIdTrabajo)
         Assert.Equal(200D, modificado.PCosto)
         Assert.True(modificado.PPago)

@@ -158,24 +158,37 @@ Public Class PacienteTests
         Assert.Equal("Consulta", mov.PDescripcion)
         Assert.Equal(1, grilla.Rows.Count)
         Assert.Equal(Importe(150), Ctl(Of Label)("lblSaldoPesos").Text)
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Radiografía"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 50
+        Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento")))
 
-        ' Selecting the row loads it into the editor, where it is changed.
-        grilla.Rows(0).Selected = True
-        Assert.Equal("Consulta", Ctl(Of RichTextBox)("txtDescripcion").Text)
-        Assert.Equal(150D, Ctl(Of NumericUpDown)("txtMonto").Value)
+        ' Each click on a row loads its movement into the editor, with no message.
+        Dim vistos As New List(Of String)
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub()
+                                                          For Each fila As Integer In {0, 1, 0}
+                                                              ClicEnFila(grilla, fila)
+                                                              vistos.Add(Ctl(Of RichTextBox)("txtDescripcion").Text & " " & CInt(Ctl(Of NumericUpDown)("txtMonto").Value))
+                                                          Next
+                                                      End Sub))
+        Assert.Equal({"Consulta 150", "Radiografía 50", "Consulta 150"}, vistos)
         Ctl(Of RichTextBox)("txtDescripcion").Text = "Consulta y limpieza"
         Ctl(Of NumericUpDown)("txtMonto").Value = 200
         Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnModificarMovimiento"))))
-        mov = Assert.Single(Movimientos(p1))
+        mov = Movimientos(p1).Single(Function(m) m.PIdMovimiento = mov.PIdMovimiento)
         Assert.Equal("Consulta y limpieza", mov.PDescripcion)
         Assert.Equal(200D, mov.PDebe)
-        Assert.Equal(Importe(200), Ctl(Of Label)("lblSaldoPesos").Text)
+        Assert.Equal(Importe(250), Ctl(Of Label)("lblSaldoPesos").Text)
 
-        grilla.Rows(0).Selected = True
+        ' A second click on the selected row empties the editor and leaves no row selected; a third selects it again.
+        ClicEnFila(grilla, 0)
+        ClicEnFila(grilla, 0)
+        Assert.Equal("", Ctl(Of RichTextBox)("txtDescripcion").Text)
+        Assert.Empty(grilla.SelectedRows)
+        ClicEnFila(grilla, 0)
         Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("btnELiminarMovimiento"))))
-        Assert.Empty(Movimientos(p1))
-        Assert.Equal(0, grilla.Rows.Count)
-        Assert.Equal(Importe(0), Ctl(Of Label)("lblSaldoPesos").Text)
+        Assert.Equal("Radiografía", Assert.Single(Movimientos(p1)).PDescripcion)
+        Assert.Equal(1, grilla.Rows.Count)
+        Assert.Equal(Importe(50), Ctl(Of Label)("lblSaldoPesos").Text)
     End Sub
 
     <Fact>
@@ -271,52 +284,73 @@ Public Class PacienteTests
         Pestana("TPCita")
         ElegirOdontologo("cboOdontologos")
 
-        Dim modales As List(Of String) = ConModales(Sub() Clic(Ctl(Of Button)("BtnAgregarCita")),
-            Sub(f)
-                If TypeOf f Is IUABMCita Then
-                    f.Controls.Find("txtHoraSeleccionada", True)(0).Text = "10:00"
-                    CType(f.Controls.Find("btnGuardar", True)(0), Button).PerformClick()
-                Else
-                    f.Close()
-                End If
-            End Sub)
+        For Each hora As String In {"10:00", "11:00"}
+            Dim modales As List(Of String) = ConModales(Sub() Clic(Ctl(Of Button)("BtnAgregarCita")),
+                Sub(f)
+                    If TypeOf f Is IUABMCita Then
+                        f.Controls.Find("txtHoraSeleccionada", True)(0).Text = hora
+                        CType(f.Controls.Find("btnGuardar", True)(0), Button).PerformClick()
+                    Else
+                        f.Close()
+                    End If
+                End Sub)
+            Assert.Equal({"IUABMCita"}, modales.ToArray)
+        Next
 
-        Assert.Equal({"IUABMCita"}, modales.ToArray)
-        Dim cita As Cita = Assert.Single(Fachada.instancia.CargarCitasXPaciente(p1.PIdPaciente).Cast(Of Cita))
+        Assert.Equal(2, Fachada.instancia.CargarCitasXPaciente(p1.PIdPaciente).Count)
         Dim grilla As DataGridView = Ctl(Of DataGridView)("DGVCitas")
-        Assert.Equal(1, grilla.Rows.Count)
+        Assert.Equal(2, grilla.Rows.Count)
+        Dim clicada As Integer = CInt(grilla.Rows(0).Cells(0).Value)
 
-        grilla.Rows(0).Selected = True
-        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAsistio"))))
+        ' Clicks on the rows, the first again last, show no message; Faltó marks the row clicked (a new cita counts as attended).
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub()
+                                                          For Each fila As Integer In {0, 1, 0}
+                                                              ClicEnFila(grilla, fila)
+                                                          Next
+                                                          Clic(Ctl(Of Button)("btnFalto"))
+                                                      End Sub))
 
-        Assert.Equal(Cita.ASISTIO, Fachada.instancia.CargarCitaXId(cita.PIdCita).Pasistencia)
-        Assert.Equal("1", Ctl(Of Label)("lblCantAsistio").Text)
-        Assert.Equal(Color.Green, grilla.Rows(0).Cells(7).Style.BackColor)
+        Assert.Equal({clicada}, Fachada.instancia.CargarCitasXPaciente(p1.PIdPaciente).Cast(Of Cita).Where(Function(c) c.Pasistencia = Cita.FALTO).Select(Function(c) c.PIdCita))
+        Assert.Equal("1", Ctl(Of Label)("lblCantFalto").Text)
+        Assert.Equal(Color.Red, grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = clicada).Cells(7).Style.BackColor)
     End Sub
 
     <Fact>
     Public Sub CuotaSeAgregaYSeQuita()
         ElegirPaciente(p1)
-        Ctl(Of TextBox)("txtDescripcionCuota").Text = "Ortodoncia"
-        Ctl(Of NumericUpDown)("NUDValorCuota").Value = 500
-        Ctl(Of NumericUpDown)("NUDCantidadCuotas").Value = 10
-        Ctl(Of ComboBox)("CboDiacuota").Text = "5"
+        For Each descripcion As String In {"Ortodoncia", "Implante"}
+            Ctl(Of TextBox)("txtDescripcionCuota").Text = descripcion
+            Ctl(Of NumericUpDown)("NUDValorCuota").Value = 500
+            Ctl(Of NumericUpDown)("NUDCantidadCuotas").Value = 10
+            Ctl(Of ComboBox)("CboDiacuota").Text = "5"
+            ' The question about generating this month's movement is answered No.
+            Assert.Equal(1, Respondiendo(DialogResult.No, Sub() Clic(Ctl(Of Button)("BtnAgregarCuota"))))
+        Next
 
-        ' The question about generating this month's movement is answered No.
-        Assert.Equal(1, Respondiendo(DialogResult.No, Sub() Clic(Ctl(Of Button)("BtnAgregarCuota"))))
-
-        Dim cuota As Cuota = Assert.Single(Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente).Cast(Of Cuota))
-        Assert.Equal("Ortodoncia", cuota.PDescripcion)
+        Dim cuota As Cuota = Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente).Cast(Of Cuota).Single(Function(c) c.PDescripcion = "Ortodoncia")
         Assert.Equal(5, cuota.PDia)
         Assert.True(cuota.PActiva)
         Assert.Empty(Movimientos(p1))
         Dim grilla As DataGridView = Ctl(Of DataGridView)("DGVCuotas")
-        Assert.Equal(1, grilla.Rows.Count)
+        Assert.Equal(2, grilla.Rows.Count)
 
-        grilla.Rows(0).Selected = True
+        ' Each click on a row shows its plan, with no message.
+        Dim vistos As New List(Of String)
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub()
+                                                          For Each fila As Integer In {0, 1, 0}
+                                                              ClicEnFila(grilla, fila)
+                                                              vistos.Add(Ctl(Of TextBox)("txtDescripcionCuota").Text)
+                                                          Next
+                                                      End Sub))
+        Assert.Equal({"Ortodoncia", "Implante", "Ortodoncia"}, vistos)
+        ' A second click on the selected row empties the form and leaves no row selected; a third selects it again.
+        ClicEnFila(grilla, 0)
+        Assert.Equal("", Ctl(Of TextBox)("txtDescripcionCuota").Text)
+        Assert.Empty(grilla.SelectedRows)
+        ClicEnFila(grilla, 0)
         Assert.Equal(1, Respondiendo(DialogResult.Yes, Sub() Clic(Ctl(Of Button)("BtnQuitarCuota"))))
 
-        Assert.Empty(Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente))
-        Assert.Equal(0, grilla.Rows.Count)
+        Assert.Equal("Implante", Assert.Single(Fachada.instancia.CargarCuotasXPaciente(p1.PIdPaciente).Cast(Of Cuota)).PDescripcion)
+        Assert.Equal(1, grilla.Rows.Count)
     End Sub
 End Class

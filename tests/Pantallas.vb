@@ -136,6 +136,21 @@ Public Module Pantallas
     End Sub
 
     ''' <summary>
+    ''' Clicks a grid's cell as the mouse does: the grid's own mouse-down and mouse-up at the cell's
+    ''' middle (the first visible column when none is given), then the work the click posted runs.
+    ''' </summary>
+    Public Sub ClicEnFila(ByVal dgv As DataGridView, ByVal fila As Integer, Optional ByVal columna As Integer = -1)
+        If columna < 0 Then columna = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index
+        If Not dgv.Rows(fila).Displayed Then dgv.FirstDisplayedScrollingRowIndex = fila
+        Dim celda As Rectangle = dgv.GetCellDisplayRectangle(columna, fila, False)
+        Dim raton As New MouseEventArgs(MouseButtons.Left, 1, celda.X + celda.Width \ 2, celda.Y + celda.Height \ 2, 0)
+        For Each evento As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {raton})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box (Mono's keeps it in a private field); Nothing for another form.
     ''' </summary>
     Public Function TextoDelMensaje(ByVal f As Form) As String

@@ -200,6 +200,12 @@ Public Class IUABMCita
     End Sub
 
     Private Sub dgvHora_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvHora.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf dgvHora_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub dgvHora_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         If Me.dgvHora.SelectedCells.Count > 0 Then
             Me.txtHoraSeleccionada.Text = Fachada.instancia.AjustarYRedondiarHorarios(Me.dgvHora.SelectedCells(0).Value.ToString())
             ' The search length and date are copied along with the time, so the booking matches

@@ -638,6 +638,12 @@ Public Class IUCaja
     ''' selection. The next click on it marks it as selected again.
     ''' </summary>
     Private Sub dgvCajaMovimientos_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCajaMovimientos.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf dgvCajaMovimientos_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub dgvCajaMovimientos_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
 
         Try
             If Me.dgvCajaMovimientos.Rows.Count > 0 Then
@@ -664,10 +670,10 @@ Public Class IUCaja
     Private Sub dgvCajaMovimientos_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvCajaMovimientos.SelectionChanged
         Try
             If Me.otraBandera Then
-                If Me.dgvCajaMovimientos.SelectedCells.Count > 0 Then
-                    ' The value of the first selected cell is used as the movement id. The
-                    ' opening-balance row carries id 0.
-                    Me.unMovimientoSeleccionado = Fachada.instancia.CargarCajaMovimientoXIdEnCaja(Me.unaCaja, Me.dgvCajaMovimientos.SelectedCells(0).Value)
+                If Me.dgvCajaMovimientos.SelectedRows.Count > 0 Then
+                    ' The selected row's first cell holds the movement id. The opening-balance
+                    ' row carries id 0.
+                    Me.unMovimientoSeleccionado = Fachada.instancia.CargarCajaMovimientoXIdEnCaja(Me.unaCaja, Me.dgvCajaMovimientos.SelectedRows(0).Cells(0).Value)
                     If Me.unMovimientoSeleccionado IsNot Nothing Then
                         Me.txtConcepto.Text = Me.unMovimientoSeleccionado.PConcepto
                         If Me.unMovimientoSeleccionado.PUnaMoneda.PIdMoneda = 1 Then

@@ -383,6 +383,12 @@ Partial Public Class IUConfig
     End Sub
 
     Private Sub dgvHorariosOdontologos_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvHorariosOdontologos.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf dgvHorariosOdontologos_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub dgvHorariosOdontologos_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         ' A second click on the selected row clears the selection and the fields.
         If rowIndexSeleccionado <> e.RowIndex Then
             rowIndexSeleccionado = e.RowIndex

@@ -352,9 +352,9 @@ Partial Public Class IUGestionPaciente
     Private Sub dgvCuentasCorrientes_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvCuentasCorrientes.SelectionChanged
 
         Try
-            If dgvCuentasCorrientes.SelectedCells.Count > 0 Then
-                ' The first selected cell's value is read as the movement id.
-                unMovimientoSeleccionado = Fachada.instancia.CargarMovimientoXIdEnCuentaCorriente(UnaCuenta, CInt(dgvCuentasCorrientes.SelectedCells(0).Value))
+            If dgvCuentasCorrientes.SelectedRows.Count > 0 Then
+                ' The selected row's first cell holds the movement id.
+                unMovimientoSeleccionado = Fachada.instancia.CargarMovimientoXIdEnCuentaCorriente(UnaCuenta, CInt(dgvCuentasCorrientes.SelectedRows(0).Cells(0).Value))
 
                 If unMovimientoSeleccionado IsNot Nothing Then
                     txtDescripcion.Text = unMovimientoSeleccionado.PDescripcion
@@ -468,6 +468,12 @@ Partial Public Class IUGestionPaciente
     End Sub
 
     Private Sub dgvCuentasCorrientes_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCuentasCorrientes.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf dgvCuentasCorrientes_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub dgvCuentasCorrientes_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         If dgvCuentasCorrientes.Rows.Count > 0 Then
             ' A second click on an already selected row deselects it and blanks the fields. A
             ' third click selects it again.

@@ -265,12 +265,12 @@ Partial Public Class IUGestionPaciente
       Try
          ' Cleared first so that an empty selection leaves no cita from an earlier row.
          unaCitaSeleccionada = Nothing
-         'Si hay alguna celda seleccionada, cargo la cita seleccionada
-         If DGVCitas.SelectedCells.Count > 0 Then
+         'Si hay alguna fila seleccionada, cargo la cita seleccionada
+         If DGVCitas.SelectedRows.Count > 0 Then
             ' Only the id is filled in. Every handler reloads the full Cita with CargarCitaXId
             ' before using it.
             unaCitaSeleccionada = New Cita
-            unaCitaSeleccionada.PIdCita = DGVCitas.SelectedCells(0).Value
+            unaCitaSeleccionada.PIdCita = DGVCitas.SelectedRows(0).Cells(0).Value
          End If
       Catch ex As Exception
          MsgBox(ex.Message, MsgBoxStyle.Exclamation)

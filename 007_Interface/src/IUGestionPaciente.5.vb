@@ -623,6 +623,12 @@ Partial Public Class IUGestionPaciente
     End Sub
 
     Private Sub DGVCuotas_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVCuotas.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf DGVCuotas_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub DGVCuotas_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         Try
             If DGVCuotas.Rows.Count > 0 Then
                 ' A second click on the row that is already selected clears the form and the
@@ -647,7 +653,7 @@ Partial Public Class IUGestionPaciente
     End Sub
 
     Private Sub DGVCuotas_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVCuotas.SelectionChanged
-        If DGVCuotas.SelectedCells.Count > 0 Then
+        If DGVCuotas.SelectedRows.Count > 0 Then
             ' The probe holds only the id, and caargarAttrCuota swaps it for the matching full
             ' entry from ListaCuotas.
             CuotaSeleccionada = New Cuota

@@ -299,6 +299,12 @@ Public Class IUTrabajosLaboratorio
     End Sub
 
     Private Sub DGVTrabajos_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVTrabajos.CellClick
+        ' Mono raises CellClick at mouse-down, before the grid moves the selection to the clicked row
+        ' (Windows raises it after): the click is handled once the selection has moved.
+        Me.BeginInvoke(New DataGridViewCellEventHandler(AddressOf DGVTrabajos_ClicTrasLaSeleccion), sender, e)
+    End Sub
+
+    Private Sub DGVTrabajos_ClicTrasLaSeleccion(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
 
         ' Any error in this handler is silently ignored. Only errors from the info window are
         ' shown.
