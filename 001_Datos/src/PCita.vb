@@ -111,7 +111,7 @@ Public Class PCita
 
         Dim strFechaDesde As String
         If todaLaAgenda Then
-            strFechaDesde = "2010" & "-" & Date.Today.AddMonths(-1).Month & "-" & Date.Today.Day
+            strFechaDesde = "2010" & "-" & "1" & "-" & "1"
         Else
             strFechaDesde = Now.AddMonths(-1).Year & "-" & Now.AddMonths(-1).Month & "-" & Now.AddMonths(-1).Day
         End If
