@@ -80,7 +80,7 @@ Public Class PCitaPaciente
             End If
             Return dataset
         Catch ex As Exception
-
+            Throw New Exception(" Disculpe, no he podido cargar. " & ex.Message)
         End Try
     End Function
 
