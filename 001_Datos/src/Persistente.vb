@@ -154,6 +154,8 @@ Public MustInherit Class Persistente
             miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
+        Finally
+            miConexion.Close()
         End Try
 
         miConexion.Close()
@@ -186,6 +188,8 @@ Public MustInherit Class Persistente
             miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
+        Finally
+            miConexion.Close()
         End Try
     End Function
 
@@ -209,6 +213,8 @@ Public MustInherit Class Persistente
             miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
+        Finally
+            miConexion.Close()
         End Try
 
     End Function
