@@ -166,6 +166,8 @@ Public Class PersistenteGestion
             ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
             unaConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
+        Finally
+            unaConexion.Close()
         End Try
 
     End Function
@@ -191,6 +193,8 @@ Public Class PersistenteGestion
             ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
             unaConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
+        Finally
+            unaConexion.Close()
         End Try
 
     End Function
