@@ -165,6 +165,8 @@ Public Class PersistenteGlob
             ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
             unaConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
+        Finally
+            unaConexion.Close()
         End Try
 
     End Function
@@ -190,6 +192,8 @@ Public Class PersistenteGlob
             ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
             unaConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
+        Finally
+            unaConexion.Close()
         End Try
 
     End Function
