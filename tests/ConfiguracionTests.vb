@@ -226,6 +226,11 @@ Public Class ConfiguracionTests
                            Escribir(iu, "txtHorarioDesde", "09:00")
                            Escribir(iu, "txtHorarioHasta", "12:00")
                            Clic(iu, "btnHorariosAgregar")
+                           ' A range that holds the one stored is refused.
+                           Elegir(iu, "cboHorariosDia", Horario.MARTES)
+                           Escribir(iu, "txtHorarioDesde", "08:00")
+                           Escribir(iu, "txtHorarioHasta", "13:00")
+                           Clic(iu, "btnHorariosAgregar")
                            vistos.Add(grilla(dgv))
                        End Sub)
             Assert.Equal("martes 09:00-12:00", Assert.Single(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo)).ToString())
@@ -247,7 +252,7 @@ Public Class ConfiguracionTests
                        End Sub)
             Assert.Equal({"", "09:00-12:00", "09:00-12:00", "09:00", "  :0", "09:00-13:30", ""}, vistos)
             Assert.Empty(Fachada.instancia.CargarHorariosXOdontologo(od.PIdOdontologo))
-            Assert.Equal({"El horario se ingresó correctamente.", "El horario se modificó correctamente.", "¿Desea continuar con la operación?", "El horario se eliminó correctamente."}, mensajes)
+            Assert.Equal({"El horario se ingresó correctamente.", "Rango de horario incorrecto.", "El horario se modificó correctamente.", "¿Desea continuar con la operación?", "El horario se eliminó correctamente."}, mensajes)
         Finally
             BorrarOdontologo(od)
         End Try

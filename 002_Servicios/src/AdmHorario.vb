@@ -40,6 +40,9 @@ Public Class AdmHorario
                 If (CDate(unHorario.PHoraHasta) >= CDate(horarioApoyo.PHoraDesde) And CDate(unHorario.PHoraHasta) <= CDate(horarioApoyo.PHoraHasta)) Then
                     Throw New Exception("Rango a ingresar incorrecto.")
                 End If
+                If (CDate(unHorario.PHoraDesde) <= CDate(horarioApoyo.PHoraDesde) And CDate(unHorario.PHoraHasta) >= CDate(horarioApoyo.PHoraHasta)) Then
+                    Throw New Exception("Rango de horario incorrecto.")
+                End If
             End If
         Next
         unHorario.Guardar()
@@ -84,6 +87,9 @@ Public Class AdmHorario
                     End If
                     If (CDate(unHorario.PHoraHasta) >= CDate(horarioApoyo.PHoraDesde) And CDate(unHorario.PHoraHasta) <= CDate(horarioApoyo.PHoraHasta)) Then
                         Throw New Exception("Rango a ingresar incorrecto.")
+                    End If
+                    If (CDate(unHorario.PHoraDesde) <= CDate(horarioApoyo.PHoraDesde) And CDate(unHorario.PHoraHasta) >= CDate(horarioApoyo.PHoraHasta)) Then
+                        Throw New Exception("Rango de horario incorrecto.")
                     End If
                 End If
             End If
