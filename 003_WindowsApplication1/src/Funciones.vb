@@ -234,11 +234,15 @@ Public Class Funciones
         mMensaje.Priority = MailPriority.Normal 'Prioridad (Alta, baja o normal)
 
         mSmtp = New SmtpClient()
-        mSmtp.Host = UnMail.pHost 'ó p.e: smtp.servidor.com
-        mSmtp.Credentials = New NetworkCredential(mail, Contraseña)
-        mSmtp.EnableSsl = True
-        mSmtp.Send(mMensaje)
-        mMensaje.Dispose()
+        Try
+            mSmtp.Host = UnMail.pHost 'ó p.e: smtp.servidor.com
+            mSmtp.Credentials = New NetworkCredential(mail, Contraseña)
+            mSmtp.EnableSsl = True
+            mSmtp.Send(mMensaje)
+        Finally
+            mSmtp.Dispose()
+            mMensaje.Dispose()
+        End Try
         Return True
 
     End Function
