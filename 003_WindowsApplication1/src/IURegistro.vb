@@ -72,6 +72,7 @@ Public Class IURegistro
                     Me.Cursor = Cursors.Default
                 Catch ex As Exception
                     Me.Cursor = Cursors.Default
+                    Throw
                 End Try
                 Me.Cursor = Cursors.Default
                 Dim myFilePath As String = IO.Path.Combine(Application.StartupPath, "MyOdonto.exe")
