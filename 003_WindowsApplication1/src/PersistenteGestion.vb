@@ -68,6 +68,8 @@ Public Class PersistenteGestion
         Catch ex As MySqlException
             conn.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbNewLine & vbNewLine & ex.ErrorCode & " " & ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Function
 
@@ -87,6 +89,8 @@ Public Class PersistenteGestion
         Catch ex As MySqlException
             conn.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbNewLine & vbNewLine & ex.ErrorCode & " " & ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Function
 
