@@ -123,7 +123,9 @@ Public Class PersistenteGlob
             miComando.Connection = conn
             miComando.CommandText = cadenaSQL
 
-            Return miComando.ExecuteNonQuery()
+            Dim filas As Integer = miComando.ExecuteNonQuery()
+            conn.Close()
+            Return filas
         Catch ex As MySqlException
             conn.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbNewLine & vbNewLine & ex.ErrorCode & " " & ex.Message)
@@ -140,6 +142,7 @@ Public Class PersistenteGlob
             miComando.Connection = conn
             miComando.CommandText = cadenaSQL
             miComando.ExecuteNonQuery()
+            conn.Close()
             ' LastInsertedId is a Long; returning it as Integer throws OverflowException once the
             ' id exceeds Integer.MaxValue.
             Return miComando.LastInsertedId
