@@ -67,6 +67,7 @@ Public Class Plan
             Dim fila As DSPLan.PLANRow
             fila = ObjetoCast.PLAN.Rows(Indice)
             Me.IdPlan = fila.IdPlan
+            Me.Nombre = fila.Nombre
             Me.pCostoAnual = fila.CostoAnual
             Me.CostoMensual = fila.CostoMensual
             Me.CostoUnico = fila.UnicoCosto
