@@ -260,6 +260,12 @@ Public Class Funciones
                                           + " Where id_Actualizacion = (Select MAX(id_Actualizacion)" _
                                           + " from ACTUALIZACIONES where IDPC='" + Replace(IdPC, "'", "''") + "' AND id_SubPrograma=" + CType(idsubprog, String) + ")", dsActGeneral, "Actualizaciones")
             indexAct = 0
+            If dsActGeneral.Actualizaciones.Rows.Count = 0 Then
+                Dim sinRegistro As New Actualizacion
+                sinRegistro.pId_Subprograma = idsubprog
+                sinRegistro.pIdActualizacion = 0
+                ultimaActSubProg.Add(sinRegistro)
+            End If
             For Each rowActGeneral In dsActGeneral.Actualizaciones.Rows
 
                 Dim actuali As New Actualizacion
@@ -272,7 +278,7 @@ Public Class Funciones
         Next
 
 
-        ' When the PC has no record for any subprogram, every subprogram's updates for the client
+        ' When ultimaActSubProg is empty, every subprogram's updates for the client
         ' are fetched from id 0.
         If (ultimaActSubProg.Count = 0) Then
 
@@ -296,8 +302,8 @@ Public Class Funciones
             Next
         Else
 
-            ' Only subprograms with a recorded update on this PC are queried here. Each one starts
-            ' after its own last recorded id.
+            ' Every subprogram is queried here. Each one starts after its own last recorded id on
+            ' this PC, or after 0 when it has none.
             For Each act As Actualizacion In ultimaActSubProg
 
                 ' pId_Subprograma from the recorded row is used as id_programa in this table.
