@@ -16,7 +16,9 @@ Public Class IUUpdate
             Dim archivo = i.ToString + ".jpg"
 
             Dim path As String = Application.StartupPath + "\" + p.pNombre + "\" + archivo
+            Dim anterior As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(path)
+            If anterior IsNot Nothing Then anterior.Dispose()
             If (i < 7) Then
                 i = i + 1
             Else
