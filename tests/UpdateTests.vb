@@ -40,7 +40,7 @@ Public Class UpdateTests
         Dim zip As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m zipfile -c """ & IO.Path.Combine(carpetaVersion, "SW", "programa.zip") & """ Plantillas/") With {.UseShellExecute = False, .WorkingDirectory = contenido})
         zip.WaitForExit()
         IO.File.WriteAllText(IO.Path.Combine(carpetaVersion, "BD", "script.sql"),
-                             "CREATE TABLE PRUEBA_U1 (Id INT);" & vbLf & "INSERT INTO PRUEBA_U1 VALUES (" & idPrograma & ")")
+                             "CREATE TABLE PRUEBA_U1 (Id INT, Texto VARCHAR(20));" & vbLf & "INSERT INTO PRUEBA_U1 VALUES (" & idPrograma & ", 'uno; dos');" & vbLf)
         Ejecutar("central", "INSERT INTO PROGRAMA (id_programa, nombre, generico, id_progpadre, precio) VALUES (@p, @n, 1, 0, 0)", ("@p", idPrograma), ("@n", nombre))
         Ejecutar("central", "INSERT INTO ACTUALIZACIONES (id_actualizacion, nro_actualizacion, id_programa, id_cliente, Descripcion, Fecha, Tipo) VALUES (@p, @nro, @p, 0, 'Prueba', CURDATE(), 3)",
                  ("@p", idPrograma), ("@nro", "1.0." & idPrograma))
@@ -55,6 +55,7 @@ Public Class UpdateTests
             Dim leeme As String = IO.Path.Combine(carpeta.Ruta, "Plantillas", "leeme.txt")
             Assert.Equal("version " & idPrograma, IO.File.ReadAllText(leeme))
             Assert.Equal(idPrograma, CInt(Consultar(bdCliente, "SELECT Id FROM PRUEBA_U1").Rows(0)(0)))
+            Assert.Equal("uno; dos", CStr(Consultar(bdCliente, "SELECT Texto FROM PRUEBA_U1").Rows(0)(0)))
             Dim registradas = Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES")
             Assert.Equal(1, registradas.Rows.Count)
             Assert.Equal(idPrograma, CInt(registradas.Rows(0)("id_Actualizacion")))

@@ -18,6 +18,7 @@ Module Inicio
     Public yaSeACtualizoBD As Integer
     Public CarpetaEXE As String
     Dim ProcesoEspera As Threading.Thread
+    Dim FormListo As New Threading.ManualResetEvent(False)
 
     Function Main(ByVal CmdArgs() As String) As Integer
         Try
@@ -36,6 +37,7 @@ Module Inicio
             DescargarUpdate()
             ProcesoEspera.Abort()
         Catch ex As Exception
+            If ProcesoEspera IsNot Nothing Then ProcesoEspera.Abort()
             MsgBox("Ocurrio un Error al actualizar." + ex.Message, MsgBoxStyle.Critical)
         End Try
         Return 0
@@ -43,6 +45,7 @@ Module Inicio
     Private Sub EjecutarEspera()
         ProcesoEspera = New Threading.Thread(AddressOf MostrariImagenes)
         ProcesoEspera.Start()
+        FormListo.WaitOne()
     End Sub
 
 
@@ -51,6 +54,7 @@ Module Inicio
         Dim io As New IUUpdate()
         iuupdate = io
         io.p = Programa
+        FormListo.Set()
         io.ShowDialog()
     End Sub
 
@@ -87,6 +91,7 @@ Module Inicio
                 End If
 
             End If
+            iuupdate.total = 0
             For Each archivo As String In archivosSW
 
                 Try
@@ -109,7 +114,7 @@ Module Inicio
 
                         iuupdate.total = iuupdate.total + 1
                     Catch exc As Exception
-
+                        actualizar = False
                     End Try
                 End Try
             Next
@@ -121,7 +126,7 @@ Module Inicio
 
                         Dim contents As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath + "\" + archivos)
                         iuupdate.fin = True
-                        For Each sqL As String In contents.Split(";")
+                        For Each sqL As String In DividirSentencias(contents)
                             PPersiste.EjecutarNonQuery(sqL)
                         Next
                         File.Delete(Application.StartupPath + "\" + archivos.ToString)
@@ -145,6 +150,33 @@ Module Inicio
         Diagnostics.Process.Start(startInfo)
         Environment.Exit(1)
     End Sub
+    Private Function DividirSentencias(texto As String) As System.Collections.Generic.List(Of String)
+        Dim lista As New System.Collections.Generic.List(Of String)
+        Dim actual As New System.Text.StringBuilder()
+        Dim comilla As Char = ChrW(0)
+        Dim i As Integer = 0
+        While i < texto.Length
+            Dim c As Char = texto(i)
+            actual.Append(c)
+            If comilla <> ChrW(0) Then
+                If c = "\"c AndAlso i + 1 < texto.Length Then
+                    i += 1
+                    actual.Append(texto(i))
+                ElseIf c = comilla Then
+                    comilla = ChrW(0)
+                End If
+            ElseIf c = "'"c OrElse c = """"c OrElse c = "`"c Then
+                comilla = c
+            ElseIf c = ";"c Then
+                actual.Length -= 1
+                If actual.ToString().Trim() <> "" Then lista.Add(actual.ToString())
+                actual.Clear()
+            End If
+            i += 1
+        End While
+        If actual.ToString().Trim() <> "" Then lista.Add(actual.ToString())
+        Return lista
+    End Function
     Public Function DescargarArchivo(localFile As String, remoteFile As String, host As String, username As String, password As String) As Object
         Dim path As String = (host + remoteFile)
         Dim request As FtpWebRequest = WebRequest.Create(path)
