@@ -116,6 +116,7 @@ Public Class PPersiste
             Throw New Exception("Error al ejecutar consulta SQL: " + vbNewLine + vbNewLine + CStr(ex.ErrorCode) + " " + ex.Message)
 
         End Try
+        conexion.Close()
         Return laId
     End Function
 
@@ -125,7 +126,9 @@ Public Class PPersiste
         Try
             elComando.Connection = conexion
             elComando.CommandText = cadenaSQL
-            Return elComando.ExecuteNonQuery()
+            Dim filas As Integer = elComando.ExecuteNonQuery()
+            conexion.Close()
+            Return filas
         Catch ex As MySqlException
             conexion.Close()
 
@@ -140,7 +143,9 @@ Public Class PPersiste
             elComando.Connection = conexion
             elComando.CommandText = cadenaSQL
             elComando.Parameters.AddRange(parametros)
-            Return elComando.ExecuteNonQuery()
+            Dim filas As Integer = elComando.ExecuteNonQuery()
+            conexion.Close()
+            Return filas
         Catch ex As MySqlException
             conexion.Close()
 
