@@ -266,6 +266,12 @@ Public Class Actualizacion
             ' FromDataSet takes a row index, so the counter restarts for each subprogram's
             ' dataset.
             i = 0
+            If unDataSetSubprograma.Actualizaciones.Rows.Count = 0 Then
+                Dim sinRegistro As New Actualizacion
+                sinRegistro.pId_Subprograma = idsp
+                sinRegistro.pIdActualizacion = 0
+                listaelemenos1.Add(sinRegistro)
+            End If
             For Each actualizacionesRow In unDataSetSubprograma.Actualizaciones.Rows
                 Dim nuevaActualizacion As New Actualizacion
                 nuevaActualizacion.FromDataSet(unDataSetSubprograma, i)
@@ -275,9 +281,8 @@ Public Class Actualizacion
             Next
         Next
 
-        ' When no subprogram has a record for this PC, every client row of every subprogram is
-        ' listed. Once any subprogram has a record, only those subprograms are queried and the
-        ' rest are not.
+        ' When listaelemenos1 is empty, every client row of every subprogram is listed. Otherwise
+        ' each subprogram is queried after its own last recorded id, or after 0 when it has none.
         If listaelemenos1.Count = 0 Then
             For Each sp As Integer In SubProgramas
                 Dim ActualizacionesSPcliente As DataSet
