@@ -112,6 +112,7 @@ Public Class Plan
         If ds.PLAN.Rows.Count > 0 Then
             FILA = ds.PLAN.Rows(Indice)
             Me.IdPlan = FILA.IdPlan
+            Me.Nombre = FILA.Nombre
             Me.pCostoAnual = FILA.CostoAnual
             Me.CostoMensual = FILA.CostoMensual
             ' The source column is named UnicoCosto, while the field is CostoUnico.
