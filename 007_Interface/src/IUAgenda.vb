@@ -93,6 +93,7 @@ Partial Public Class IUAgenda
                 Dim fieldID As New AppointmentCustomFieldMapping("IdCita", "IdCita")
                 Dim fieldAsistencia As New AppointmentCustomFieldMapping("Asistencia", "Asistencia")
 
+                SchedulerStorage1.Appointments.CustomFieldMappings.Clear()
                 SchedulerStorage1.Appointments.CustomFieldMappings.Add(fieldID)
                 SchedulerStorage1.Appointments.CustomFieldMappings.Add(fieldSubject)
                 SchedulerStorage1.Appointments.CustomFieldMappings.Add(fieldDesde)
