@@ -130,6 +130,7 @@ Public Class IUConfiguracionInicial
                     MyBase.Cursor = Cursors.Default
                 Catch ex As Exception
                     MyBase.Cursor = Cursors.Default
+                    Throw
                 End Try
             End If
             Me.Close()
