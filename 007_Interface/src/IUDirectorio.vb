@@ -34,7 +34,7 @@ Public Class IUDirectorio
     Private Sub btnModificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModificar.Click
         If dgvDirectorio.SelectedCells.Count > 0 Then
             Dim contacto As New Contacto
-            contacto.PIdContacto = CInt(dgvDirectorio.SelectedCells(0).Value)
+            contacto.PIdContacto = CInt(dgvDirectorio.SelectedCells(0).OwningRow.Cells(0).Value)
             Dim i As Integer = listaContactos.IndexOf(contacto)
             contacto = listaContactos.Item(i)
             Dim IUCont As New IUABMContacto(listaContactos, contacto, Me)
@@ -51,7 +51,7 @@ Public Class IUDirectorio
                 If MsgBox("¿Desea continuar con la operación?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim contacto As New Contacto
-                    contacto.PIdContacto = CInt(dgvDirectorio.SelectedCells(0).Value)
+                    contacto.PIdContacto = CInt(dgvDirectorio.SelectedCells(0).OwningRow.Cells(0).Value)
                     Servicios.Fachada.instancia.EliminarContacto(contacto)
                     listaContactos.Remove(contacto)
                     Me.CargarListaContactos()
