@@ -105,6 +105,7 @@ Public Class ExcelTests
     <Fact>
     Public Sub CadaExportacionEscribeLosDatosDeLaBase()
         Dim unContacto As Contacto = Nothing
+        Dim otros As New List(Of Odontologo)
         Try
             Dim p As Paciente = NuevoPaciente(od)
             Dim cuenta As CuentaCorriente = Fachada.instancia.CargarCuentaCorrienteXPaciente(p)
@@ -134,11 +135,17 @@ Public Class ExcelTests
             Assert.Equal({"09:30 - 10:00", p.ToString, "Control"}, {h.Cells("A" & r + 3).Text, h.Cells("B" & r + 3).Text, h.Cells("C" & r + 3).Text})
 
             h = Exportar("optExportarCaja", "caja.xlsx")
-            r = Fila(h, "A", "Caja de " & od.PApellido & " " & od.PNombre & " " & Ctl(Of ComboBox)("cboMes").Text & " " & Date.Today.Year)
+            Dim titulo = Function(o As Odontologo) "Caja de " & o.PApellido & " " & o.PNombre & " " & Ctl(Of ComboBox)("cboMes").Text & " " & Date.Today.Year
+            r = Fila(h, "A", titulo(od))
             Assert.NotEqual(0, r)
             Assert.Equal(Caja.ABIERTA, h.Cells("A" & r + 1).Text)
             Assert.Equal({CajaMovimiento.EGRESO, "Materiales", "General", "30", "-30"},
                          {h.Cells("B" & r + 6).Text, h.Cells("C" & r + 6).Text, h.Cells("E" & r + 6).Text, h.Cells("G" & r + 6).Text, h.Cells("H" & r + 6).Text})
+            ' A dentist with no cash of the month keeps its heading above the next dentist's.
+            otros.AddRange({NuevoOdontologo(), NuevoOdontologo()})
+            NuevaCaja(otros(1))
+            h = Exportar("optExportarCaja", "caja2.xlsx")
+            Assert.InRange(Fila(h, "A", titulo(otros(0))), 1, Fila(h, "A", titulo(otros(1))) - 1)
 
             h = Exportar("optExportarDirectorio", "directorio.xlsx")
             r = Fila(h, "A", unContacto.PNombre)
@@ -146,6 +153,7 @@ Public Class ExcelTests
                          {h.Cells("B" & r).Text, h.Cells("C" & r).Text, h.Cells("D" & r).Text, h.Cells("F" & r).Text, h.Cells("G" & r).Text})
         Finally
             If unContacto IsNot Nothing Then Intentar(Sub() Fachada.instancia.EliminarContacto(unContacto))
+            otros.ForEach(AddressOf BorrarOdontologo)
         End Try
     End Sub
 

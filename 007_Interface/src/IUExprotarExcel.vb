@@ -844,6 +844,8 @@ Public Class IUExprotarExcel
 
                     cont = cont + 2
 
+                Else
+                    cont = cont + 2
                 End If
 
             Next
@@ -1020,7 +1022,7 @@ Public Class IUExprotarExcel
                         Try
                             Servicios.Fachada.instancia.GuardarPaciente(unPaciente)
                         Catch ex As Exception
-
+                            cont = cont + 1
                         End Try
 
                     End If
@@ -1031,7 +1033,11 @@ Public Class IUExprotarExcel
                 dgvPacientes.Rows.Clear()
 
 
-                MsgBox("El proceso se realizó correctamente.", MsgBoxStyle.Information)
+                If cont > 0 Then
+                    MsgBox("No se pudieron guardar " & cont & " pacientes.", MsgBoxStyle.Exclamation)
+                Else
+                    MsgBox("El proceso se realizó correctamente.", MsgBoxStyle.Information)
+                End If
 
             End If
 
