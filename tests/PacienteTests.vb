@@ -247,11 +247,18 @@ Public Class PacienteTests
         Ctl(Of NumericUpDown)("txtMonto").Value = 5
         Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("btnAgregarMovimiento"))))
         Assert.Equal({36, 36}, Movimientos(p1).Select(Function(m) m.PNroPieza))
-        ' Another tooth lists only its own; a second click on it lists them all again.
+        ' Another tooth lists only its own, its highlighted movement highlighted; a second click on it lists them all again.
+        Ctl(Of ComboBox)("cboPieza").Text = "11"
+        Ctl(Of RichTextBox)("txtDescripcion").Text = "Corona"
+        Ctl(Of NumericUpDown)("txtMonto").Value = 5
+        Ctl(Of CheckBox)("ChkDestacado").Checked = True
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub()
+                                                          Clic(Ctl(Of Button)("btnAgregarMovimiento"))
+                                                          SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
+                                                      End Sub))
+        Assert.Equal(Color.YellowGreen, Assert.Single(grilla.Rows.Cast(Of DataGridViewRow)).Cells(1).Style.BackColor)
         SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
-        Assert.Equal(0, grilla.Rows.Count)
-        SoltarBoton(Ctl(Of PictureBox)("d11a"), MouseButtons.Left)
-        Assert.Equal(2, grilla.Rows.Count)
+        Assert.Equal(3, grilla.Rows.Count)
     End Sub
 
     <Fact>

@@ -119,7 +119,11 @@ Partial Public Class IUGestionPaciente
                 End If
             End If
 
-            If unMovimiento.PDestacado = True Then
+            ' unaFilaDG counts the rows added, so it is the index of this movement's row when it got
+            ' one.
+            Dim filaAgregada As Boolean = dgvCuentasCorrientes.Rows.Count > unaFilaDG
+
+            If unMovimiento.PDestacado = True AndAlso filaAgregada Then
                 If (PictureDiente IsNot Nothing) AndAlso (CInt(PictureDiente.Tag) = unMovimiento.PNroPieza) Then
                     dgvCuentasCorrientes.Rows(unaFilaDG).Cells(1).Style.BackColor = Color.YellowGreen
                 ElseIf PictureDiente Is Nothing Then
@@ -127,7 +131,9 @@ Partial Public Class IUGestionPaciente
                 End If
             End If
 
-            unaFilaDG += 1
+            If filaAgregada Then
+                unaFilaDG += 1
+            End If
         Next
 
 
