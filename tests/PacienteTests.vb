@@ -320,6 +320,11 @@ Public Class PacienteTests
         Assert.Equal({clicada}, Fachada.instancia.CargarCitasXPaciente(p1.PIdPaciente).Cast(Of Cita).Where(Function(c) c.Pasistencia = Cita.FALTO).Select(Function(c) c.PIdCita))
         Assert.Equal("1", Ctl(Of Label)("lblCantFalto").Text)
         Assert.Equal(Color.Red, grilla.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = clicada).Cells(7).Style.BackColor)
+
+        ' A patient with no citas shows none of the first one's counts.
+        ElegirPaciente(p2)
+        Assert.Equal("0", Ctl(Of Label)("lblCantFalto").Text)
+        Assert.Equal("No tiene cita pendiente en la agenda", Ctl(Of Label)("lblProxCita").Text)
     End Sub
 
     <Fact>

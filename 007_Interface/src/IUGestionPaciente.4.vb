@@ -50,8 +50,8 @@ Partial Public Class IUGestionPaciente
                ' Odontologos are fetched only when there are citas. With no citas the grid loop
                ' never reads listaOdontolgos.
                listaOdontolgos = Fachada.instancia.CargarOdontologos()
-               SetiarProximaCita()
             End If
+            SetiarProximaCita()
          Else
             ' With no patient the label gets a blank, and the grid stays empty from
             ' LimpiarDatosCitas.
