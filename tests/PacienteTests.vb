@@ -355,6 +355,13 @@ Public Class PacienteTests
                                                           Next
                                                       End Sub))
         Assert.Equal({"Ortodoncia", "Implante", "Ortodoncia"}, vistos)
+        ' The Down key moves to the next plan, which Modificar changes; a click on the first still shows the first.
+        GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grilla, {New KeyEventArgs(Keys.Down)})
+        Assert.Equal("Implante", Ctl(Of TextBox)("txtDescripcionCuota").Text)
+        Ctl(Of NumericUpDown)("NUDValorCuota").Value = 600
+        Assert.Equal(0, Respondiendo(DialogResult.OK, Sub() Clic(Ctl(Of Button)("BtnModificarCuota"))))
+        ClicEnFila(grilla, 0)
+        Assert.Equal("Ortodoncia", Ctl(Of TextBox)("txtDescripcionCuota").Text)
         ' A second click on the selected row empties the form and leaves no row selected; a third selects it again.
         ClicEnFila(grilla, 0)
         Assert.Equal("", Ctl(Of TextBox)("txtDescripcionCuota").Text)

@@ -33,12 +33,12 @@ Public Class IUAgregarImagenes
     Sub CargarImagen(ByVal uriFoto As String)
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim fileReader As New FileStream(uriFoto, System.IO.FileMode.Open)
-            Dim imgfoto As Image = Image.FromStream(fileReader)
-            ' Igual que la foto del paciente: la copia de 512x384 se toma antes de cerrar el
-            ' archivo.
-            imagenSeleccionada = New Bitmap(imgfoto, 512, 384)
-            fileReader.Close()
+            Using fileReader As New FileStream(uriFoto, System.IO.FileMode.Open)
+                Dim imgfoto As Image = Image.FromStream(fileReader)
+                ' Igual que la foto del paciente: la copia de 512x384 se toma antes de cerrar el
+                ' archivo.
+                imagenSeleccionada = New Bitmap(imgfoto, 512, 384)
+            End Using
             PictureBox1.Image = imagenSeleccionada
             txtNombre.Text = Path.GetFileNameWithoutExtension(uriFoto)
             txtDescripcion.Text = ""

@@ -711,9 +711,9 @@ Partial Public Class IUGestionPaciente
                 Dim unaC As Cuota = New Cuota(PacienteSeleccionado, txtDescripcionCuota.Text, NUDValorCuota.Value, _
                                             esta, NUDCantidadCuotas.Value, CInt(CboDiacuota.Text), Now, 0)
                 unaC.PIdCuota = CuotaSeleccionada.PIdCuota
-                ' rowIndexSeleccionadoCuota must be the selected row's index. At -1 the assignment
-                ' throws, and the Catch reports it.
-                ListaCuotas.Item(rowIndexSeleccionadoCuota) = unaC
+                ' The selected grid row's index is also the list index. With no selected row the
+                ' lookup throws, and the Catch reports it.
+                ListaCuotas.Item(DGVCuotas.SelectedRows(0).Index) = unaC
                 Fachada.instancia.ModificarCuota(unaC)
                 DGVCuotas.Rows(DGVCuotas.SelectedRows(0).Index).Cells(1).Value = txtDescripcionCuota.Text
                 DGVCuotas.Rows(DGVCuotas.SelectedRows(0).Index).Cells(2).Value = NUDValorCuota.Value
@@ -818,6 +818,7 @@ Partial Public Class IUGestionPaciente
             Me.Cursor = Cursors.Default
             IUInformes.Show()
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
@@ -836,15 +837,19 @@ Partial Public Class IUGestionPaciente
                     ' The dialog filter only limits what is offered. FileMode.Open still throws if
                     ' the file is gone.
                     fileReader = New FileStream(uriFoto, System.IO.FileMode.Open)
-                    Dim imgfoto As Image = Image.FromStream(fileReader)
-                    ' The photo is always scaled to exactly 512x384, whatever its shape. A
-                    ' 1024x768 image simply halves, but a 1000x1000 image is squeezed to 512 wide
-                    ' by 384 tall.
-                    Dim bm As Bitmap = New Bitmap(imgfoto, 512, 384)
-                    ' Image.FromStream needs its stream open for as long as that image is used, so
-                    ' the independent Bitmap copy is taken before the stream closes, and only the
-                    ' copy is kept and shown.
-                    fileReader.Close() 'Close the filestream.
+                    Dim bm As Bitmap
+                    Try
+                        Dim imgfoto As Image = Image.FromStream(fileReader)
+                        ' The photo is always scaled to exactly 512x384, whatever its shape. A
+                        ' 1024x768 image simply halves, but a 1000x1000 image is squeezed to 512 wide
+                        ' by 384 tall.
+                        bm = New Bitmap(imgfoto, 512, 384)
+                        ' Image.FromStream needs its stream open for as long as that image is used, so
+                        ' the independent Bitmap copy is taken before the stream closes, and only the
+                        ' copy is kept and shown.
+                    Finally
+                        fileReader.Close() 'Close the filestream.
+                    End Try
 
                     ' The encoded string is stored on the patient before ModificarPaciente saves
                     ' it, so the saved record holds the resized image.
