@@ -41,7 +41,7 @@ Public Class IUInformePacientes
                 Return od
             End If
         Next
-        Return Nothing
+        Return unOdontologo
     End Function
 
     Private Sub txtFiltroNombre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFiltroNombre.TextChanged
@@ -86,6 +86,7 @@ Public Class IUInformePacientes
             IUInformes.Show()
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
