@@ -32,7 +32,7 @@ Public Class IUInformes
         txt = rpt.Section2.ReportObjects("Text15")
         txt.Text = "Saldo " + monedaSecundaria
         rpt.SetDataSource(Servicios.Fachada.instancia.CargarInformeCuentaCorrienteXPaciente(idPaciente))
-        CrystalReportViewer.ReportSource = rpt
+        MostrarInforme(rpt)
     End Sub
 
     Public Sub CargarInformeCaja(ByVal unaCaja As Dominio.Caja, ByVal monedaLocal As String, _
@@ -75,7 +75,7 @@ Public Class IUInformes
             Else
                 rpt.SetDataSource(Servicios.Fachada.instancia.CargarInformeCaja(unaCaja, Dia))
             End If
-            CrystalReportViewer.ReportSource = rpt
+            MostrarInforme(rpt)
         End If
     End Sub
 
@@ -84,7 +84,7 @@ Public Class IUInformes
         ' The query is keyed on the current time, so the same call can give different rows at
         ' different moments.
         rpt.SetDataSource(Servicios.Fachada.instancia.CargarInformeMensajeDeTexto(Now))
-        CrystalReportViewer.ReportSource = rpt
+        MostrarInforme(rpt)
     End Sub
 
     Public Sub CargarInformeCuentaCorrienteXIdLaboratorios(ByVal idLaboratorio As Integer, ByVal monedaLocal As String, ByVal monedaSecundaria As String)
@@ -107,7 +107,7 @@ Public Class IUInformes
         txt = rpt.Section2.ReportObjects("Text13")
         txt.Text = "Saldo " + monedaSecundaria
         rpt.SetDataSource(Servicios.Fachada.instancia.CargarInformeCuentaCorrienteXIdLaboratorios(idLaboratorio))
-        CrystalReportViewer.ReportSource = rpt
+        MostrarInforme(rpt)
     End Sub
 
     ''' <summary>
@@ -116,7 +116,7 @@ Public Class IUInformes
     Public Sub CargarInformePaciente(ByVal ds As System.Data.DataSet)
         Dim rpt As New EntidadesDeNegocio.CRInformePacientes
         rpt.SetDataSource(ds)
-        CrystalReportViewer.ReportSource = rpt
+        MostrarInforme(rpt)
     End Sub
 
     Public Sub CargarInformeAsistenciaXPaciente(ByVal Paciente As String, ByVal CantAsistencia As String, ByVal CantFalto As String, ByVal CantFaltoSinAviso As String, ByVal ds As System.Data.DataSet)
@@ -131,7 +131,7 @@ Public Class IUInformes
         txt.Text = "Faltó: " + CantFalto
         txt = rpt.Section1.ReportObjects("txtFaltoSinAviso")
         txt.Text = "Faltó sin aviso: " + CantFaltoSinAviso
-        CrystalReportViewer.ReportSource = rpt
+        MostrarInforme(rpt)
     End Sub
 
     ''' <summary>
@@ -139,5 +139,14 @@ Public Class IUInformes
     ''' </summary>
     Private Sub btnELiminarMovimiento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnELiminarMovimiento.Click
         Me.Close()
+    End Sub
+
+    Private Sub MostrarInforme(ByVal rpt As ReportDocument)
+        Dim anterior As ReportDocument = TryCast(CrystalReportViewer.ReportSource, ReportDocument)
+        CrystalReportViewer.ReportSource = rpt
+        If anterior IsNot Nothing Then
+            anterior.Close()
+            anterior.Dispose()
+        End If
     End Sub
 End Class
