@@ -405,6 +405,7 @@ Public Class IULogin
                     txtUsuarioNombre.Text = ""
                     txtUsuarioPassword.Text = ""
                 Else
+                    Me.Cursor = Cursors.Default
                     MsgBox("Usuario o contraseña incorrecto." + vbCrLf + "Recuerde que para ingresar a configuración por defecto debe utilizar el" + vbCrLf + "usuario: admin " + vbCrLf + "contraseña: admin" + vbCrLf + "Atención: Estos datos pueden ser modificados.", MsgBoxStyle.Information)
 
                 End If
