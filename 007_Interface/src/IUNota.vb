@@ -140,7 +140,7 @@ Public Class IUNota
     Private Sub BtnBorrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBorrar.Click
 
         ' PIdNota 0 means the note was never saved, so there is nothing to delete through Fachada.
-        ' The window closes even if EliminarNota throws.
+        ' The window stays open if EliminarNota throws.
         If Me.Unanota.PIdNota <> 0 Then
 
             Try
@@ -151,6 +151,8 @@ Public Class IUNota
 
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                Return
             End Try
 
 
@@ -243,6 +245,7 @@ Public Class IUNota
 
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
 
 
@@ -250,6 +253,8 @@ Public Class IUNota
 
             If Not (Me.Unanota.PCoordenadaX = Me.Location.X And Me.Unanota.PCoordenadaY = Me.Location.Y And Me.Unanota.PTexto = Me.txtNota.Text) Then
 
+                Dim puntoAnterior As New Point(Me.Unanota.PCoordenadaX, Me.Unanota.PCoordenadaY)
+                Dim textoAnterior As String = Me.Unanota.PTexto
                 Me.Unanota.PCoordenadaX = Me.Location.X
                 Me.Unanota.PCoordenadaY = Me.Location.Y
                 Me.Unanota.PTexto = Me.txtNota.Text
@@ -262,6 +267,10 @@ Public Class IUNota
 
                 Catch ex As Exception
                     Me.Cursor = Cursors.Default
+                    Me.Unanota.PCoordenadaX = puntoAnterior.X
+                    Me.Unanota.PCoordenadaY = puntoAnterior.Y
+                    Me.Unanota.PTexto = textoAnterior
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
 
 
