@@ -1,5 +1,6 @@
 -- Stand-in for the maker's central server (ConfigGlob.ini lines 3-9): its clients, programs, plans, the
--- trusted date, the mail queue and the updates, as the setup program, the updater and 005/001 read them.
+-- trusted date, the mail queue and the updates, as the setup program, the updater, Dominio and Datos read
+-- them.
 -- Reference rows only: program 6 (the clinic program), plans 1-3 and today in `fechas`. No client
 -- (no licence is made) and no update.
 

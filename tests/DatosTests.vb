@@ -2,7 +2,7 @@ Imports Datos
 Imports EntidadesDeNegocio
 
 ''' <summary>
-''' Las clases P* de 001 contra la base real (MariaDB). Cada prueba crea sus propias filas y las
+''' Las clases P* de Datos contra la base real (MariaDB). Cada prueba crea sus propias filas y las
 ''' borra al final: otras pruebas usan la misma base a la vez.
 ''' </summary>
 Public Class DatosTests
@@ -103,7 +103,7 @@ Public Class DatosTests
 
 #End Region
 
-#Region "Faltas corregidas en 001"
+#Region "Faltas corregidas en Datos"
 
     <Fact>
     Public Sub VaciarCuentaDeLaboratorioBorraSusMovimientosYNoLosDeUnPaciente()

@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 Imports WindowsApplication1
 
 ''' <summary>
-''' The setup program (003) behind its internet check, which refuses here: registration (S2), the paid
+''' The setup program (WindowsApplication1) behind its internet check, which refuses here: registration (S2), the paid
 ''' plan (S3), the client number by e-mail (S4) and setting up a PC (S5), through its own forms.
 ''' </summary>
 Public Class SetupTests
@@ -48,7 +48,7 @@ Public Class SetupTests
             Assert.Equal(1, m.Rows.Count)
             Assert.Contains(r.Nro, CStr(m.Rows(0)("Cuerpo")))
 
-            ' Config.ini as 001 reads it: the client's database, created and loaded from the clinic schema
+            ' Config.ini as Datos reads it: the client's database, created and loaded from the clinic schema
             Dim bd = Instalacion.ConConfig(r.ConfigIni, Function() Datos.Persistente.EjecutarSQL("SELECT DATABASE() AS bd, COUNT(*) AS n FROM MONEDAS", Nothing, "t"))
             Assert.Equal("valledor_" & r.Nro, CStr(bd.Tables("t").Rows(0)("bd")), ignoreCase:=True)
             Assert.Equal(2L, CLng(bd.Tables("t").Rows(0)("n")))
@@ -197,7 +197,7 @@ Public Module Instalacion
 
     Public Sub Preparar()
         If preparada Then Return
-        For Each archivo As String In {"stubs/cmd.exe", "stubs/mysql.exe", "007_Interface/src/myodontobd.sql"}
+        For Each archivo As String In {"stubs/cmd.exe", "stubs/mysql.exe", "Interface/src/myodontobd.sql"}
             IO.File.Copy(IO.Path.Combine(Raiz, archivo), IO.Path.Combine(Application.StartupPath, IO.Path.GetFileName(archivo)), True)
         Next
         Dim ajustes = DirectCast(GetType(MDI).Assembly.GetType("WindowsApplication1.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)

@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' The updater (004) run as IULogin.AutoUpdate runs it: UpDate.exe in the Update folder of a program
+''' The updater (UpDate) run as IULogin.AutoUpdate runs it: UpDate.exe in the Update folder of a program
 ''' folder, started with its six arguments, against a local FTP server standing in for the maker's.
 ''' The client is registered through the setup program in that folder; the program and its updates are
 ''' this test's own rows in the central database.

@@ -1,5 +1,5 @@
 ' Stand-in for the enums and option classes of DevExpress.XtraScheduler (DevExpress WinForms suite): no
-' package registry serves DevExpress. Only the values 007_Interface's designers and code name; the options
+' package registry serves DevExpress. Only the values Interface's designers and code name; the options
 ' are kept, only ActiveViewType and the views' times change what the scheduler stand-in shows.
 Namespace DevExpress.XtraScheduler
 

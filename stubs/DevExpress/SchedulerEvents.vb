@@ -1,5 +1,5 @@
 ' Stand-in for the event arguments and handlers of DevExpress.XtraScheduler.SchedulerControl (DevExpress
-' WinForms suite): no package registry serves DevExpress. Only the members 007_Interface's handlers read.
+' WinForms suite): no package registry serves DevExpress. Only the members Interface's handlers read.
 Imports DevExpress.Utils.Menu
 
 Namespace DevExpress.XtraScheduler

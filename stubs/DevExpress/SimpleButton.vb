@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraEditors.SimpleButton of the DevExpress WinForms suite: no package registry
-' serves DevExpress. It is a plain Windows Forms Button with the properties 007_Interface's designers set.
+' serves DevExpress. It is a plain Windows Forms Button with the properties Interface's designers set.
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraEditors

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.Utils (enums, AppearanceObject, TextOptions) of the DevExpress WinForms suite:
-' no package registry serves DevExpress, so this holds only what 007_Interface's designers set.
+' no package registry serves DevExpress, so this holds only what Interface's designers set.
 Imports System.Drawing.Drawing2D
 
 Namespace DevExpress.Utils
