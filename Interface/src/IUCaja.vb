@@ -720,7 +720,6 @@ Public Class IUCaja
                 If chkHabilitarDias.Checked Then dia = Me.cboDia.Text
                 If Me.unaCaja.PCajaMovimientos.Count = 0 Then Throw New Exception("No hay movimientos para imprimir.")
                 Me.Cursor = Cursors.WaitCursor
-                Dim informes As IUInformes = New IUInformes
                 IUInformes.CargarInformeCaja(Me.unaCaja, CType(Me.listaMonedas(0), Dominio.Moneda).PSimbolo, CType(Me.listaMonedas(1), Dominio.Moneda).PSimbolo, dia, Me.cboMes.Text, Me.getNumeroMesXStrMes(Me.cboMes.Text), Me.cboAño.Text, Me.chkVerTodos.Checked)
                 IUInformes.MdiParent = Me.MdiParent
                 IUInformes.BringToFront()

@@ -185,7 +185,6 @@ Public Class IUCuentaLaboratio
 
                 Me.Cursor = Cursors.WaitCursor
 
-                Dim unaIU As New IUInformes()
                 IUInformes.CargarInformeCuentaCorrienteXIdLaboratorios(DirectCast(Me.cboLaboratorio.SelectedItem, Dominio.Laboratorio).PIdLaboratorio, DirectCast(Me.listaMonedas(0), Dominio.Moneda).PSimbolo, DirectCast(Me.listaMonedas(1), Dominio.Moneda).PSimbolo)
                 IUInformes.MdiParent = Me.MdiParent
                 IUInformes.BringToFront()

@@ -811,7 +811,6 @@ Partial Public Class IUGestionPaciente
 
             End If
             Me.Cursor = Cursors.WaitCursor
-            Dim ventanaInforme As New IUInformes()
             IUInformes.CargarInformeAsistenciaXPaciente(cboPacientes.Text, lblCantAsistio.Text, lblCantFalto.Text, lblCantFaltoSinAviso.Text, uraInf)
             IUInformes.MdiParent = Me.MdiParent
             IUInformes.BringToFront()

@@ -78,7 +78,6 @@ Public Class IUInformePacientes
             End If
 
             Me.Cursor = Cursors.WaitCursor
-            Dim unInformeDeOdontologos As New IUInformes()
             IUInformes.CargarInformePaciente(dsListado)
             IUInformes.MdiParent = Me.MdiParent
             IUInformes.BringToFront()
