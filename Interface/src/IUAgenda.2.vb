@@ -96,17 +96,17 @@ Partial Public Class IUAgenda
             ' Not reached when Asistencia is "3". The three items below only ever write 0, 1 or 2.
             ' Like the check above, it reads SelectedAppointments(0), so it relies on an
             ' appointment being selected when this menu opens.
-            Dim menuRobots As DevExpress.Utils.Menu.DXSubMenuItem = New DevExpress.Utils.Menu.DXSubMenuItem("Asistencia ")
-            menuRobots.BeginGroup = True
+            Dim menuAsistencia As DevExpress.Utils.Menu.DXSubMenuItem = New DevExpress.Utils.Menu.DXSubMenuItem("Asistencia ")
+            menuAsistencia.BeginGroup = True
 
-            Dim itemSubirNivelRobots As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Faltó", New EventHandler(AddressOf Me.MenuItemFalto_Click), ImageList1.Images(1))
-            menuRobots.Items.Add(itemSubirNivelRobots)
-            Dim itemDisminuirNivelRobots As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Faltó sin aviso", New EventHandler(AddressOf Me.MenuItemFaltoSinAviso_Click), ImageList1.Images(2))
-            menuRobots.Items.Add(itemDisminuirNivelRobots)
-            Dim itemAsistencia As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Asistió ", New EventHandler(AddressOf Me.MenuItemMarcarAsistio_Click), ImageList1.Images(0))
-            menuRobots.Items.Add(itemAsistencia)
+            Dim itemFalto As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Faltó", New EventHandler(AddressOf Me.MenuItemFalto_Click), ImageList1.Images(1))
+            menuAsistencia.Items.Add(itemFalto)
+            Dim itemFaltoSinAviso As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Faltó sin aviso", New EventHandler(AddressOf Me.MenuItemFaltoSinAviso_Click), ImageList1.Images(2))
+            menuAsistencia.Items.Add(itemFaltoSinAviso)
+            Dim itemAsistio As DevExpress.Utils.Menu.DXMenuItem = New DevExpress.Utils.Menu.DXMenuItem("Asistió ", New EventHandler(AddressOf Me.MenuItemMarcarAsistio_Click), ImageList1.Images(0))
+            menuAsistencia.Items.Add(itemAsistio)
 
-            CType(e.Menu, DevExpress.Utils.Menu.DXPopupMenu).Items.Add(menuRobots)
+            CType(e.Menu, DevExpress.Utils.Menu.DXPopupMenu).Items.Add(menuAsistencia)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)

@@ -117,8 +117,8 @@ Public Class IUExprotarExcel
 
             Cursor = Cursors.WaitCursor
 
-            Dim listaOdontologos = Servicios.Fachada.instancia.CargarPacientes()
-            Dim listaOdontologos2 = Servicios.Fachada.instancia.CargarOdontologos()
+            Dim listaPacientes = Servicios.Fachada.instancia.CargarPacientes()
+            Dim listaOdontologos = Servicios.Fachada.instancia.CargarOdontologos()
 
             Dim listaConvenios = Servicios.Fachada.instancia.CargarConvenios()
 
@@ -172,33 +172,33 @@ Public Class IUExprotarExcel
             Dim cont As Integer = 2
 
 
-            Dim unOdontologo As Dominio.Paciente
+            Dim unPaciente As Dominio.Paciente
 
-            For Each unOdontologo In listaOdontologos
+            For Each unPaciente In listaPacientes
 
-                unOdontologo.PUnConvenio = getConvenioXId(unOdontologo.PUnConvenio.PIdConvenio, listaConvenios)
-                unOdontologo.PUnOdontologo = getOdontologoXId(unOdontologo.PUnOdontologo.PIdOdontologo, listaOdontologos2)
+                unPaciente.PUnConvenio = getConvenioXId(unPaciente.PUnConvenio.PIdConvenio, listaConvenios)
+                unPaciente.PUnOdontologo = getOdontologoXId(unPaciente.PUnOdontologo.PIdOdontologo, listaOdontologos)
 
-                excelWorksheet.Cells("A" & cont).Value = unOdontologo.PNombre
-                excelWorksheet.Cells("B" & cont).Value = unOdontologo.PApellido
-                excelWorksheet.Cells("C" & cont).Value = unOdontologo.PCi
-                excelWorksheet.Cells("D" & cont).Value = unOdontologo.PTelefono
-                excelWorksheet.Cells("E" & cont).Value = unOdontologo.PCelular
-                excelWorksheet.Cells("F" & cont).Value = unOdontologo.PDireccion
-                excelWorksheet.Cells("G" & cont).Value = unOdontologo.PMail
-                excelWorksheet.Cells("H" & cont).Value = unOdontologo.PFechaNac.ToShortDateString
-                excelWorksheet.Cells("I" & cont).Value = unOdontologo.PUnConvenio.PNombre
-                excelWorksheet.Cells("J" & cont).Value = unOdontologo.PUnOdontologo.PNombre
-                excelWorksheet.Cells("K" & cont).Value = unOdontologo.PFichaRX
-                excelWorksheet.Cells("L" & cont).Value = unOdontologo.PPin
-                excelWorksheet.Cells("M" & cont).Value = unOdontologo.PAlteracionesSistemicas
-                excelWorksheet.Cells("N" & cont).Value = unOdontologo.PTomaMedicamentosr
-                excelWorksheet.Cells("O" & cont).Value = unOdontologo.PAlteracionesMusculares
-                excelWorksheet.Cells("P" & cont).Value = unOdontologo.PAlteracionesArticulares
-                excelWorksheet.Cells("Q" & cont).Value = unOdontologo.PEstadoOclusion
-                excelWorksheet.Cells("R" & cont).Value = unOdontologo.PProtesis
-                excelWorksheet.Cells("S" & cont).Value = unOdontologo.PEstadoGingivoPeriodonta
-                excelWorksheet.Cells("T" & cont).Value = unOdontologo.PExamenExtrabucal
+                excelWorksheet.Cells("A" & cont).Value = unPaciente.PNombre
+                excelWorksheet.Cells("B" & cont).Value = unPaciente.PApellido
+                excelWorksheet.Cells("C" & cont).Value = unPaciente.PCi
+                excelWorksheet.Cells("D" & cont).Value = unPaciente.PTelefono
+                excelWorksheet.Cells("E" & cont).Value = unPaciente.PCelular
+                excelWorksheet.Cells("F" & cont).Value = unPaciente.PDireccion
+                excelWorksheet.Cells("G" & cont).Value = unPaciente.PMail
+                excelWorksheet.Cells("H" & cont).Value = unPaciente.PFechaNac.ToShortDateString
+                excelWorksheet.Cells("I" & cont).Value = unPaciente.PUnConvenio.PNombre
+                excelWorksheet.Cells("J" & cont).Value = unPaciente.PUnOdontologo.PNombre
+                excelWorksheet.Cells("K" & cont).Value = unPaciente.PFichaRX
+                excelWorksheet.Cells("L" & cont).Value = unPaciente.PPin
+                excelWorksheet.Cells("M" & cont).Value = unPaciente.PAlteracionesSistemicas
+                excelWorksheet.Cells("N" & cont).Value = unPaciente.PTomaMedicamentosr
+                excelWorksheet.Cells("O" & cont).Value = unPaciente.PAlteracionesMusculares
+                excelWorksheet.Cells("P" & cont).Value = unPaciente.PAlteracionesArticulares
+                excelWorksheet.Cells("Q" & cont).Value = unPaciente.PEstadoOclusion
+                excelWorksheet.Cells("R" & cont).Value = unPaciente.PProtesis
+                excelWorksheet.Cells("S" & cont).Value = unPaciente.PEstadoGingivoPeriodonta
+                excelWorksheet.Cells("T" & cont).Value = unPaciente.PExamenExtrabucal
 
                 cont += 1
 
@@ -239,7 +239,7 @@ Public Class IUExprotarExcel
 
             Cursor = Cursors.WaitCursor
 
-            Dim listaOdontologos = Servicios.Fachada.instancia.CargarContactos()
+            Dim listaContactos = Servicios.Fachada.instancia.CargarContactos()
 
             '''Generación del archivo-''''
             Dim excelPackge As New OfficeOpenXml.ExcelPackage(New FileInfo(rutaDescarga))
@@ -264,17 +264,17 @@ Public Class IUExprotarExcel
 
             Dim cont As Integer = 2
 
-            Dim unOdontologo As Dominio.Contacto
+            Dim unContacto As Dominio.Contacto
 
-            For Each unOdontologo In listaOdontologos
+            For Each unContacto In listaContactos
 
-                excelWorksheet.Cells("A" & cont).Value = unOdontologo.PNombre
-                excelWorksheet.Cells("B" & cont).Value = unOdontologo.PTelefono
-                excelWorksheet.Cells("C" & cont).Value = unOdontologo.PCategoria
-                excelWorksheet.Cells("D" & cont).Value = unOdontologo.PDireccion
-                excelWorksheet.Cells("E" & cont).Value = unOdontologo.PFax
-                excelWorksheet.Cells("F" & cont).Value = unOdontologo.PMail
-                excelWorksheet.Cells("G" & cont).Value = unOdontologo.PPaginaWeb
+                excelWorksheet.Cells("A" & cont).Value = unContacto.PNombre
+                excelWorksheet.Cells("B" & cont).Value = unContacto.PTelefono
+                excelWorksheet.Cells("C" & cont).Value = unContacto.PCategoria
+                excelWorksheet.Cells("D" & cont).Value = unContacto.PDireccion
+                excelWorksheet.Cells("E" & cont).Value = unContacto.PFax
+                excelWorksheet.Cells("F" & cont).Value = unContacto.PMail
+                excelWorksheet.Cells("G" & cont).Value = unContacto.PPaginaWeb
 
                 cont += 1
 
