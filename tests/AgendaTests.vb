@@ -7,7 +7,7 @@ Imports DevExpress.XtraScheduler
 Imports DevExpress.Utils.Menu
 
 ''' <summary>
-''' La agenda (C4) como la abre la ventana principal, detrás de la licencia: un gestor entra por
+''' La agenda como la abre la ventana principal, detrás de la licencia: un gestor entra por
 ''' IULogin.login, el menú Agenda abre IUAgenda y se usa como lo hace un usuario (botones, clics en el
 ''' calendario y su menú contextual); el resultado se lee por la Fachada.
 ''' </summary>

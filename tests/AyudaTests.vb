@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C14: the Ayuda menu of the main window hands the manual and the version history to the system,
+''' The Ayuda menu of the main window hands the manual and the version history to the system,
 ''' which opens them with the default program. There is no browser here, and Mono (as Debian builds
 ''' it) runs no URL handler: it looks for the address as a program under the current folder. So a
 ''' stand-in is put there under each address, and it writes down each start.

@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C10, the cash register, as a dentist uses it from the main window's Caja menu (IUCaja): the
+''' The cash register, as a dentist uses it from the main window's Caja menu (IUCaja): the
 ''' month opened, movements added, modified and deleted, totals by currency and by specialty,
 ''' printed, closed. (The Fachada side is in ServiciosCajaTests.)
 ''' </summary>

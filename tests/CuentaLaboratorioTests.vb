@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C8, a laboratory's account, as a dentist uses it from Laboratorios → Cuentas corrientes
+''' A laboratory's account, as a dentist uses it from Laboratorios → Cuentas corrientes
 ''' (IUCuentaLaboratio): balances per currency, a movement added through
 ''' IUAgregarMovimientoLaboratorio (keeping the date picked in the dialog), printed.
 ''' </summary>

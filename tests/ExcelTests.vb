@@ -5,7 +5,7 @@ Imports [Interface]
 Imports OfficeOpenXml
 
 ''' <summary>
-''' Importar / Exportar (C13) as the main window opens it, behind the licence gate: an administrator
+''' Importar / Exportar as the main window opens it, behind the licence gate: an administrator
 ''' logs in through IULogin.login and opens IUExprotarExcel from its menu; the save and open file
 ''' dialogs get a file name typed in, and the written .xlsx is read back with EPPlus. A dentist made
 ''' before the form opens is in its list, and takes the imported patient.

@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C15: the work MDIPrinicipal starts on its own threads when it loads, behind the licence gate (the
+''' The work MDIPrinicipal starts on its own threads when it loads, behind the licence gate (the
 ''' main window built with a loaded user, as IULogin.login builds it).
 ''' </summary>
 Public Class FondoTests

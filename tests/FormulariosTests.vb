@@ -3,9 +3,9 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' The forms of issue 5 as their callers open them, behind the licence gate: the caller's form
-''' is built (not its login), its button handler runs, and the modal dialog it opens is filled
-''' and saved from a timer, as a user would.
+''' The dialogs that other forms open, as their callers open them, behind the licence gate: the
+''' caller's form is built (not its login), its button handler runs, and the modal dialog it opens
+''' is filled and saved from a timer, as a user would.
 ''' </summary>
 Public Class FormulariosTests
     Implements IDisposable
@@ -64,7 +64,7 @@ Public Class FormulariosTests
 #End Region
 
     ''' <summary>
-    ''' C6: the check-up due in the range searched is listed; giving the appointment saves it and moves
+    ''' The check-up due in the range searched is listed; giving the appointment saves it and moves
     ''' the check-up on by its months, which takes it out of the range and off the grid.
     ''' </summary>
     <Fact>
@@ -108,7 +108,7 @@ Public Class FormulariosTests
     End Sub
 
     ''' <summary>
-    ''' C7: a lab job added and then modified through IUABMTrabajo, as IUTrabajosLaboratorio opens
+    ''' A lab job added and then modified through IUABMTrabajo, as IUTrabajosLaboratorio opens
     ''' it; the caller's list and grid show it and the database holds it.
     ''' </summary>
     <Fact>
@@ -171,7 +171,7 @@ Public Class FormulariosTests
     End Sub
 
     ''' <summary>
-    ''' C12: a contact added and then modified through IUABMContacto, as IUDirectorio opens it; the
+    ''' A contact added and then modified through IUABMContacto, as IUDirectorio opens it; the
     ''' directory's list shows it and the database holds it.
     ''' </summary>
     <Fact>
@@ -245,7 +245,7 @@ Public Class FormulariosTests
     End Sub
 
     ''' <summary>
-    ''' C16: the unpaid invoices IULogin.VerificarPagos finds are listed; "Continuar" lets the
+    ''' The unpaid invoices IULogin.VerificarPagos finds are listed; "Continuar" lets the
     ''' program go on, "Salir" leaves pagosVerificados False and the login ends the program.
     ''' </summary>
     <Theory>

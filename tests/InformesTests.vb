@@ -4,7 +4,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C11: the reports of the Informes menu, behind the licence gate: a manager logs in, opens them as
+''' The reports of the Informes menu, behind the licence gate: a manager logs in, opens them as
 ''' a user does, and the report viewer (IUInformes) shows the data read from the database. (The
 ''' statements printed from the patient file, the lab accounts and the cash register are tested
 ''' with those forms and, for their data, through the Fachada; the SMS report, opened from the

@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C16: the licence dialogs as IULogin opens them from its start-up checks, which end at the internet
+''' The licence dialogs as IULogin opens them from its start-up checks, which end at the internet
 ''' check here: the test takes them up behind it, with a trial client registered through the setup
 ''' program's own code and loaded as IULogin.inicializar loads it. The client and what it was billed are
 ''' removed at the end.

@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' C9: the notes of the main window (MDIPrinicipal "Notas" → IUNota), behind the licence gate:
+''' The notes of the main window (MDIPrinicipal "Notas" → IUNota), behind the licence gate:
 ''' a manager logs in and works a note as a user does, through the note's own buttons.
 ''' </summary>
 Public Class NotasTests

@@ -3,7 +3,7 @@ Imports Servicios
 Imports [Interface]
 
 ''' <summary>
-''' The patient file (C5) as the main window opens it, behind the licence gate: a manager logs
+''' The patient file as the main window opens it, behind the licence gate: a manager logs
 ''' in through IULogin.login, the Pacientes menu opens IUGestionPaciente, and each tab's controls
 ''' are used as a user would; the result is read back through the Fachada.
 ''' </summary>

@@ -3,8 +3,8 @@ Imports MySql.Data.MySqlClient
 Imports WindowsApplication1
 
 ''' <summary>
-''' The setup program (WindowsApplication1) behind its internet check, which refuses here: registration (S2), the paid
-''' plan (S3), the client number by e-mail (S4) and setting up a PC (S5), through its own forms.
+''' The setup program (WindowsApplication1) behind its internet check, which refuses here:
+''' registration, the paid plan, the client number by e-mail and setting up a PC, through its own forms.
 ''' </summary>
 Public Class SetupTests
     Public Sub New()

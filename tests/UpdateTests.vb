@@ -11,7 +11,7 @@ Public Class UpdateTests
 
     Private Const UsuarioFtp As String = "actualizaciones@ralrevia.example"
     Private Const ClaveFtp As String = "CONTRASENIA_FTP"
-    Private ReadOnly temporal As String = IO.Path.Combine(IO.Path.GetTempPath(), "u1" & Guid.NewGuid().ToString("N").Substring(0, 8))
+    Private ReadOnly temporal As String = IO.Path.Combine(IO.Path.GetTempPath(), "update" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private ReadOnly carpeta As New CarpetaDePrograma()
     Private ReadOnly carpetaFtp As String = IO.Path.Combine(temporal, "ftp")
     Private ReadOnly idPrograma As Integer = New Random().Next(100000, 900000)
@@ -40,7 +40,7 @@ Public Class UpdateTests
         Dim zip As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m zipfile -c """ & IO.Path.Combine(carpetaVersion, "SW", "programa.zip") & """ Plantillas/") With {.UseShellExecute = False, .WorkingDirectory = contenido})
         zip.WaitForExit()
         IO.File.WriteAllText(IO.Path.Combine(carpetaVersion, "BD", "script.sql"),
-                             "CREATE TABLE PRUEBA_U1 (Id INT, Texto VARCHAR(20));" & vbLf & "INSERT INTO PRUEBA_U1 VALUES (" & idPrograma & ", 'uno; dos');" & vbLf)
+                             "CREATE TABLE PRUEBA_UPDATE (Id INT, Texto VARCHAR(20));" & vbLf & "INSERT INTO PRUEBA_UPDATE VALUES (" & idPrograma & ", 'uno; dos');" & vbLf)
         Ejecutar("central", "INSERT INTO PROGRAMA (id_programa, nombre, generico, id_progpadre, precio) VALUES (@p, @n, 1, 0, 0)", ("@p", idPrograma), ("@n", nombre))
         Ejecutar("central", "INSERT INTO ACTUALIZACIONES (id_actualizacion, nro_actualizacion, id_programa, id_cliente, Descripcion, Fecha, Tipo) VALUES (@p, @nro, @p, 0, 'Prueba', CURDATE(), 3)",
                  ("@p", idPrograma), ("@nro", "1.0." & idPrograma))
@@ -54,19 +54,19 @@ Public Class UpdateTests
             carpeta.Terminar()
             Dim leeme As String = IO.Path.Combine(carpeta.Ruta, "Plantillas", "leeme.txt")
             Assert.Equal("version " & idPrograma, IO.File.ReadAllText(leeme))
-            Assert.Equal(idPrograma, CInt(Consultar(bdCliente, "SELECT Id FROM PRUEBA_U1").Rows(0)(0)))
-            Assert.Equal("uno; dos", CStr(Consultar(bdCliente, "SELECT Texto FROM PRUEBA_U1").Rows(0)(0)))
+            Assert.Equal(idPrograma, CInt(Consultar(bdCliente, "SELECT Id FROM PRUEBA_UPDATE").Rows(0)(0)))
+            Assert.Equal("uno; dos", CStr(Consultar(bdCliente, "SELECT Texto FROM PRUEBA_UPDATE").Rows(0)(0)))
             Dim registradas = Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES")
             Assert.Equal(1, registradas.Rows.Count)
             Assert.Equal(idPrograma, CInt(registradas.Rows(0)("id_Actualizacion")))
-            Assert.Equal("PC-U1", CStr(registradas.Rows(0)("IdPC")))
+            Assert.Equal("PC-PRUEBA", CStr(registradas.Rows(0)("IdPC")))
 
             ' Nothing pending any more: nothing is fetched, the program is started again
             IO.File.Delete(leeme)
             Assert.Equal(1, Actualizar(puerto, registro.Nro))
             Assert.True(carpeta.Ventana("MyOdonto"))
             Assert.False(IO.File.Exists(leeme))
-            Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM PRUEBA_U1").Rows.Count)
+            Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM PRUEBA_UPDATE").Rows.Count)
             Assert.Equal(1, Consultar(bdCliente, "SELECT * FROM ACTUALIZACIONES").Rows.Count)
         Finally
             Ejecutar("central", "DELETE FROM ARCHIVOS_ACTUALIZACION WHERE id_actualizacion=@p", ("@p", idPrograma))
@@ -112,7 +112,7 @@ Public Class UpdateTests
     Private Function Actualizar(ByVal puerto As Integer, ByVal nro As String) As Integer
         Dim config As String = IO.Path.Combine(carpeta.Ruta, "Update", "UpDate.exe.config")
         IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace("ftp://ralrevia.example:21/", "ftp://127.0.0.1:" & puerto & "/"))
-        Dim argumentos As String = String.Join(" ", {CStr(idPrograma), carpeta.Ruta.Replace(" ", "$"), "MyOdonto.exe", nro, "PC-U1", "0"})
+        Dim argumentos As String = String.Join(" ", {CStr(idPrograma), carpeta.Ruta.Replace(" ", "$"), "MyOdonto.exe", nro, "PC-PRUEBA", "0"})
         Using p As Process = carpeta.Iniciar(IO.Path.Combine("Update", "UpDate.exe"), argumentos)
             If Not p.WaitForExit(120000) Then
                 p.Kill()
