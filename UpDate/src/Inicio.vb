@@ -148,6 +148,9 @@ Module Inicio
         Next
         Dim startInfo As New ProcessStartInfo(IO.Path.Combine(CarpetaEXE, Exe))
         Diagnostics.Process.Start(startInfo)
+        ' The window is disposed on its own thread first: under Mono, ending the process with it open
+        ' sometimes fails in a finalizer (exit code 255 instead of 1).
+        If iuupdate.IsHandleCreated Then iuupdate.Invoke(New MethodInvoker(AddressOf iuupdate.Dispose))
         Environment.Exit(1)
     End Sub
     Private Function DividirSentencias(texto As String) As System.Collections.Generic.List(Of String)
