@@ -151,14 +151,11 @@ Public MustInherit Class Persistente
             miDataAdapter.Fill(unDataSet, nombreTabla)
         Catch ex As MySqlException
             ' Only a MySqlException is wrapped, with its error code placed before the message.
-            miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
         Finally
             miConexion.Close()
         End Try
-
-        miConexion.Close()
 
         Return unDataSet
 
@@ -185,7 +182,6 @@ Public MustInherit Class Persistente
             Return miComando.LastInsertedId()
 
         Catch ex As MySqlException
-            miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
         Finally
@@ -210,7 +206,6 @@ Public MustInherit Class Persistente
             ' Returns the number of rows affected.
             Return miComando.ExecuteNonQuery()
         Catch ex As MySqlException
-            miConexion.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbCrLf & vbCrLf & _
                                 ex.ErrorCode & " " & ex.Message)
         Finally

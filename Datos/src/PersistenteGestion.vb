@@ -163,8 +163,7 @@ Public Class PersistenteGestion
 
 
         Catch myMySqlException As MySqlException
-            ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
-            unaConexion.Close()
+            ' Si ocurrió un error con la BD, lanzar error (Finally cierra la conexión)
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
         Finally
             unaConexion.Close()
@@ -190,8 +189,7 @@ Public Class PersistenteGestion
             Return unMySqlCommand.ExecuteNonQuery()
 
         Catch myMySqlException As MySqlException
-            ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
-            unaConexion.Close()
+            ' Si ocurrió un error con la BD, lanzar error (Finally cierra la conexión)
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
         Finally
             unaConexion.Close()

@@ -162,8 +162,7 @@ Public Class PersistenteGlob
 
 
         Catch myMySqlException As MySqlException
-            ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
-            unaConexion.Close()
+            ' Si ocurrió un error con la BD, lanzar error (Finally cierra la conexión)
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
         Finally
             unaConexion.Close()
@@ -189,8 +188,7 @@ Public Class PersistenteGlob
             Return unMySqlCommand.ExecuteNonQuery()
 
         Catch myMySqlException As MySqlException
-            ' Si ocurrió un error con la BD, cerrar conexión y lanzar error
-            unaConexion.Close()
+            ' Si ocurrió un error con la BD, lanzar error (Finally cierra la conexión)
             Throw New Exception("Error al ejecutar consulta SQL: " + vbCrLf + vbCrLf & myMySqlException.ErrorCode & " " + myMySqlException.Message)
         Finally
             unaConexion.Close()

@@ -66,7 +66,6 @@ Public Class PersistenteGestion
 
             Return miComando.ExecuteNonQuery()
         Catch ex As MySqlException
-            conn.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbNewLine & vbNewLine & ex.ErrorCode & " " & ex.Message)
         Finally
             conn.Close()
@@ -87,7 +86,6 @@ Public Class PersistenteGestion
             ' id exceeds Integer.MaxValue.
             Return miComando.LastInsertedId
         Catch ex As MySqlException
-            conn.Close()
             Throw New Exception("Error al ejecutar consulta SQL: " & vbNewLine & vbNewLine & ex.ErrorCode & " " & ex.Message)
         Finally
             conn.Close()
