@@ -123,15 +123,10 @@ Partial Public Class IUGestionPaciente
             ' one.
             Dim filaAgregada As Boolean = dgvCuentasCorrientes.Rows.Count > unaFilaDG
 
-            If unMovimiento.PDestacado = True AndAlso filaAgregada Then
-                If (PictureDiente IsNot Nothing) AndAlso (CInt(PictureDiente.Tag) = unMovimiento.PNroPieza) Then
-                    dgvCuentasCorrientes.Rows(unaFilaDG).Cells(1).Style.BackColor = Color.YellowGreen
-                ElseIf PictureDiente Is Nothing Then
+            If filaAgregada Then
+                If unMovimiento.PDestacado = True Then
                     dgvCuentasCorrientes.Rows(unaFilaDG).Cells(1).Style.BackColor = Color.YellowGreen
                 End If
-            End If
-
-            If filaAgregada Then
                 unaFilaDG += 1
             End If
         Next
