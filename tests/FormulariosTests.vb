@@ -168,6 +168,13 @@ Public Class FormulariosTests
         Assert.Equal(200D, modificado.PCosto)
         Assert.True(modificado.PPago)
         Assert.Equal("SI", dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = nuevo.PIdTrabajo).Cells(9).Value)
+
+        ' A name filter that hides every job drops the picked one: Eliminar deletes nothing.
+        ClicEnFila(dgv, dgv.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(6).Value) = descripciones(1)).Index, 5)
+        Ctl(Of TextBox)(iu, "txtFiltroNombre").Text = Unico("Nadie")
+        Assert.Equal(0, dgv.Rows.Count)
+        Assert.Equal(2, Respondiendo(DialogResult.Yes, Sub() Pulsar(iu, "btnEliminar_Click")))
+        Assert.Single(Fachada.instancia.CargarTrabajos.Cast(Of Trabajo), Function(t) t.PDescripcion = descripciones(1))
     End Sub
 
     ''' <summary>

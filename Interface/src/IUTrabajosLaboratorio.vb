@@ -160,10 +160,10 @@ Public Class IUTrabajosLaboratorio
         Next
 
         'Desmarco el odontólogo seleccionado
+        ' A reload drops the selection, so every action needs a row picked again, also when the
+        ' filters leave the grid empty.
+        TrabajoSeleccionado = Nothing
         If DGVTrabajos.Rows.Count > 0 Then
-            ' A reload drops the selection, so every action needs a row picked again. This happens
-            ' only when the rebuilt grid has rows.
-            TrabajoSeleccionado = Nothing
             If DGVTrabajos.SelectedRows.Count > 0 Then
                 DGVTrabajos.SelectedRows(0).Selected = False
             End If
