@@ -97,6 +97,13 @@ Public Class ServiciosCajaTests
             Assert.Empty(Fachada.instancia.CargarTrabajosXPaciente(unPaciente))
             Assert.Empty(Fachada.instancia.BuscarMovimientoXTrabajo(cargado))
             Assert.Empty(Fachada.instancia.CargarCajaMovimientosXCaja(unaCaja))
+
+            ' An unpaid job takes its charge with it.
+            Dim pendiente As New Trabajo(unLaboratorio, unPaciente, "Perno", 80, Pesos, Date.Today, Date.Today.AddDays(7), Trabajo.PEENDIENTE, False, unOdontologo)
+            Fachada.instancia.GuardarTrabajo(pendiente)
+            Fachada.instancia.EliminarTrabajo(pendiente)
+            cuenta.PMovimientos = Fachada.instancia.CargarMovimientosXCuentaCorrienteLaboratorio(cuenta)
+            Assert.Equal(0D, cuenta.GetSaldo(Pesos))
         Finally
             BorrarOdontologo(unOdontologo)
             BorrarLaboratorio(unLaboratorio)

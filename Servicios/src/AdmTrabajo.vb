@@ -75,19 +75,16 @@ Public Class AdmTrabajo
     Public Function EliminarTrabajo(ByVal unTrabajo As Dominio.Trabajo) As Boolean
 
         If unTrabajo Is Nothing Then Throw New Exception("Seleccione un Trabajo.")
-        ' Linked movements are removed only when the job is marked paid. The job itself is always
-        ' deleted.
-        If unTrabajo.PPago Then
-            Dim unAdmMovimientoLaboratorio As New AdmMovimientoLaboratorio
-            Dim listaMovimientosLab As ArrayList = unAdmMovimientoLaboratorio.BuscarMovimientoXTrabajo(unTrabajo)
-            Dim unAdmCuentaCorrienteLab As New AdmCuentaCorrienteLaboratorio
-            Dim unaCuentaCorrienteLab As CuentaCorrienteLaboratorio = unAdmCuentaCorrienteLab.CargarCuentaCorrienteXLaboratorio(unTrabajo.PLaboratorio)
-            For Each movimiento In listaMovimientosLab
-                If movimiento IsNot Nothing Then
-                    unAdmCuentaCorrienteLab.EliminarMovimientoACuentaCorriente(unaCuentaCorrienteLab, movimiento, unTrabajo.POdontologo, True)
-                End If
-            Next
-        End If
+        ' The movements linked to the job (its charge, and its payment once paid) go with it.
+        Dim unAdmMovimientoLaboratorio As New AdmMovimientoLaboratorio
+        Dim listaMovimientosLab As ArrayList = unAdmMovimientoLaboratorio.BuscarMovimientoXTrabajo(unTrabajo)
+        Dim unAdmCuentaCorrienteLab As New AdmCuentaCorrienteLaboratorio
+        Dim unaCuentaCorrienteLab As CuentaCorrienteLaboratorio = unAdmCuentaCorrienteLab.CargarCuentaCorrienteXLaboratorio(unTrabajo.PLaboratorio)
+        For Each movimiento In listaMovimientosLab
+            If movimiento IsNot Nothing Then
+                unAdmCuentaCorrienteLab.EliminarMovimientoACuentaCorriente(unaCuentaCorrienteLab, movimiento, unTrabajo.POdontologo, True)
+            End If
+        Next
         Return unTrabajo.Eliminar()
 
     End Function
