@@ -74,4 +74,33 @@ Public Class FondoTests
             BorrarOdontologo(unOdontologo)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A database error in that work is shown in a message, and the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub UnErrorDeLaBaseSeMuestraYElProgramaSigue()
+        Dim m As New MDIPrinicipal(NuevoUsuario(TipoUsuario.GESTOR, "clave1"), Nothing)
+        Dim mensajes As New List(Of String)
+        UpdateTests.Ejecutar("myodonto", "RENAME TABLE CUOTAS TO CUOTAS_APARTE, RECORDATORIOS TO RECORDATORIOS_APARTE")
+        Try
+            ConModales(Sub()
+                           m.Show()
+                           m.ProcesoCuotas.Join()
+                           m.ProcesoErroresSMS.Join()
+                           Dim hasta As Date = Now.AddSeconds(10)
+                           While mensajes.Count < 2 AndAlso Now < hasta
+                               Application.DoEvents()
+                               Threading.Thread.Sleep(20)
+                           End While
+                       End Sub, Sub(f)
+                                    mensajes.Add(TextoDelMensaje(f))
+                                    f.Close()
+                                End Sub)
+        Finally
+            UpdateTests.Ejecutar("myodonto", "RENAME TABLE CUOTAS_APARTE TO CUOTAS, RECORDATORIOS_APARTE TO RECORDATORIOS")
+        End Try
+        Assert.Equal(2, mensajes.Count)
+        Assert.True(m.Visible)
+    End Sub
 End Class

@@ -156,7 +156,13 @@ Public Class MDIPrinicipal
     Private Sub BuscarYNotificarErroresSMS()
         Dim listaErroresSMS As ArrayList
         ' Looks up reminder errors for the current date and time.
-        listaErroresSMS = Fachada.instancia.CargarRecordatoriosErrorSMSXFecha(Now())
+        Try
+            listaErroresSMS = Fachada.instancia.CargarRecordatoriosErrorSMSXFecha(Now())
+        Catch ex As Exception
+            ' An error left on this thread would end the program: the window's thread shows it.
+            Me.BeginInvoke(New MethodInvoker(Sub() MsgBox(ex.Message, MsgBoxStyle.Exclamation)))
+            Return
+        End Try
         If listaErroresSMS.Count > 0 Then
             NotifyIconErrorSMS.BalloonTipTitle = "Error en el envió de SMS"
             NotifyIconErrorSMS.BalloonTipText = "Han ocurrido " & CStr(listaErroresSMS.Count) & " errores al enviar recordatorios SMS. Para ver el reporte de errores  haga clic aquí."
@@ -187,12 +193,17 @@ Public Class MDIPrinicipal
     ''' example, 2 becomes 3 after one pass.
     ''' </summary>
     Public Sub CrearCuotasYMovEnCuentas()
-        Dim lista As ArrayList = Fachada.instancia.CargarCuotasParaGenerar(Now)
-        For Each unaCuota As Cuota In lista
-            Fachada.instancia.GenerarCuotaYMovEnCuenta(unaCuota, unaCuota.PPaciente)
-            unaCuota.PMovimientosGenerados += 1
-            Fachada.instancia.ModificarCuota(unaCuota)
-        Next
+        Try
+            Dim lista As ArrayList = Fachada.instancia.CargarCuotasParaGenerar(Now)
+            For Each unaCuota As Cuota In lista
+                Fachada.instancia.GenerarCuotaYMovEnCuenta(unaCuota, unaCuota.PPaciente)
+                unaCuota.PMovimientosGenerados += 1
+                Fachada.instancia.ModificarCuota(unaCuota)
+            Next
+        Catch ex As Exception
+            ' An error left on this thread would end the program: the window's thread shows it.
+            Me.BeginInvoke(New MethodInvoker(Sub() MsgBox(ex.Message, MsgBoxStyle.Exclamation)))
+        End Try
     End Sub
 
     Private Sub PintarFondo(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
