@@ -102,6 +102,14 @@ Public Class LoginTests
 
         Assert.Equal("Usuario y/o clave incorrectos.", login.Controls.Find("lblMsg", True)(0).Text)
         Assert.Equal(antes, Mias().OfType(Of MDIPrinicipal).Count)
+
+        ' Configuraciones with the same data says only that they are wrong.
+        Dim mensajes As New List(Of String)
+        ConModales(Sub() Pulsar(login, "SimpleButton1_Click"), Sub(f)
+                                                                     mensajes.Add(TextoDelMensaje(f))
+                                                                     f.Close()
+                                                                 End Sub)
+        Assert.Equal({"Usuario o contraseña incorrecto."}, mensajes)
     End Sub
 
     ''' <summary>

@@ -406,12 +406,12 @@ Public Class IULogin
                     txtUsuarioPassword.Text = ""
                 Else
                     Me.Cursor = Cursors.Default
-                    MsgBox("Usuario o contraseña incorrecto." + vbCrLf + "Recuerde que para ingresar a configuración por defecto debe utilizar el" + vbCrLf + "usuario: admin " + vbCrLf + "contraseña: admin" + vbCrLf + "Atención: Estos datos pueden ser modificados.", MsgBoxStyle.Information)
+                    MsgBox("Usuario o contraseña incorrecto.", MsgBoxStyle.Information)
 
                 End If
             Else
                 Me.Cursor = Cursors.Default
-                MsgBox("Usuario o contraseña incorrecto." + vbCrLf + "Recuerde que para ingresar a configuración por defecto debe utilizar el" + vbCrLf + "usuario: admin " + vbCrLf + "contraseña: admin" + vbCrLf + "Atención: Estos datos pueden ser modificados.", MsgBoxStyle.Information)
+                MsgBox("Usuario o contraseña incorrecto.", MsgBoxStyle.Information)
 
             End If
 

@@ -275,8 +275,9 @@ CREATE TABLE ACTUALIZACIONES (
   Id_Subprograma INT NOT NULL DEFAULT 0
 );
 
--- Reference rows: the two currencies the forms use by id (1 and 2), the administrator the login names,
--- clinic 1, and the first specialty and agreement the code assigns by id.
+-- Reference rows: the two currencies the forms use by id (1 and 2), the built-in administrator (admin,
+-- password admin, until Configuraciones changes it), clinic 1, and the first specialty and agreement the
+-- code assigns by id.
 INSERT INTO MONEDAS (IdMoneda, Nombre, Simbolo) VALUES (1, 'Pesos', '$'), (2, 'Dolares', 'U$S');
 INSERT INTO CLINICAS (IdClinica, Nombre) VALUES (1, 'Clinica');
 INSERT INTO USUARIOS (IdUsuario, NombreUsuario, Password, IdClinica, IdTipoUsuario) VALUES (1, 'admin', 'admin', 1, 2);
