@@ -251,7 +251,10 @@ Public Class ClientePelravel
         Dim PathMysql As String = """" + Application.StartupPath + "\mysql.exe" + """"
         Dim pathmysql2 As String = PathMysql
         pathmysql2.Replace("\\", "\")
-        Dim comando As String = " --user=valledor --password=CHANGE_ME --host=db.example --database valledor_" + nroSeguro + " < """ + path + """"
+        ' The password goes in an option file that only this user can read, not on the command line.
+        Dim opciones As String = System.IO.Path.GetTempFileName()
+        System.IO.File.WriteAllText(opciones, "[client]" + vbCrLf + "password=CHANGE_ME" + vbCrLf)
+        Dim comando As String = " --defaults-extra-file=""" + opciones + """ --user=valledor --host=db.example --database valledor_" + nroSeguro + " < """ + path + """"
         Dim p As New Process()
         p.StartInfo.FileName = "cmd.exe"
         p.StartInfo.WindowStyle = System.Diagnostics.ProcessWindowStyle.Hidden
@@ -266,6 +269,7 @@ Public Class ClientePelravel
         sIn.Close()
         p.WaitForExit()
         p.Close()
+        System.IO.File.Delete(opciones)
 
     End Sub
 

@@ -204,7 +204,10 @@ Public Class Cliente
         Back.Replace("\\", "\")
         ' The < redirection is interpreted by cmd.exe, which is why mysql.exe is started through a
         ' shell rather than directly.
-        Dim db As String = " --user=dbuser --password=YOUR_PASSWORD --host=" + My.Settings.ServidorMysql + " --database valledor_" + nroSeguro + " < """ + rutasql + """"
+        ' The password goes in an option file that only this user can read, not on the command line.
+        Dim opciones As String = System.IO.Path.GetTempFileName()
+        System.IO.File.WriteAllText(opciones, "[client]" + vbCrLf + "password=YOUR_PASSWORD" + vbCrLf)
+        Dim db As String = " --defaults-extra-file=""" + opciones + """ --user=dbuser --host=" + My.Settings.ServidorMysql + " --database valledor_" + nroSeguro + " < """ + rutasql + """"
         Dim objProcess As Process = New Process()
         objProcess.StartInfo.FileName = "cmd.exe"
         objProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
@@ -223,6 +226,7 @@ Public Class Cliente
         objStreamWriter.Close()
         objProcess.WaitForExit()
         objProcess.Close()
+        System.IO.File.Delete(opciones)
     End Sub
 
 End Class
